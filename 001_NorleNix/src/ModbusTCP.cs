@@ -1,0 +1,474 @@
+#define DEBUG
+using System;
+using System.Diagnostics;
+using System.IO;
+using System.Net;
+using System.Net.Sockets;
+using System.Threading;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+ namespace NorleNix
+{
+
+	/// <summary>
+	/// Modbus TCP client over one socket. Connect is asynchronous and reports results through
+	/// OnRetrunInfo; the read and write paths share write_data and the reply layout fields, so only
+	/// one request may be outstanding at a time.
+	/// </summary>
+	public class ModbusTCP
+	{
+		 // Nested Types
+		public enum InfoNum
+		{
+			// Fields
+			Ok_Connect,
+			Err_IP,
+			Err_ConTimeout,
+			Err_ConErr,
+			Err_SendFail,
+			Err_ReadFail
+		}
+	
+		/// <summary>
+		/// Callback arguments are a request id, a function code (255 when none applies) and an
+		/// error number that matches the InfoNum ordinal, such as 3 for Err_ConErr.
+		/// </summary>
+		public delegate void RetrunInfo(ushort id, byte funNum, byte ErrorNum);
+
+		public event RetrunInfo OnRetrunInfo {
+			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+			add { 
+				OnRetrunInfoEvent = (RetrunInfo) System.Delegate.Combine(OnRetrunInfoEvent, value);
+			}
+			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+			remove { 
+				OnRetrunInfoEvent = (RetrunInfo) System.Delegate.Remove(OnRetrunInfoEvent, value);
+			}
+		}
+	
+		 // Methods
+		public ModbusTCP(string ip, ushort port)
+		{
+			this._connected = false;
+			// Overwritten by the port argument below, so 502 never reaches the socket.
+			this._port = 502;
+			this.tcpSyncClBuffer = new byte[257];
+			this.ReadByteLen = 2;
+			this.StartByte = 9;
+			this.DataByteLen = 2;
+			this.AsynConnecting = false;
+			this.ReadSuccess = (this.DataSuccess = false);
+			this.RecTimes = 0;
+			this._ip = ip;
+			this._port = port;
+		}
+	
+		public bool Connect()
+		{
+			bool result = false;
+			try
+			{
+				System.Net.IPAddress ipaddress = null;
+				if (!System.Net.IPAddress.TryParse(this._ip, out ipaddress))
+				{
+					// Error 1 corresponds to Err_IP. Only dotted IP text is accepted and host
+					// names are rejected.
+					this.CallReturnInfo((ushort)255, (byte)255, (byte)1);
+					return false;
+				}
+
+				this.tcpAsyCl = new System.Net.Sockets.Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp);
+
+				// Timeouts come from the static _timeout, so a change through Timeout affects
+				// every later connect in the process.
+				this.tcpAsyCl.SetSocketOption(System.Net.Sockets.SocketOptionLevel.Socket, System.Net.Sockets.SocketOptionName.SendTimeout, ((int)ModbusTCP._timeout));
+
+				this.tcpAsyCl.SetSocketOption(System.Net.Sockets.SocketOptionLevel.Socket, System.Net.Sockets.SocketOptionName.ReceiveTimeout, ((int)ModbusTCP._timeout));
+
+				System.Net.IPEndPoint ipendPoint = new System.Net.IPEndPoint(ipaddress, ((int)this._port));
+				this.AsynConnecting = true;
+				this.tcpAsyCl.BeginConnect(ipendPoint, new System.AsyncCallback(this.ConnectCallback), this.tcpAsyCl);
+
+			}
+			catch (System.Exception)
+			{
+				this._connected = false;
+				result = false;
+
+			}
+			// Always returns false, even when the connect has started. Success arrives later as
+			// info 0 in ConnectCallback.
+			return result;
+		}
+	
+		
+		private void ConnectCallback(IAsyncResult ar)
+		{
+			this.AsynConnecting = false;
+			System.Net.Sockets.Socket socket = (System.Net.Sockets.Socket)ar.AsyncState;
+			if (socket.Connected)
+			{
+				this.CallReturnInfo((ushort)255, (byte)255, (byte)0);
+				// EndConnect has to be called to finish the async operation; on failure it throws,
+				// which is why the else branch swallows the exception.
+				socket.EndConnect(ar);
+			}
+			else
+			{
+				this.CallReturnInfo((ushort)1, (byte)255, (byte)3);
+				try
+				{
+					if (socket != null)
+					{
+						socket.EndConnect(ar);
+					}
+				}
+				catch (System.Exception)
+				{
+				}
+			}
+		}
+	
+		protected virtual void CallReturnInfo(ushort id, byte funNum, byte InfoNum)
+		{
+			RetrunInfo onRetrunInfoEvent = OnRetrunInfoEvent;
+			if (onRetrunInfoEvent != null)
+			{
+				onRetrunInfoEvent((ushort)id, (byte)funNum, (byte)InfoNum);
+			}
+		}
+	
+		private byte[] CreateReadHeader(ushort id, ushort startAddress, ushort length, byte FunNum)
+		{
+			// Modbus TCP MBAP header plus PDU: transaction id, protocol 0, length 6 (unit byte
+			// plus 5 PDU bytes), unit 0, function, start address and count, all big-endian.
+			byte[] header = new byte[12];
+			header[0] = (byte)(id >> 8);
+			header[1] = (byte)(id & 255);
+			header[2] = 0;
+			header[3] = 0;
+			header[4] = 0;
+			header[5] = 6;
+			header[6] = 0;
+			header[7] = (byte)(FunNum);
+			header[8] = (byte)(startAddress >> 8);
+			header[9] = (byte)(startAddress & 255);
+			header[10] = (byte)(length >> 8);
+			header[11] = (byte)(length & 255);
+			return header;
+		}
+	
+		public bool WriteSyncData(ushort startAddress, ushort length, byte FunNum)
+		{
+			bool result;
+			if ((this.tcpAsyCl != null) && this.tcpAsyCl.Connected)
+			{
+				// The function code is also used as the transaction id, so a reply cannot be
+				// matched to an individual request by id.
+				this.write_data = this.CreateReadHeader(FunNum, startAddress, length, FunNum);
+				try
+				{
+					this.tcpAsyCl.Send(this.write_data, this.write_data.Length, System.Net.Sockets.SocketFlags.None);
+					result = true;
+				}
+				catch (System.Exception)
+				{
+					result = false;
+					this.CallReturnInfo((ushort)FunNum, (byte)FunNum, (byte)4);
+				}
+			}
+			else
+			{
+				this._connected = false;
+				result = false;
+				this.CallReturnInfo((ushort)2, (byte)FunNum, (byte)3);
+			}
+			return result;
+		}
+	
+		public bool ReadSyncData(ref byte[] inData)
+		{
+			// Reads the layout of the last request, so WriteSyncData must run first or write_data
+			// is null. The offset is funCode - 3: case 0 is function 3, case 2 is function 5, case
+			// 3 is function 6.
+			byte funCode = this.write_data[7];
+			switch (funCode - 3)
+			{
+				case 0:
+					// Read reply length is 9 header bytes plus 2 per register, e.g. 10 registers
+					// gives 29 bytes. Only the low count byte is used, and more than 123 registers
+					// overflows the checked byte cast.
+					this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+					this.StartByte = 9;
+					this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+					break;
+				case 3:
+					// Single-write echoes are 12 bytes, and the last two bytes at offset 10 hold
+					// the echoed value.
+					this.ReadByteLen = 12;
+					this.StartByte = 10;
+					this.DataByteLen = 2;
+					break;
+				case 2:
+					this.ReadByteLen = 12;
+					this.StartByte = 10;
+					this.DataByteLen = 2;
+					break;
+				default:
+					this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+					this.StartByte = 9;
+					this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+					break;
+			}
+			bool result;
+			if ((this.tcpAsyCl != null) && this.tcpAsyCl.Connected)
+			{
+				try
+				{
+					this.tcpSyncClBuffer = new byte[(int)(this.ReadByteLen - 1 + 1)];
+					// A single Receive can return fewer bytes than requested; the Copy below reads
+					// from the buffer whatever arrived.
+					this.tcpAsyCl.Receive(this.tcpSyncClBuffer, this.tcpSyncClBuffer.Length, System.Net.Sockets.SocketFlags.None);
+					inData = new byte[(int)(this.DataByteLen - 1 + 1)];
+					System.Array.Copy(this.tcpSyncClBuffer, (int)this.StartByte, inData, 0, inData.Length);
+					result = true;
+				}
+				catch (System.Exception)
+				{
+					result = false;
+					this.CallReturnInfo((ushort)this.write_data[7], (byte)this.write_data[7], (byte)5);
+
+				}
+			}
+			else
+			{
+				this._connected = false;
+				result = false;
+				this.CallReturnInfo((ushort)33, (byte)this.write_data[7], (byte)3);
+			}
+			return result;
+		}
+	
+		public void WriteAsyncData(ushort startAddress, ushort length, byte FunNum)
+		{
+			this.ReadSuccess = false;
+			uint startAddr;
+			uint regCount;
+			int available;
+			byte[] discarded;
+			int i;
+			if ((this.tcpAsyCl != null) && this.tcpAsyCl.Connected)
+			{
+				this.write_data = this.CreateReadHeader(FunNum, startAddress, length, FunNum);
+				try
+				{
+					startAddr = 0;
+					// startAddr and regCount are rebuilt from the header only so the debug line
+					// can print them.
+					startAddr = (uint)((ulong)this.write_data[8]);
+					startAddr <<= 8;
+					startAddr = checked(startAddr + this.write_data[9]);
+					regCount = 0;
+					regCount = (uint)((ulong)this.write_data[10]);
+					regCount <<= 8;
+					regCount = checked(regCount + this.write_data[11]);
+					// Drains stale bytes left from an earlier late or partial reply, so the reply
+					// to this request starts at offset 0 of the buffer.
+					while (this.tcpAsyCl.Available > 0)
+					{
+						available = this.tcpAsyCl.Available;
+						discarded = new byte[(int)(available - 1 + 1)];
+						this.tcpAsyCl.Receive(discarded);
+						Debug.Print(Strings.Format(DateAndTime.Now, "yyyy-MM-dd HH:mm:ss.fff") + "TCP清缓存 Availableint " + Conversions.ToString(available) + " 被清除数据为" + SharedFun.ByteArray2HexString(discarded));
+					}
+					Debug.Print(Strings.Format(DateAndTime.Now, "yyyy-MM-dd HH:mm:ss.fff") + "TCP发送数据 tcpAsyCl.Available " + Conversions.ToString(this.tcpAsyCl.Available) + " " + SharedFun.ByteArray2HexString(this.write_data) + " 起始地址" + Conversions.ToString(startAddr) + " 长度" + Conversions.ToString(regCount));
+					this.tcpAsyCl.BeginSend(this.write_data, 0, this.write_data.Length, System.Net.Sockets.SocketFlags.None, new System.AsyncCallback(this.OnSend), null);
+					byte funCode = this.write_data[7];
+					switch (funCode - 3)
+					{
+					case 0:
+						this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+						this.StartByte = 9;
+						this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+						break;
+					case 3:
+						this.ReadByteLen = 12;
+						this.StartByte = 10;
+						this.DataByteLen = 2;
+						break;
+					case 2:
+						this.ReadByteLen = 12;
+						this.StartByte = 10;
+						this.DataByteLen = 2;
+						break;
+					default:
+						this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+						this.StartByte = 9;
+						this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+						break;
+					}
+					
+					// The buffer is zeroed so OnReceive can detect a reply that never filled the
+					// header, where bytes 0 to 5 are all zero.
+					this.tcpSyncClBuffer = new byte[(int)(this.ReadByteLen - 1 + 1)];
+					i = 0;
+					while (i <= (int)(this.ReadByteLen - 1))
+					{
+						this.tcpSyncClBuffer[i] = 0;
+						i = checked(i + 1);
+					}
+					// Callers poll ReadSuccess, then DataSuccess, then ReadData. These flags are
+					// reset before BeginReceive so the results of an older request are not reread.
+					this.DataSuccess = false;
+					this.RecTimes = 0;
+					this.tcpAsyCl.BeginReceive(this.tcpSyncClBuffer, 0, this.tcpSyncClBuffer.Length, System.Net.Sockets.SocketFlags.None, new System.AsyncCallback(this.OnReceive), this.tcpAsyCl);
+				}
+				catch (System.Exception)
+				{
+					if (!this.tcpAsyCl.Connected)
+					{
+						Debug.Print(Strings.Format(DateAndTime.Now, "yyyy-MM-dd HH:mm:ss.fff") + "重新链接TCP");
+						// Reconnects only when the socket dropped; the request itself is not
+						// resent.
+						this.Connect();
+					}
+				}
+			}
+		}
+
+		private void OnSend(IAsyncResult result)
+		{
+			if (!result.IsCompleted)
+			{
+				this.CallReturnInfo((ushort)255, (byte)255, (byte)4);
+			}
+		}
+	
+		private void OnReceive(IAsyncResult result)
+		{
+			if (!result.IsCompleted)
+			{
+				this.ReadSuccess = false;
+				this.CallReturnInfo((ushort)255, (byte)255, (byte)5);
+			}
+			else
+			{
+				// ReadData is copied before validation, so it is filled even when DataSuccess ends
+				// up false.
+				this.ReadData = new byte[(int)(this.DataByteLen - 1 + 1)];
+				System.Array.Copy(this.tcpSyncClBuffer, (int)this.StartByte, this.ReadData, 0, this.ReadData.Length);
+				try
+				{
+					if ((this.tcpSyncClBuffer[0] == 0) & (this.tcpSyncClBuffer[1] == 0) & (this.tcpSyncClBuffer[2] == 0) & (this.tcpSyncClBuffer[3] == 0) & (this.tcpSyncClBuffer[4] == 0) & (this.tcpSyncClBuffer[5] == 0))
+					{
+						this.DataSuccess = false;
+					}
+					else if (((this.write_data[7] == 4) | (this.write_data[7] == 3)) && unchecked((this.tcpSyncClBuffer[8] == checked(this.write_data[11] * 2)) & (this.tcpSyncClBuffer[5] == checked(this.write_data[11] * 2 + 3))))
+					{
+						this.DataSuccess = true;
+					}
+					else if ((((((((((((this.write_data[7] == 5) & (this.tcpSyncClBuffer[0] == this.write_data[0])) & (this.tcpSyncClBuffer[1] == this.write_data[1])) & (this.tcpSyncClBuffer[2] == this.write_data[2])) & (this.tcpSyncClBuffer[3] == this.write_data[3])) & (this.tcpSyncClBuffer[4] == this.write_data[4])) & (this.tcpSyncClBuffer[5] == this.write_data[5])) & (this.tcpSyncClBuffer[6] == this.write_data[6])) & (this.tcpSyncClBuffer[7] == this.write_data[7])) & (this.tcpSyncClBuffer[8] == this.write_data[8])) & (this.tcpSyncClBuffer[9] == this.write_data[9])) & (this.tcpSyncClBuffer[10] == this.write_data[10]))
+					{
+						this.DataSuccess = true;
+					}
+					else if ((((((((((this.write_data[7] == 6) & (this.tcpSyncClBuffer[0] == 0)) & (this.tcpSyncClBuffer[1] == 6)) & (this.tcpSyncClBuffer[2] == 0)) & (this.tcpSyncClBuffer[3] == 0)) & (this.tcpSyncClBuffer[4] == 0)) & (this.tcpSyncClBuffer[5] == 3)) & (this.tcpSyncClBuffer[6] == 0)) & (this.tcpSyncClBuffer[7] == 134)) & (this.tcpSyncClBuffer[8] == 1))
+					{
+						this.DataSuccess = true;
+					}
+					else
+					{
+						this.DataSuccess = false;
+					}
+	
+				}
+				catch (System.Exception)
+				{
+				}
+				
+				if (this.DataSuccess)
+				{
+					Debug.Print("是合法数据############");
+				}
+				else
+				{
+					Debug.Print(Strings.Format(DateAndTime.Now, "yyyy-MM-dd HH:mm:ss.fff") + "OnReceive TCP收到数据:" + SharedFun.ByteArray2HexString(this.tcpSyncClBuffer));
+					Debug.Print("是非法数据!!!!!!!!!!!!!!!################################################");
+				}
+				// Set even for invalid data; it marks only that a receive completed.
+				this.ReadSuccess = true;
+			}
+		}
+	
+		public void DisConnect()
+		{
+			this.Dispose();
+		}
+	
+		protected void Dispose()
+		{
+			if (this.tcpAsyCl != null)
+			{
+				if (this.tcpAsyCl.Connected)
+				{
+					try
+					{
+						this.tcpAsyCl.Shutdown(System.Net.Sockets.SocketShutdown.Both);
+					}
+					catch (System.Exception)
+					{
+					}
+				}
+				this.tcpAsyCl.Close();
+				this.tcpAsyCl = null;
+			}
+		}
+	
+		// Fields
+		private Socket tcpAsyCl;
+		private byte[] tcpSyncBuffer;
+		private bool _connected;
+		private string _ip;
+		private ushort _port;
+		private byte[] write_data;
+		private byte[] tcpSyncClBuffer;
+		private byte ReadByteLen;
+		private byte StartByte;
+		private byte DataByteLen;
+		private RetrunInfo OnRetrunInfoEvent;
+		public bool AsynConnecting;
+		public byte[] ReadData;
+		public bool ReadSuccess;
+		public bool DataSuccess;
+		public byte RecTimes;
+	
+		private static ushort _timeout;
+		private static ManualResetEvent connectDone;
+		/// <summary>
+		/// Reflects the socket state; _connected is written but never read here.
+		/// </summary>
+		public bool Connected
+		{
+			get
+			{
+				return this.tcpAsyCl != null ? this.tcpAsyCl.Connected : false;
+			}
+		}
+
+		public ushort Timeout
+		{
+			set {
+				NorleNix.ModbusTCP._timeout = value;
+			}
+			get {
+				return NorleNix.ModbusTCP._timeout;
+			}
+		}
+
+		static ModbusTCP()
+		{
+			NorleNix.ModbusTCP._timeout = (ushort)1000;
+			connectDone = new ManualResetEvent(false);
+	
+		}
+	}
+}

@@ -1,0 +1,358 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Loads_4020T
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_Loads_4020T))
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_9 = New UserControl.EditConfig_
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.Panel4 = New System.Windows.Forms.Panel
+        Me.ComboBox3 = New System.Windows.Forms.ComboBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.EditConfig_7 = New UserControl.EditConfig_
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.EditConfig_6 = New UserControl.EditConfig_
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.Panel1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        resources.ApplyResources(Me.Panel1, "Panel1")
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Controls.Add(Me.GroupBox6)
+        Me.Panel1.Name = "Panel1"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Panel3)
+        resources.ApplyResources(Me.GroupBox1, "GroupBox1")
+        Me.GroupBox1.ForeColor = System.Drawing.Color.Blue
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.TabStop = False
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.ComboBox2)
+        Me.Panel3.Controls.Add(Me.Label1)
+        Me.Panel3.Controls.Add(Me.EditConfig_1)
+        Me.Panel3.Controls.Add(Me.EditConfig_2)
+        Me.Panel3.Controls.Add(Me.EditConfig_9)
+        resources.ApplyResources(Me.Panel3, "Panel3")
+        Me.Panel3.ForeColor = System.Drawing.Color.Black
+        Me.Panel3.Name = "Panel3"
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.ComboBox2, "ComboBox2")
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Name = "ComboBox2"
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.Name = "Label1"
+        '
+        'EditConfig_1
+        '
+        Me.EditConfig_1.CName = "过功率返回值"
+        Me.EditConfig_1.CNTScale = CType(10, Long)
+        Me.EditConfig_1.CNumIncrement = 0.1
+        Me.EditConfig_1.CNumMax = 6000
+        Me.EditConfig_1.CNumMin = 0
+        Me.EditConfig_1.CNumPoint = 1
+        Me.EditConfig_1.CNumRightMove = CType(10, Long)
+        Me.EditConfig_1.CRange = "(0-6000.0)kW"
+        Me.EditConfig_1.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_1.CTrackMax = 60000
+        Me.EditConfig_1.CTrackMin = 0
+        Me.EditConfig_1.CUnit = "kW"
+        Me.EditConfig_1.CValue = CType(50, Long)
+        Me.EditConfig_1.CView = "CView"
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.TeeChart
+        resources.ApplyResources(Me.EditConfig_1, "EditConfig_1")
+        Me.EditConfig_1.Name = "EditConfig_1"
+        '
+        'EditConfig_2
+        '
+        Me.EditConfig_2.CName = "过功率阈值"
+        Me.EditConfig_2.CNTScale = CType(10, Long)
+        Me.EditConfig_2.CNumIncrement = 0.1
+        Me.EditConfig_2.CNumMax = 6000
+        Me.EditConfig_2.CNumMin = 0
+        Me.EditConfig_2.CNumPoint = 1
+        Me.EditConfig_2.CNumRightMove = CType(10, Long)
+        Me.EditConfig_2.CRange = "(0-6000.0)kW"
+        Me.EditConfig_2.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_2.CTrackMax = 60000
+        Me.EditConfig_2.CTrackMin = 0
+        Me.EditConfig_2.CUnit = "kW"
+        Me.EditConfig_2.CValue = CType(30, Long)
+        Me.EditConfig_2.CView = "CView"
+        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.TeeChart
+        resources.ApplyResources(Me.EditConfig_2, "EditConfig_2")
+        Me.EditConfig_2.Name = "EditConfig_2"
+        '
+        'EditConfig_9
+        '
+        Me.EditConfig_9.CName = "过功率延时值"
+        Me.EditConfig_9.CNTScale = CType(1, Long)
+        Me.EditConfig_9.CNumIncrement = 1
+        Me.EditConfig_9.CNumMax = 3600
+        Me.EditConfig_9.CNumMin = 0
+        Me.EditConfig_9.CNumPoint = 0
+        Me.EditConfig_9.CNumRightMove = CType(10, Long)
+        Me.EditConfig_9.CRange = "(0-3600)s"
+        Me.EditConfig_9.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_9.CTrackMax = 3600
+        Me.EditConfig_9.CTrackMin = 0
+        Me.EditConfig_9.CUnit = "s"
+        Me.EditConfig_9.CValue = CType(30, Long)
+        Me.EditConfig_9.CView = "CView"
+        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.NumInput
+        resources.ApplyResources(Me.EditConfig_9, "EditConfig_9")
+        Me.EditConfig_9.Name = "EditConfig_9"
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.Panel2)
+        resources.ApplyResources(Me.GroupBox6, "GroupBox6")
+        Me.GroupBox6.ForeColor = System.Drawing.Color.Blue
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.TabStop = False
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.GroupBox2)
+        Me.Panel2.Controls.Add(Me.EditConfig_4)
+        Me.Panel2.Controls.Add(Me.EditConfig_3)
+        resources.ApplyResources(Me.Panel2, "Panel2")
+        Me.Panel2.ForeColor = System.Drawing.Color.Black
+        Me.Panel2.Name = "Panel2"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.Panel4)
+        resources.ApplyResources(Me.GroupBox2, "GroupBox2")
+        Me.GroupBox2.ForeColor = System.Drawing.Color.Blue
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.TabStop = False
+        '
+        'Panel4
+        '
+        Me.Panel4.Controls.Add(Me.ComboBox3)
+        Me.Panel4.Controls.Add(Me.Label3)
+        Me.Panel4.Controls.Add(Me.ComboBox1)
+        Me.Panel4.Controls.Add(Me.EditConfig_7)
+        Me.Panel4.Controls.Add(Me.Label2)
+        Me.Panel4.Controls.Add(Me.EditConfig_6)
+        Me.Panel4.Controls.Add(Me.EditConfig_5)
+        resources.ApplyResources(Me.Panel4, "Panel4")
+        Me.Panel4.ForeColor = System.Drawing.Color.Black
+        Me.Panel4.Name = "Panel4"
+        '
+        'ComboBox3
+        '
+        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.ComboBox3, "ComboBox3")
+        Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Name = "ComboBox3"
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.Name = "Label3"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.ComboBox1, "ComboBox1")
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Name = "ComboBox1"
+        '
+        'EditConfig_7
+        '
+        Me.EditConfig_7.CName = "延时倍率"
+        Me.EditConfig_7.CNTScale = CType(1, Long)
+        Me.EditConfig_7.CNumIncrement = 1
+        Me.EditConfig_7.CNumMax = 36
+        Me.EditConfig_7.CNumMin = 1
+        Me.EditConfig_7.CNumPoint = 0
+        Me.EditConfig_7.CNumRightMove = CType(10, Long)
+        Me.EditConfig_7.CRange = "(1-36)"
+        Me.EditConfig_7.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_7.CTrackMax = 36
+        Me.EditConfig_7.CTrackMin = 1
+        Me.EditConfig_7.CUnit = ""
+        Me.EditConfig_7.CValue = CType(30, Long)
+        Me.EditConfig_7.CView = "CView"
+        Me.EditConfig_7.CViewStyle = UserControl.EditConfig_.CVType.TeeChart
+        resources.ApplyResources(Me.EditConfig_7, "EditConfig_7")
+        Me.EditConfig_7.Name = "EditConfig_7"
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.ForeColor = System.Drawing.Color.Black
+        Me.Label2.Name = "Label2"
+        '
+        'EditConfig_6
+        '
+        Me.EditConfig_6.CName = "过流延时"
+        Me.EditConfig_6.CNTScale = CType(1, Long)
+        Me.EditConfig_6.CNumIncrement = 1
+        Me.EditConfig_6.CNumMax = 3600
+        Me.EditConfig_6.CNumMin = 0
+        Me.EditConfig_6.CNumPoint = 0
+        Me.EditConfig_6.CNumRightMove = CType(10, Long)
+        Me.EditConfig_6.CRange = "(0-3600)s"
+        Me.EditConfig_6.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_6.CTrackMax = 3600
+        Me.EditConfig_6.CTrackMin = 0
+        Me.EditConfig_6.CUnit = "s"
+        Me.EditConfig_6.CValue = CType(30, Long)
+        Me.EditConfig_6.CView = "CView"
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.NumInput
+        resources.ApplyResources(Me.EditConfig_6, "EditConfig_6")
+        Me.EditConfig_6.Name = "EditConfig_6"
+        '
+        'EditConfig_5
+        '
+        Me.EditConfig_5.CName = "过流百分比"
+        Me.EditConfig_5.CNTScale = CType(1, Long)
+        Me.EditConfig_5.CNumIncrement = 1
+        Me.EditConfig_5.CNumMax = 130
+        Me.EditConfig_5.CNumMin = 50
+        Me.EditConfig_5.CNumPoint = 0
+        Me.EditConfig_5.CNumRightMove = CType(10, Long)
+        Me.EditConfig_5.CRange = "(50-130)%"
+        Me.EditConfig_5.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_5.CTrackMax = 130
+        Me.EditConfig_5.CTrackMin = 50
+        Me.EditConfig_5.CUnit = "%"
+        Me.EditConfig_5.CValue = CType(50, Long)
+        Me.EditConfig_5.CView = "CView"
+        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.TeeChart
+        resources.ApplyResources(Me.EditConfig_5, "EditConfig_5")
+        Me.EditConfig_5.Name = "EditConfig_5"
+        '
+        'EditConfig_4
+        '
+        Me.EditConfig_4.CName = "满载电流"
+        Me.EditConfig_4.CNTScale = CType(1, Long)
+        Me.EditConfig_4.CNumIncrement = 1
+        Me.EditConfig_4.CNumMax = 6000
+        Me.EditConfig_4.CNumMin = 5
+        Me.EditConfig_4.CNumPoint = 0
+        Me.EditConfig_4.CNumRightMove = CType(10, Long)
+        Me.EditConfig_4.CRange = "(5-6000)A"
+        Me.EditConfig_4.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_4.CTrackMax = 6000
+        Me.EditConfig_4.CTrackMin = 5
+        Me.EditConfig_4.CUnit = "A"
+        Me.EditConfig_4.CValue = CType(30, Long)
+        Me.EditConfig_4.CView = "CView"
+        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.TeeChart
+        resources.ApplyResources(Me.EditConfig_4, "EditConfig_4")
+        Me.EditConfig_4.Name = "EditConfig_4"
+        '
+        'EditConfig_3
+        '
+        Me.EditConfig_3.CName = "电流互感器变比"
+        Me.EditConfig_3.CNTScale = CType(1, Long)
+        Me.EditConfig_3.CNumIncrement = 1
+        Me.EditConfig_3.CNumMax = 6000
+        Me.EditConfig_3.CNumMin = 5
+        Me.EditConfig_3.CNumPoint = 0
+        Me.EditConfig_3.CNumRightMove = CType(10, Long)
+        Me.EditConfig_3.CRange = "(5-6000)/5"
+        Me.EditConfig_3.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_3.CTrackMax = 6000
+        Me.EditConfig_3.CTrackMin = 5
+        Me.EditConfig_3.CUnit = "/5"
+        Me.EditConfig_3.CValue = CType(30, Long)
+        Me.EditConfig_3.CView = "CView"
+        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.TeeChart
+        resources.ApplyResources(Me.EditConfig_3, "EditConfig_3")
+        Me.EditConfig_3.Name = "EditConfig_3"
+        '
+        'Frm_Loads_4020T
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "Frm_Loads_4020T"
+        Me.Panel1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.GroupBox2.ResumeLayout(False)
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_6 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents EditConfig_7 As UserControl.EditConfig_
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_9 As UserControl.EditConfig_
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+End Class
