@@ -4,7 +4,7 @@ Imports NorleNix.Common
 ''' Shared link state and helpers. Reads and writes report their outcome through module globals
 ''' (InData, Com_Hold, ComData_Err, ErrorFunNumFlag) as well as through the return value.
 ''' </summary>
-Module Common
+Public Module Common
     ''' <summary>
     ''' Receive timeout timer. Its Tick only sets Tmr_Rxd_Flag. The receive loops call DoEvents so
     ''' this Tick can run while they wait.
@@ -410,6 +410,18 @@ ERR1:
         Tmr_Rxd_Flag = True
         ' Disabled here so each wait gets at most one timeout.
         Tmr_Rxd.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Folds one byte into the Modbus CRC-16 (polynomial &HA001) held in CRCH/CRCL.
+    ''' </summary>
+    Sub Calc_CRC(ByVal Data As Byte)
+        Dim crc As UShort = (CUShort(CRCH) << 8) Or CRCL Xor Data
+        For i As Integer = 1 To 8
+            If (crc And 1) = 1 Then crc = (crc >> 1) Xor &HA001US Else crc >>= 1
+        Next
+        CRCH = crc >> 8
+        CRCL = crc And &HFF
     End Sub
 
     Function ReadMoudleInfo() As Boolean

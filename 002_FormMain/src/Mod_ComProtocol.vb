@@ -1,4 +1,4 @@
-Module Mod_ComProtocol
+Public Module Mod_ComProtocol
     '======================================================================================
     Public Const Addr_ModuleInfo_Fun04 As UInteger = 0
 
