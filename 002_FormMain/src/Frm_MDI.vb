@@ -36,7 +36,7 @@ Public Class Frm_MDI
     Private Sub LoadModel()
         If NorleNix.Common.fr IsNot Nothing Then NorleNix.Common.fr.Close()
         NorleNix.Common.fr = Nothing
-        Dim DllName As String = IO.Path.Combine(Application.StartupPath, InitValue(0) & ".dll")
+        Dim DllName As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Frm_MDI).Assembly.Location), InitValue(0) & ".dll")
         If IO.File.Exists(DllName) Then
             Dim ContrType As Type = Reflection.Assembly.LoadFrom(DllName).GetType(InitValue(0) & "." & InitValue(0))
             CurrentContr = Activator.CreateInstance(ContrType, InitValue(0), True)
