@@ -465,4 +465,27 @@ ERR1:
         CurrentMonitorModuleVer = Trim(MoudleName)
         Return True
     End Function
+
+    ''' <summary>Fills Combo with the list of the current language (NorleNix.Common.Language).</summary>
+    Public Sub AddComboItem(ByVal Combo As ComboBox, ByVal Str_C() As String, ByVal Str_TW() As String, ByVal Str_E() As String)
+        Combo.Items.Clear()
+        For i As Integer = 0 To Str_C.Length - 1
+            Combo.Items.Add(NorleNix.SharedFun.GetLanString(i, Str_C, Str_TW, Str_E))
+        Next
+    End Sub
+
+    ''' <summary>Calibration pages: the reading shows green within Tolerance of the entered Standard, red outside.</summary>
+    Public Sub DisplayText(ByVal Lab As Label, ByVal Tolerance As Double, ByVal Standard As Double, ByVal Value As Double)
+        Lab.ForeColor = If(Math.Abs(Value - Standard) <= Tolerance, Color.Green, Color.Red)
+    End Sub
+
+    ''' <summary>Start-screen picture words (ComCmd.WritePicture), written one register each from PictureAddr.</summary>
+    Public PictureData() As UShort = {}
+    Public PictureAddr As UShort
+    Public Function WritePicture() As Boolean
+        For i As Integer = 0 To PictureData.Length - 1
+            If Not ReadWriteData(ModAddr, 6, PictureAddr + i, PictureData(i)) Then Return False
+        Next
+        Return True
+    End Function
 End Module

@@ -306,4 +306,15 @@ Partial Public Class Frm_Gen6100LT
 
         End If
     End Sub
+
+    ''' <summary>As on the date/time page: the cycle reads the monitor words while the page is open.</summary>
+    Private Sub Frm_Gen6100LT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Linguister()
+        NorleNix.Common.ComCmd.ReadMonitorData = True
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Frm_Gen6100LT_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        NorleNix.Common.ComCmd.ReadMonitorData = False
+    End Sub
 End Class

@@ -280,4 +280,8 @@ Partial Public Class Frm_Input_4020T
     End Sub
 
 
+    Private Sub Linguister()
+        SetLanText(Me, {"开关量输入口设置", "有效类型", "设置"}, {"開關量輸入口設置", "有效類型", "設置"}, {"Digital Inputs", "Active Type", "Function"})
+    End Sub
+
 End Class

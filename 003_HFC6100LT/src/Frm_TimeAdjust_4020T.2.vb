@@ -60,4 +60,10 @@ Partial Public Class Frm_TimeAdjust_4020T
     DateTimePicker1.Value = Now
     DateTimePicker2.Value = Now
   End Sub
+
+  Private Sub Linguister()
+    SetLanText(Me, {"日期/时间", "设置模块日期/时间", "设置", "日期", "时间", "与电脑时间同步", "当前模块", "模块日期(yyyy-mm-dd)", "模块时间(hh:mm:ss)", "小时", "分钟", "累计运行时间", "清除全部风机运行时间"},
+               {"日期/時間", "設置模塊日期/時間", "設置", "日期", "時間", "與電腦時間同步", "當前模塊", "模塊日期(yyyy-mm-dd)", "模塊時間(hh:mm:ss)", "小時", "分鐘", "累計運行時間", "清除全部風機運行時間"},
+               {"Date/Time", "Set Module Date/Time", "Set", "Date", "Time", "Sync with PC Time", "Module", "Module Date(yyyy-mm-dd)", "Module Time(hh:mm:ss)", "Hour", "Minute", "Accumulated Run Time", "Clear All Fan Run Times"})
+  End Sub
 End Class

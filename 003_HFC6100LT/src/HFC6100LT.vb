@@ -62,6 +62,7 @@ Public Class HFC6100LT
                 TV.Nodes.Add("Adjust", "数据校准") '数据校准
                 With TV.Nodes.Item("Adjust").Nodes
                     .Add("TimeAdjust", "日期/时间及累计数据") '判断时间及累计数据
+                    .Add("DataAdjust", "校准数据")
                 End With
             Case _Language.TRADITIONAL_CHINESE
                 TV.Nodes.Add("Config", "模塊配置")  '参数配置
@@ -96,6 +97,7 @@ Public Class HFC6100LT
                 TV.Nodes.Add("Adjust", "數據校準") '数据校准
                 With TV.Nodes.Item("Adjust").Nodes
                     .Add("TimeAdjust", "日期/時間及累計數據") '判断时间及累计数据
+                    .Add("DataAdjust", "校準數據")
                 End With
             Case Else
                 TV.Nodes.Add("Config", "Module") '参数配置
@@ -129,6 +131,7 @@ Public Class HFC6100LT
                 TV.Nodes.Add("Adjust", "Module Calibrate") '数据校准
                 With TV.Nodes.Item("Adjust").Nodes
                     .Add("TimeAdjust", "Data/Time and Accumulation") '判断时间及累计数据
+                    .Add("DataAdjust", "Calibration Data")
                 End With
         End Select
         TV.EndUpdate()
@@ -200,10 +203,11 @@ Public Class HFC6100LT
 
         If IsNothing(fr) Then Exit Sub
 
-        ' Each page is a borderless, maximized MDI child that grows and shrinks with its content.
+        ' Each page is a borderless, maximized MDI child that scrolls its content (AutoSize on a
+        ' maximized child sets the MDI layout sizing back and forth without end under Mono).
         fr.Text = e.Node.Text
         fr.AutoScroll = True
-        fr.AutoSize = True
+        fr.AutoSize = False
         fr.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         fr.MdiParent = Frm_MDI
         fr.ControlBox = False

@@ -137,7 +137,7 @@ Module WorkMain_4020T
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_4020T.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                    MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                     Exit Sub
                 Else
                     RealTimeData(52) = InData(0)
@@ -147,7 +147,7 @@ Module WorkMain_4020T
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_4020T.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                    MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                 Else
                     'read value alone or read value while read config,the only diff is the ui ReadConfig flag
                     ProgressBar.Value = 100
@@ -158,7 +158,7 @@ Module WorkMain_4020T
                     fr.Enabled = False
                     fr.Enabled = True
                     ReadValueFlag = False
-                    MsgBox(Info(ParaSet_4020T.info_Text.读取配置完成), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                    MsgBox(Info(info_Text.读取配置完成), MsgBoxStyle.Information, Info(info_Text.提示))
                 End If
             Case 6
                 If ComCmd.WConfig = False Then Exit Sub
@@ -167,7 +167,7 @@ Module WorkMain_4020T
                 Select Case ReadModulePassword()
                     Case ReadPWResult.通讯失败
                         ComCmd.WConfig = False
-                        MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                        MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                         Exit Sub
                     Case ReadPWResult.密码错误
                         ComCmd.WConfig = False
@@ -177,7 +177,7 @@ Module WorkMain_4020T
                         If ReadWriteData(ModAddr, 3, 52, 1, 0) = 0 Then
                             ComCmd.WConfig = False
                             ProgressBar.Visible = False
-                            MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                            MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                             Exit Sub
                         End If
 
@@ -195,7 +195,7 @@ Module WorkMain_4020T
                             ComCmd.WConfig = False
                             ProgressBar.Visible = False
                             RestoreInitPassword()
-                            MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                            MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                             Exit Sub
                         End If
 
@@ -205,7 +205,7 @@ Module WorkMain_4020T
                             ComCmd.WConfig = False
                             ProgressBar.Visible = False
                             RestoreInitPassword()
-                            MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                            MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                             Exit Sub
                         End If
 
@@ -215,7 +215,7 @@ Module WorkMain_4020T
                                 ComCmd.WConfig = False
                                 ProgressBar.Visible = False
                                 RestoreInitPassword()
-                                MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                                MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                                 Exit Sub
                             End If
                         End If
@@ -223,7 +223,7 @@ Module WorkMain_4020T
                         ProgressBar.Value = 100
                         ComCmd.WConfig = False
                         ProgressBar.Visible = False
-                        MsgBox(Info(ParaSet_4020T.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                        MsgBox(Info(info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
                 End Select
 
             Case 9
@@ -233,7 +233,7 @@ Module WorkMain_4020T
                     Select Case ReadModulePassword()
                         Case ReadPWResult.通讯失败
                             ComCmd.WriteJZData = UInt64.MinValue
-                            MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                            MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                             Exit Sub
                         Case ReadPWResult.密码错误
                             ComCmd.WriteJZData = UInt64.MinValue
@@ -274,4 +274,17 @@ Module WorkMain_4020T
         IFWriteContrPassword = False
         BigConfig_1000.ConfigList(269).IndataValue = BigConfig_1000.ConfigList(269).InitValue
     End Sub
+
+    ''' <summary>
+    ''' Reads the module's password word (269 of BigConfig_1000) into ModPassword and asks for it
+    ''' with InPW.
+    ''' </summary>
+    Function ReadModulePassword() As ReadPWResult
+        If ReadWriteData(ModAddr, 3, Mod_Enum_4020T.Addr_Config_1000 + 269, 1, 0) = False Then Return ReadPWResult.通讯失败
+        ModPassword = InData(0)
+        Using Dlg As New InPW
+            If Dlg.ShowDialog() = DialogResult.OK Then Return ReadPWResult.密码正确
+        End Using
+        Return ReadPWResult.密码错误
+    End Function
 End Module
