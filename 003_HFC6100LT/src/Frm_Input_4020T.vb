@@ -281,7 +281,7 @@ Partial Public Class Frm_Input_4020T
 
 
     Private Sub Linguister()
-        SetLanText(Me, {"开关量输入口设置", "有效类型", "设置"}, {"開關量輸入口設置", "有效類型", "設置"}, {"Digital Inputs", "Active Type", "Function"})
+        SetLanText(Me, {"开关量输入口设置", "有效类型", "设置", "延时时间"}, {"開關量輸入口設置", "有效類型", "設置", "延時時間"}, {"Digital Inputs", "Active Type", "Function", "Delay"})
     End Sub
 
 End Class
