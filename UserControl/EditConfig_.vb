@@ -49,7 +49,6 @@ Public Class EditConfig_
         NumValue.Size = New Size(90, 21)
         NumValue.Maximum = 65535
         NumValue.Minimum = 0
-        NumValue.TextAlign = HorizontalAlignment.Right
         LblUnit.AutoSize = True
         LblRange.AutoSize = True
         LblView.AutoSize = True
