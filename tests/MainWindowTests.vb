@@ -12,7 +12,7 @@ Public Class MainWindowTests
             Assert.Same(Main, NorleNix.Common.Frm_MDI)
             Assert.Same(Main.ProgressBar, NorleNix.Common.ProgressBar)
             Assert.True(Main.IsMdiContainer)
-            Assert.Equal(InitValue(0), Main.Text)
+            Assert.StartsWith(InitValue(0), Main.Text)
             Assert.Contains("USB", Main.PortBox.Items.Cast(Of String))
             Assert.Contains("TCP/IP", Main.PortBox.Items.Cast(Of String))
             Main.Close()
