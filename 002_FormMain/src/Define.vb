@@ -36,6 +36,8 @@ Public Module Define
     ''' <summary>Rolling sequence byte sent as the address over USB.</summary>
     Public YzCode As Byte
     Public Tmr_Rxd_Flag As Boolean
+    ''' <summary>Coil bytes of the last function 1 read (128 coils), bit 0 of byte 0 = coil 0.</summary>
+    Public RealTimeByteData(15) As Byte
 
     ''' <summary>Messages of Info; the tables below hold their text in each language, in this order.</summary>
     Public Enum info_Text
@@ -48,8 +50,13 @@ Public Module Define
         误差太大_不能写入
         通讯失败
         文件错误
+        读历史记录成功
+        读历史记录失败
+        清除历史记录成功
+        清除历史记录失败
+        输入密码
     End Enum
-    Public info_Text_C() As String = {"提示", "读取数据失败", "读取配置完成", "写入数据失败", "模块配置写入完成", "密码错误或无权操作", "误差太大，不能写入", "通讯失败", "文件错误"}
-    Public info_Text_TW() As String = {"提示", "讀取數據失敗", "讀取配置完成", "寫入數據失敗", "模塊配置寫入完成", "密碼錯誤或無權操作", "誤差太大，不能寫入", "通訊失敗", "文件錯誤"}
-    Public info_Text_E() As String = {"Prompt", "Failed to read data", "Configuration read", "Failed to write data", "Configuration written", "Wrong password or no permission", "Error too large, cannot write", "Communication failed", "File error"}
+    Public info_Text_C() As String = {"提示", "读取数据失败", "读取配置完成", "写入数据失败", "模块配置写入完成", "密码错误或无权操作", "误差太大，不能写入", "通讯失败", "文件错误", "读历史记录成功", "读历史记录失败", "清除历史记录成功", "清除历史记录失败", "输入密码"}
+    Public info_Text_TW() As String = {"提示", "讀取數據失敗", "讀取配置完成", "寫入數據失敗", "模塊配置寫入完成", "密碼錯誤或無權操作", "誤差太大，不能寫入", "通訊失敗", "文件錯誤", "讀歷史記錄成功", "讀歷史記錄失敗", "清除歷史記錄成功", "清除歷史記錄失敗", "輸入密碼"}
+    Public info_Text_E() As String = {"Prompt", "Failed to read data", "Configuration read", "Failed to write data", "Configuration written", "Wrong password or no permission", "Error too large, cannot write", "Communication failed", "File error", "Event log read", "Failed to read event log", "Event log cleared", "Failed to clear event log", "Input password"}
 End Module

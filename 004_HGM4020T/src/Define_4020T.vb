@@ -1,22 +1,26 @@
 Module Define_4020T
     ''' <summary>
-    ''' Upper bounds are inclusive, so this holds 16 bytes, RealTimeData holds 96 words and JZSJData
-    ''' holds 36.
+    ''' Upper bounds are inclusive, so RealTimeData holds 96 words and JZSJData holds 36. The 16 coil
+    ''' bytes are FormMain's RealTimeByteData, which ReadWriteData fills.
     ''' </summary>
-    Public RealTimeByteData(15) As Byte
+    Public ReadOnly Property RealTimeByteData As Byte()
+        Get
+            Return FormMain.RealTimeByteData
+        End Get
+    End Property
     Public RealTimeData(95) As UInt16
     ''' <summary>
-    ''' InData, JZDataBuf and EventRecord stay Nothing until sized elsewhere, so size them before
-    ''' any index is read.
+    ''' JZDataBuf and EventRecord stay Nothing until sized elsewhere, so size them before any index
+    ''' is read. InData and Tmr_Rxd_Flag are FormMain's, which ReadWriteData fills.
     ''' </summary>
-    Public InData() As UInt16
-    Public Tmr_Rxd_Flag As Boolean
     Public WorkNum As Byte = 1
     Public ReadModdataCount As Integer
     Public JZSJData(35) As UInt16
     Public JZDataBuf() As Long
     Public ReadValueFlag As Boolean = False
     Public isLoadPictrue As Boolean
+    ''' <summary>True while the start-screen picture dialog (warnFrm) is open.</summary>
+    Public warnFrmShow As Boolean
     Public BigConfig_1000 As BigConfig
     Public BigConfig_1100 As BigConfig
     Public BigConfig_1200 As BigConfig
@@ -79,8 +83,24 @@ Module Define_4020T
     Public ModPassword As UInt16 '模式选择密码
     Public Const EventAddr As UInt32 = 10000 '事件纪录起始地址	
     Public Const EventCount As UInt16 = 398 '事件纪录个数
+    ''' <summary>Words per event record (see ReadEventlog).</summary>
+    Public Const EventWords As UInt16 = 8
     ''' <summary>
     ''' 报警用
     ''' </summary>
     Public EventRecord() As _EventRecord
+
+    ''' <summary>
+    ''' Calibration page buffers by channel group: readings (ReadValue) and factors (ReadXishu).
+    ''' </summary>
+    Public Class ReadValue
+        Public MainVolt(5) As UInt16
+        Public GenVolt(5) As UInt16
+        Public Current(2) As UInt16
+        Public SensorD(3) As UInt16
+        Public DCVolt(2) As UInt16
+    End Class
+    Public Class ReadXishu
+        Inherits ReadValue
+    End Class
 End Module

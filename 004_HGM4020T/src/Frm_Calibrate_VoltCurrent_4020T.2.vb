@@ -19,11 +19,11 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
     Friend WithEvents NumericUpDown27 As System.Windows.Forms.NumericUpDown
 
     '读取测量值
-    Dim RValue As ReadValue
+    Dim RValue As New ReadValue
     '读取系数
-    Dim RXishu As ReadXishu
+    Dim RXishu As New ReadXishu
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' A nonzero value means a write is still queued, so the click is ignored and the buffer
         ' behind that queued write is not replaced.
         If Common.ComCmd.WriteJZData > 0 Then
@@ -56,7 +56,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown5, "")
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -75,7 +75,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown4, "")
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -95,7 +95,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown27, "")
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -114,7 +114,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown26, "")
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -133,7 +133,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown25, "")
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -157,7 +157,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.Clear()
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -220,7 +220,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End Try
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -243,7 +243,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown9, "")
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -262,7 +262,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown8, "")
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -281,7 +281,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown7, "")
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -295,7 +295,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.Clear()
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -326,7 +326,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End Try
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -350,7 +350,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown20, "")
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -369,7 +369,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown11, "")
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -388,7 +388,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown10, "")
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If
@@ -407,7 +407,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Me.ErrorProvider1.SetError(NumericUpDown18, "")
     End Sub
 
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         If Common.ComCmd.WriteJZData > 0 Then
             Exit Sub
         End If

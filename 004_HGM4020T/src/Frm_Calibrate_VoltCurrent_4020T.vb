@@ -4,7 +4,7 @@ Imports NorleNix.Common
 Partial Public Class Frm_Calibrate_VoltCurrent_4020T
    Inherits System.Windows.Forms.Form
 
-   Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
       ' While communication is down, the buffers below are not refreshed. Any calibration
       ' calculation then uses the last values received.
       If ComData_Err = True Then   '通讯断开
@@ -162,7 +162,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
       End If
    End Sub
    '主电电压A相 输入标准电压（校准系数计算）
-   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
       ' A nonzero WriteJZData marks a queued write. Returning here keeps JZDataBuf from being
       ' replaced while that write is still waiting.
       If ComCmd.WriteJZData > 0 Then Exit Sub
@@ -191,7 +191,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
    End Sub
 
    '主电电压B相 输入标准电压（校准系数计算）
-   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ReDim JZDataBuf(0)
       Try
@@ -208,7 +208,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
       ErrorProvider1.SetError(NumericUpDown2, "")
    End Sub
    '主电电压C相 输入标准电压（校准系数计算）
-   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ReDim JZDataBuf(0)
       Try
@@ -225,7 +225,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
       ErrorProvider1.SetError(NumericUpDown3, "")
    End Sub
    ' U相即A相 输入标准电压（校准系数计算）
-   Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ReDim JZDataBuf(0)
       Try
@@ -245,7 +245,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
    End Sub
 
    ' W相即B相  输入标准电压（校准系数计算）
-   Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ReDim JZDataBuf(0)
       Try
@@ -263,7 +263,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
    End Sub
 
    ' V相即C相  输入标准电压（校准系数计算）
-   Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ReDim JZDataBuf(0)
       Try
@@ -280,7 +280,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
       ErrorProvider1.SetError(NumericUpDown22, "")
    End Sub
 
-   Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
 
       ' Twelve words from offset 0 cover main A–C (0–2) and U/W/V (9–11), which are reset to 1000.
@@ -307,7 +307,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
       ErrorProvider1.Clear()
    End Sub
 
-   Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ' Any failure in these calculations, such as a Decimal or Long overflow, drops the whole
       ' block with no message. WriteJZData is never reached in that case.
@@ -367,7 +367,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
 
 
    '发电电压A相  输入标准电压（校准系数计算）
-   Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
       If ComCmd.WriteJZData > 0 Then Exit Sub
       ReDim JZDataBuf(0)
       Try

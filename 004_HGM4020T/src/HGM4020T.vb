@@ -56,6 +56,7 @@ Public Class HGM4020T
                 TV.Nodes.Add("Adjust", "数据校准")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "日期/时间及累计数据")
+                    .Add("DataAdjust", "电压电流校准")
                 End With
             Case NorleNix.Common._Language.Chinese_FanTi
                 TV.Nodes.Add("Config", "模塊配置")
@@ -94,6 +95,7 @@ Public Class HGM4020T
                 TV.Nodes.Add("Adjust", "數據校準")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "日期/時間及累計數據")
+                    .Add("DataAdjust", "電壓電流校準")
                 End With
             ' English and any other language setting fall through to this branch.
             Case Else 'NorleNix.Common._Language.English
@@ -134,6 +136,7 @@ Public Class HGM4020T
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "Data/Time and Accumulation")
+                    .Add("DataAdjust", "Voltage/Current Calibrate")
                 End With
 
         End Select
@@ -244,10 +247,11 @@ Public Class HGM4020T
         If fr Is Nothing Then Exit Sub
 
         ' The page is shown maximized inside Frm_MDI without a control box, so it can only be
-        ' changed by selecting another node.
+        ' changed by selecting another node. It scrolls its content: AutoSize on a maximized
+        ' child sets the MDI layout sizing back and forth without end under Mono.
         fr.Text = e.Node.Text
         fr.AutoScroll = True
-        fr.AutoSize = True
+        fr.AutoSize = False
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         fr.MdiParent = Frm_MDI
         fr.ControlBox = False
@@ -512,7 +516,7 @@ Public Class HGM4020T
     ''' <param name="BigCon">Bigconfig变量</param>
     ''' <param name="xmlDoc">正在读取内容的xml文件内容</param>
     ''' <remarks></remarks>
-    Private Sub LoadBigConfig(ByRef BigCon As NorleNix.Common.BigConfig, ByVal xmlDoc As XmlDocument)
+    Private Sub LoadBigConfig(ByRef BigCon As BigConfig, ByVal xmlDoc As XmlDocument)
         Dim _Version As String
         Dim Node_Version As XmlNode = xmlDoc.SelectSingleNode("//Version")
         ' Version is whatever Application.ProductVersion was when the file was saved. Without it,

@@ -539,7 +539,7 @@ Module Mod_Enum_4020T
     ''' Same order as the Addr_Config_ fields below, 总数 = 13. Values are positions, not addresses
     ''' divided by 100: there is no 1700 group, so Config_1800 is 7 and Config_2300 is 12.
     ''' </summary>
-    Public Enum BigConfig
+    Public Enum BigConfig_Index
         Config_1000
         Config_1100
         Config_1200

@@ -683,4 +683,61 @@ Module WorkMain_4020T
         BigConfig_2000.ConfigList(3).IndataValue = BigConfig_2000.ConfigList(3).InitValue
     End Sub
 
+    ''' <summary>
+    ''' Reads the module password (Config_2000 口令) into ModPassword and asks for it: 0 no answer,
+    ''' 1 match (ContrPassword set), 2 wrong or cancelled.
+    ''' </summary>
+    Public Function ReadModulePassword() As Byte
+        If ReadWriteData(Common.ModAddr, 3, Addr_Config_2000 + Config_2000.口令, 1, 0) = False Then Return 0
+        ModPassword = InData(0)
+        Using Dlg As New Form, Box As New TextBox, OK As New Button
+            Dlg.Text = Info(ParaSet_4020T.info_Text.输入密码)
+            Dlg.FormBorderStyle = FormBorderStyle.FixedDialog
+            Dlg.StartPosition = FormStartPosition.CenterScreen
+            Dlg.ClientSize = New Size(240, 70)
+            Box.PasswordChar = "*"c
+            Box.SetBounds(10, 10, 220, 21)
+            OK.Text = "OK"
+            OK.DialogResult = DialogResult.OK
+            OK.SetBounds(155, 38, 75, 25)
+            Dlg.Controls.AddRange({Box, OK})
+            Dlg.AcceptButton = OK
+            If Dlg.ShowDialog() <> DialogResult.OK Then Return 2
+            If Val(Box.Text) <> ModPassword Then
+                MsgBox(Info(ParaSet_4020T.info_Text.密码错误或无权操作), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
+                Return 2
+            End If
+        End Using
+        ContrPassword = ModPassword
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Reads the EventCount records (EventWords words each: type, item, year, month, day, hour,
+    ''' minute, second) from EventAddr into EventRecord. Type 0 is an empty slot.
+    ''' </summary>
+    Public Function ReadEventlog() As Boolean
+        If ReadWriteData(Common.ModAddr, 3, EventAddr, EventCount * EventWords, 0) = False Then Return False
+        ReDim EventRecord(EventCount - 1)
+        For i As Integer = 0 To EventCount - 1
+            Dim W As Integer = i * EventWords
+            If InData(W) <> 0 Then
+                EventRecord(i).EventType = SharedFun.GetLanString(InData(W), ParaSet_4020T.EventType_C, ParaSet_4020T.EventType_TW, ParaSet_4020T.EventType_E)
+                EventRecord(i).EventItem = CStr(InData(W + 1))
+                EventRecord(i).EventDate = "20" & Format(InData(W + 2), "00") & "-" & Format(InData(W + 3), "00") & "-" & Format(InData(W + 4), "00")
+                EventRecord(i).EventTime = Format(InData(W + 5), "00") & ":" & Format(InData(W + 6), "00") & ":" & Format(InData(W + 7), "00")
+            End If
+        Next
+        Return True
+    End Function
+
+    ''' <summary>Clears the type word of every event record in the module, then the records here.</summary>
+    Public Function ClearEvent() As Boolean
+        For i As Integer = 0 To EventCount - 1
+            If ReadWriteData(Common.ModAddr, 6, EventAddr + i * EventWords, 0, 0) = False Then Return False
+        Next
+        EventRecord = Nothing
+        Return True
+    End Function
+
 End Module
