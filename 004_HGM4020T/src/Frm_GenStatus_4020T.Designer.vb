@@ -140,132 +140,132 @@ Partial Class Frm_GenStatus_4020T
         Me.GroupBox4.Controls.Add(Me.Label25)
         Me.GroupBox4.Controls.Add(Me.Label7)
         Me.GroupBox4.Location = New System.Drawing.Point(10, 10)
-        Me.GroupBox4.Size = New System.Drawing.Size(300, 300)
+        Me.GroupBox4.Size = New System.Drawing.Size(240, 300)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.TabStop = False
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(10, 22)
-        Me.Label12.Size = New System.Drawing.Size(130, 20)
+        Me.Label12.Location = New System.Drawing.Point(8, 22)
+        Me.Label12.Size = New System.Drawing.Size(100, 20)
         Me.Label12.Name = "Label12"
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(150, 22)
-        Me.Label9.Size = New System.Drawing.Size(140, 20)
+        Me.Label9.Location = New System.Drawing.Point(110, 22)
+        Me.Label9.Size = New System.Drawing.Size(125, 20)
         Me.Label9.Name = "Label9"
         Me.Label9.ForeColor = System.Drawing.Color.Blue
         Me.Label9.Text = "- - -"
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(10, 52)
-        Me.Label13.Size = New System.Drawing.Size(130, 20)
+        Me.Label13.Location = New System.Drawing.Point(8, 52)
+        Me.Label13.Size = New System.Drawing.Size(100, 20)
         Me.Label13.Name = "Label13"
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(150, 52)
-        Me.Label10.Size = New System.Drawing.Size(140, 20)
+        Me.Label10.Location = New System.Drawing.Point(110, 52)
+        Me.Label10.Size = New System.Drawing.Size(125, 20)
         Me.Label10.Name = "Label10"
         Me.Label10.ForeColor = System.Drawing.Color.Blue
         Me.Label10.Text = "- - -"
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(10, 82)
-        Me.Label14.Size = New System.Drawing.Size(130, 20)
+        Me.Label14.Location = New System.Drawing.Point(8, 82)
+        Me.Label14.Size = New System.Drawing.Size(100, 20)
         Me.Label14.Name = "Label14"
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(150, 82)
-        Me.Label11.Size = New System.Drawing.Size(140, 20)
+        Me.Label11.Location = New System.Drawing.Point(110, 82)
+        Me.Label11.Size = New System.Drawing.Size(125, 20)
         Me.Label11.Name = "Label11"
         Me.Label11.ForeColor = System.Drawing.Color.Blue
         Me.Label11.Text = "- - -"
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(10, 112)
-        Me.Label16.Size = New System.Drawing.Size(130, 20)
+        Me.Label16.Location = New System.Drawing.Point(8, 112)
+        Me.Label16.Size = New System.Drawing.Size(100, 20)
         Me.Label16.Name = "Label16"
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(150, 112)
-        Me.Label32.Size = New System.Drawing.Size(140, 20)
+        Me.Label32.Location = New System.Drawing.Point(110, 112)
+        Me.Label32.Size = New System.Drawing.Size(125, 20)
         Me.Label32.Name = "Label32"
         Me.Label32.ForeColor = System.Drawing.Color.Blue
         Me.Label32.Text = "- - -"
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(10, 142)
-        Me.Label17.Size = New System.Drawing.Size(130, 20)
+        Me.Label17.Location = New System.Drawing.Point(8, 142)
+        Me.Label17.Size = New System.Drawing.Size(100, 20)
         Me.Label17.Name = "Label17"
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(150, 142)
-        Me.Label33.Size = New System.Drawing.Size(140, 20)
+        Me.Label33.Location = New System.Drawing.Point(110, 142)
+        Me.Label33.Size = New System.Drawing.Size(125, 20)
         Me.Label33.Name = "Label33"
         Me.Label33.ForeColor = System.Drawing.Color.Blue
         Me.Label33.Text = "- - -"
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(10, 172)
-        Me.Label29.Size = New System.Drawing.Size(130, 20)
+        Me.Label29.Location = New System.Drawing.Point(8, 172)
+        Me.Label29.Size = New System.Drawing.Size(100, 20)
         Me.Label29.Name = "Label29"
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(150, 172)
-        Me.Label34.Size = New System.Drawing.Size(140, 20)
+        Me.Label34.Location = New System.Drawing.Point(110, 172)
+        Me.Label34.Size = New System.Drawing.Size(125, 20)
         Me.Label34.Name = "Label34"
         Me.Label34.ForeColor = System.Drawing.Color.Blue
         Me.Label34.Text = "- - -"
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(10, 202)
-        Me.Label31.Size = New System.Drawing.Size(130, 20)
+        Me.Label31.Location = New System.Drawing.Point(8, 202)
+        Me.Label31.Size = New System.Drawing.Size(100, 20)
         Me.Label31.Name = "Label31"
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(150, 202)
-        Me.Label35.Size = New System.Drawing.Size(140, 20)
+        Me.Label35.Location = New System.Drawing.Point(110, 202)
+        Me.Label35.Size = New System.Drawing.Size(125, 20)
         Me.Label35.Name = "Label35"
         Me.Label35.ForeColor = System.Drawing.Color.Blue
         Me.Label35.Text = "- - -"
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(10, 232)
-        Me.Label18.Size = New System.Drawing.Size(130, 20)
+        Me.Label18.Location = New System.Drawing.Point(8, 232)
+        Me.Label18.Size = New System.Drawing.Size(100, 20)
         Me.Label18.Name = "Label18"
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(150, 232)
-        Me.Label8.Size = New System.Drawing.Size(140, 20)
+        Me.Label8.Location = New System.Drawing.Point(110, 232)
+        Me.Label8.Size = New System.Drawing.Size(125, 20)
         Me.Label8.Name = "Label8"
         Me.Label8.ForeColor = System.Drawing.Color.Blue
         Me.Label8.Text = "- - -"
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(10, 262)
-        Me.Label25.Size = New System.Drawing.Size(130, 20)
+        Me.Label25.Location = New System.Drawing.Point(8, 262)
+        Me.Label25.Size = New System.Drawing.Size(100, 20)
         Me.Label25.Name = "Label25"
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(150, 262)
-        Me.Label7.Size = New System.Drawing.Size(140, 20)
+        Me.Label7.Location = New System.Drawing.Point(110, 262)
+        Me.Label7.Size = New System.Drawing.Size(125, 20)
         Me.Label7.Name = "Label7"
         Me.Label7.ForeColor = System.Drawing.Color.Blue
         Me.Label7.Text = "- - -"
@@ -294,84 +294,84 @@ Partial Class Frm_GenStatus_4020T
         Me.GroupBox6.Controls.Add(Me.Label40)
         Me.GroupBox6.Controls.Add(Me.PictureBox32)
         Me.GroupBox6.Controls.Add(Me.Label41)
-        Me.GroupBox6.Location = New System.Drawing.Point(320, 10)
-        Me.GroupBox6.Size = New System.Drawing.Size(300, 300)
+        Me.GroupBox6.Location = New System.Drawing.Point(260, 10)
+        Me.GroupBox6.Size = New System.Drawing.Size(240, 300)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.TabStop = False
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(10, 22)
-        Me.Label19.Size = New System.Drawing.Size(80, 20)
+        Me.Label19.Location = New System.Drawing.Point(8, 22)
+        Me.Label19.Size = New System.Drawing.Size(55, 20)
         Me.Label19.Name = "Label19"
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(95, 22)
-        Me.Label48.Size = New System.Drawing.Size(195, 20)
+        Me.Label48.Location = New System.Drawing.Point(65, 22)
+        Me.Label48.Size = New System.Drawing.Size(170, 20)
         Me.Label48.Name = "Label48"
         Me.Label48.ForeColor = System.Drawing.Color.Blue
         Me.Label48.Text = "- - -"
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(10, 52)
-        Me.Label26.Size = New System.Drawing.Size(80, 20)
+        Me.Label26.Location = New System.Drawing.Point(8, 52)
+        Me.Label26.Size = New System.Drawing.Size(55, 20)
         Me.Label26.Name = "Label26"
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(95, 52)
-        Me.Label1.Size = New System.Drawing.Size(195, 20)
+        Me.Label1.Location = New System.Drawing.Point(65, 52)
+        Me.Label1.Size = New System.Drawing.Size(170, 20)
         Me.Label1.Name = "Label1"
         Me.Label1.ForeColor = System.Drawing.Color.Blue
         Me.Label1.Text = "- - -"
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(10, 82)
-        Me.Label27.Size = New System.Drawing.Size(80, 20)
+        Me.Label27.Location = New System.Drawing.Point(8, 82)
+        Me.Label27.Size = New System.Drawing.Size(55, 20)
         Me.Label27.Name = "Label27"
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(95, 82)
-        Me.Label36.Size = New System.Drawing.Size(195, 20)
+        Me.Label36.Location = New System.Drawing.Point(65, 82)
+        Me.Label36.Size = New System.Drawing.Size(170, 20)
         Me.Label36.Name = "Label36"
         Me.Label36.ForeColor = System.Drawing.Color.Blue
         Me.Label36.Text = "- - -"
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(10, 112)
-        Me.Label28.Size = New System.Drawing.Size(80, 20)
+        Me.Label28.Location = New System.Drawing.Point(8, 112)
+        Me.Label28.Size = New System.Drawing.Size(55, 20)
         Me.Label28.Name = "Label28"
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(95, 112)
-        Me.Label30.Size = New System.Drawing.Size(195, 20)
+        Me.Label30.Location = New System.Drawing.Point(65, 112)
+        Me.Label30.Size = New System.Drawing.Size(170, 20)
         Me.Label30.Name = "Label30"
         Me.Label30.ForeColor = System.Drawing.Color.Blue
         Me.Label30.Text = "- - -"
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(10, 142)
-        Me.Label38.Size = New System.Drawing.Size(80, 20)
+        Me.Label38.Location = New System.Drawing.Point(8, 142)
+        Me.Label38.Size = New System.Drawing.Size(55, 20)
         Me.Label38.Name = "Label38"
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(95, 142)
-        Me.Label45.Size = New System.Drawing.Size(195, 20)
+        Me.Label45.Location = New System.Drawing.Point(65, 142)
+        Me.Label45.Size = New System.Drawing.Size(170, 20)
         Me.Label45.Name = "Label45"
         Me.Label45.ForeColor = System.Drawing.Color.Blue
         Me.Label45.Text = "- - -"
         '
         'PictureBox7
         '
-        Me.PictureBox7.Location = New System.Drawing.Point(10, 180)
+        Me.PictureBox7.Location = New System.Drawing.Point(8, 180)
         Me.PictureBox7.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Image = My.Resources.Green_Ulight
@@ -379,13 +379,13 @@ Partial Class Frm_GenStatus_4020T
         '
         'Label84
         '
-        Me.Label84.Location = New System.Drawing.Point(34, 182)
-        Me.Label84.Size = New System.Drawing.Size(70, 20)
+        Me.Label84.Location = New System.Drawing.Point(32, 182)
+        Me.Label84.Size = New System.Drawing.Size(88, 20)
         Me.Label84.Name = "Label84"
         '
         'PictureBox8
         '
-        Me.PictureBox8.Location = New System.Drawing.Point(105, 180)
+        Me.PictureBox8.Location = New System.Drawing.Point(123, 180)
         Me.PictureBox8.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Image = My.Resources.Green_Ulight
@@ -393,13 +393,13 @@ Partial Class Frm_GenStatus_4020T
         '
         'Label85
         '
-        Me.Label85.Location = New System.Drawing.Point(129, 182)
-        Me.Label85.Size = New System.Drawing.Size(70, 20)
+        Me.Label85.Location = New System.Drawing.Point(147, 182)
+        Me.Label85.Size = New System.Drawing.Size(88, 20)
         Me.Label85.Name = "Label85"
         '
         'PictureBox45
         '
-        Me.PictureBox45.Location = New System.Drawing.Point(200, 180)
+        Me.PictureBox45.Location = New System.Drawing.Point(8, 210)
         Me.PictureBox45.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox45.Name = "PictureBox45"
         Me.PictureBox45.Image = My.Resources.Green_Ulight
@@ -407,13 +407,13 @@ Partial Class Frm_GenStatus_4020T
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(224, 182)
-        Me.Label5.Size = New System.Drawing.Size(70, 20)
+        Me.Label5.Location = New System.Drawing.Point(32, 212)
+        Me.Label5.Size = New System.Drawing.Size(88, 20)
         Me.Label5.Name = "Label5"
         '
         'PictureBox30
         '
-        Me.PictureBox30.Location = New System.Drawing.Point(10, 210)
+        Me.PictureBox30.Location = New System.Drawing.Point(123, 210)
         Me.PictureBox30.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox30.Name = "PictureBox30"
         Me.PictureBox30.Image = My.Resources.Green_Ulight
@@ -421,13 +421,13 @@ Partial Class Frm_GenStatus_4020T
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(34, 212)
-        Me.Label39.Size = New System.Drawing.Size(70, 20)
+        Me.Label39.Location = New System.Drawing.Point(147, 212)
+        Me.Label39.Size = New System.Drawing.Size(88, 20)
         Me.Label39.Name = "Label39"
         '
         'PictureBox31
         '
-        Me.PictureBox31.Location = New System.Drawing.Point(105, 210)
+        Me.PictureBox31.Location = New System.Drawing.Point(8, 240)
         Me.PictureBox31.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Image = My.Resources.Green_Ulight
@@ -435,13 +435,13 @@ Partial Class Frm_GenStatus_4020T
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(129, 212)
-        Me.Label40.Size = New System.Drawing.Size(70, 20)
+        Me.Label40.Location = New System.Drawing.Point(32, 242)
+        Me.Label40.Size = New System.Drawing.Size(88, 20)
         Me.Label40.Name = "Label40"
         '
         'PictureBox32
         '
-        Me.PictureBox32.Location = New System.Drawing.Point(200, 210)
+        Me.PictureBox32.Location = New System.Drawing.Point(123, 240)
         Me.PictureBox32.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox32.Name = "PictureBox32"
         Me.PictureBox32.Image = My.Resources.Green_Ulight
@@ -449,8 +449,8 @@ Partial Class Frm_GenStatus_4020T
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(224, 212)
-        Me.Label41.Size = New System.Drawing.Size(70, 20)
+        Me.Label41.Location = New System.Drawing.Point(147, 242)
+        Me.Label41.Size = New System.Drawing.Size(88, 20)
         Me.Label41.Name = "Label41"
         '
         'GroupBox1
@@ -469,8 +469,8 @@ Partial Class Frm_GenStatus_4020T
         Me.GroupBox1.Controls.Add(Me.Label3)
         Me.GroupBox1.Controls.Add(Me.PictureBox12)
         Me.GroupBox1.Controls.Add(Me.Label4)
-        Me.GroupBox1.Location = New System.Drawing.Point(630, 10)
-        Me.GroupBox1.Size = New System.Drawing.Size(250, 250)
+        Me.GroupBox1.Location = New System.Drawing.Point(510, 10)
+        Me.GroupBox1.Size = New System.Drawing.Size(220, 250)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.TabStop = False
         '
@@ -485,7 +485,7 @@ Partial Class Frm_GenStatus_4020T
         'Label56
         '
         Me.Label56.Location = New System.Drawing.Point(36, 24)
-        Me.Label56.Size = New System.Drawing.Size(205, 20)
+        Me.Label56.Size = New System.Drawing.Size(178, 20)
         Me.Label56.Name = "Label56"
         '
         'PictureBox2
@@ -499,7 +499,7 @@ Partial Class Frm_GenStatus_4020T
         'Label66
         '
         Me.Label66.Location = New System.Drawing.Point(36, 54)
-        Me.Label66.Size = New System.Drawing.Size(205, 20)
+        Me.Label66.Size = New System.Drawing.Size(178, 20)
         Me.Label66.Name = "Label66"
         '
         'PictureBox3
@@ -513,7 +513,7 @@ Partial Class Frm_GenStatus_4020T
         'Label55
         '
         Me.Label55.Location = New System.Drawing.Point(36, 84)
-        Me.Label55.Size = New System.Drawing.Size(205, 20)
+        Me.Label55.Size = New System.Drawing.Size(178, 20)
         Me.Label55.Name = "Label55"
         '
         'PictureBox4
@@ -527,7 +527,7 @@ Partial Class Frm_GenStatus_4020T
         'Label54
         '
         Me.Label54.Location = New System.Drawing.Point(36, 114)
-        Me.Label54.Size = New System.Drawing.Size(205, 20)
+        Me.Label54.Size = New System.Drawing.Size(178, 20)
         Me.Label54.Name = "Label54"
         '
         'PictureBox41
@@ -541,7 +541,7 @@ Partial Class Frm_GenStatus_4020T
         'Label50
         '
         Me.Label50.Location = New System.Drawing.Point(36, 144)
-        Me.Label50.Size = New System.Drawing.Size(205, 20)
+        Me.Label50.Size = New System.Drawing.Size(178, 20)
         Me.Label50.Name = "Label50"
         '
         'PictureBox11
@@ -555,7 +555,7 @@ Partial Class Frm_GenStatus_4020T
         'Label3
         '
         Me.Label3.Location = New System.Drawing.Point(36, 174)
-        Me.Label3.Size = New System.Drawing.Size(205, 20)
+        Me.Label3.Size = New System.Drawing.Size(178, 20)
         Me.Label3.Name = "Label3"
         '
         'PictureBox12
@@ -569,7 +569,7 @@ Partial Class Frm_GenStatus_4020T
         'Label4
         '
         Me.Label4.Location = New System.Drawing.Point(36, 204)
-        Me.Label4.Size = New System.Drawing.Size(205, 20)
+        Me.Label4.Size = New System.Drawing.Size(178, 20)
         Me.Label4.Name = "Label4"
         '
         'GroupBox2
@@ -586,8 +586,8 @@ Partial Class Frm_GenStatus_4020T
         Me.GroupBox2.Controls.Add(Me.Label23)
         Me.GroupBox2.Controls.Add(Me.PictureBox5)
         Me.GroupBox2.Controls.Add(Me.Label49)
-        Me.GroupBox2.Location = New System.Drawing.Point(630, 270)
-        Me.GroupBox2.Size = New System.Drawing.Size(250, 220)
+        Me.GroupBox2.Location = New System.Drawing.Point(510, 270)
+        Me.GroupBox2.Size = New System.Drawing.Size(220, 210)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.TabStop = False
         '
@@ -602,7 +602,7 @@ Partial Class Frm_GenStatus_4020T
         'Label37
         '
         Me.Label37.Location = New System.Drawing.Point(36, 24)
-        Me.Label37.Size = New System.Drawing.Size(205, 20)
+        Me.Label37.Size = New System.Drawing.Size(178, 20)
         Me.Label37.Name = "Label37"
         '
         'PictureBox14
@@ -616,7 +616,7 @@ Partial Class Frm_GenStatus_4020T
         'Label42
         '
         Me.Label42.Location = New System.Drawing.Point(36, 54)
-        Me.Label42.Size = New System.Drawing.Size(205, 20)
+        Me.Label42.Size = New System.Drawing.Size(178, 20)
         Me.Label42.Name = "Label42"
         '
         'PictureBox15
@@ -630,7 +630,7 @@ Partial Class Frm_GenStatus_4020T
         'Label21
         '
         Me.Label21.Location = New System.Drawing.Point(36, 84)
-        Me.Label21.Size = New System.Drawing.Size(205, 20)
+        Me.Label21.Size = New System.Drawing.Size(178, 20)
         Me.Label21.Name = "Label21"
         '
         'PictureBox16
@@ -644,7 +644,7 @@ Partial Class Frm_GenStatus_4020T
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(36, 114)
-        Me.Label22.Size = New System.Drawing.Size(205, 20)
+        Me.Label22.Size = New System.Drawing.Size(178, 20)
         Me.Label22.Name = "Label22"
         '
         'PictureBox17
@@ -658,7 +658,7 @@ Partial Class Frm_GenStatus_4020T
         'Label23
         '
         Me.Label23.Location = New System.Drawing.Point(36, 144)
-        Me.Label23.Size = New System.Drawing.Size(205, 20)
+        Me.Label23.Size = New System.Drawing.Size(178, 20)
         Me.Label23.Name = "Label23"
         '
         'PictureBox5
@@ -672,7 +672,7 @@ Partial Class Frm_GenStatus_4020T
         'Label49
         '
         Me.Label49.Location = New System.Drawing.Point(36, 174)
-        Me.Label49.Size = New System.Drawing.Size(205, 20)
+        Me.Label49.Size = New System.Drawing.Size(178, 20)
         Me.Label49.Name = "Label49"
         '
         'GroupBox3
@@ -694,118 +694,118 @@ Partial Class Frm_GenStatus_4020T
         Me.GroupBox3.Controls.Add(Me.Label59)
         Me.GroupBox3.Controls.Add(Me.Label24)
         Me.GroupBox3.Location = New System.Drawing.Point(10, 320)
-        Me.GroupBox3.Size = New System.Drawing.Size(610, 170)
+        Me.GroupBox3.Size = New System.Drawing.Size(490, 160)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.TabStop = False
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(10, 22)
-        Me.Label44.Size = New System.Drawing.Size(130, 20)
+        Me.Label44.Location = New System.Drawing.Point(8, 22)
+        Me.Label44.Size = New System.Drawing.Size(100, 20)
         Me.Label44.Name = "Label44"
         '
         'Label91
         '
-        Me.Label91.Location = New System.Drawing.Point(145, 22)
-        Me.Label91.Size = New System.Drawing.Size(150, 20)
+        Me.Label91.Location = New System.Drawing.Point(110, 22)
+        Me.Label91.Size = New System.Drawing.Size(130, 20)
         Me.Label91.Name = "Label91"
         Me.Label91.ForeColor = System.Drawing.Color.Blue
         Me.Label91.Text = "- - -"
         '
         'Label47
         '
-        Me.Label47.Location = New System.Drawing.Point(10, 57)
-        Me.Label47.Size = New System.Drawing.Size(130, 20)
+        Me.Label47.Location = New System.Drawing.Point(8, 55)
+        Me.Label47.Size = New System.Drawing.Size(100, 20)
         Me.Label47.Name = "Label47"
         '
         'Label92
         '
-        Me.Label92.Location = New System.Drawing.Point(145, 57)
-        Me.Label92.Size = New System.Drawing.Size(150, 20)
+        Me.Label92.Location = New System.Drawing.Point(110, 55)
+        Me.Label92.Size = New System.Drawing.Size(130, 20)
         Me.Label92.Name = "Label92"
         Me.Label92.ForeColor = System.Drawing.Color.Blue
         Me.Label92.Text = "- - -"
         '
         'Label51
         '
-        Me.Label51.Location = New System.Drawing.Point(10, 92)
-        Me.Label51.Size = New System.Drawing.Size(130, 20)
+        Me.Label51.Location = New System.Drawing.Point(8, 88)
+        Me.Label51.Size = New System.Drawing.Size(100, 20)
         Me.Label51.Name = "Label51"
         '
         'Label90
         '
-        Me.Label90.Location = New System.Drawing.Point(145, 92)
-        Me.Label90.Size = New System.Drawing.Size(150, 20)
+        Me.Label90.Location = New System.Drawing.Point(110, 88)
+        Me.Label90.Size = New System.Drawing.Size(130, 20)
         Me.Label90.Name = "Label90"
         Me.Label90.ForeColor = System.Drawing.Color.Blue
         Me.Label90.Text = "- - -"
         '
         'Label52
         '
-        Me.Label52.Location = New System.Drawing.Point(10, 127)
-        Me.Label52.Size = New System.Drawing.Size(130, 20)
+        Me.Label52.Location = New System.Drawing.Point(8, 121)
+        Me.Label52.Size = New System.Drawing.Size(100, 20)
         Me.Label52.Name = "Label52"
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(145, 127)
-        Me.Label118.Size = New System.Drawing.Size(150, 20)
+        Me.Label118.Location = New System.Drawing.Point(110, 121)
+        Me.Label118.Size = New System.Drawing.Size(130, 20)
         Me.Label118.Name = "Label118"
         Me.Label118.ForeColor = System.Drawing.Color.Blue
         Me.Label118.Text = "- - -"
         '
         'Label53
         '
-        Me.Label53.Location = New System.Drawing.Point(310, 22)
-        Me.Label53.Size = New System.Drawing.Size(130, 20)
+        Me.Label53.Location = New System.Drawing.Point(248, 22)
+        Me.Label53.Size = New System.Drawing.Size(100, 20)
         Me.Label53.Name = "Label53"
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(445, 22)
-        Me.Label120.Size = New System.Drawing.Size(150, 20)
+        Me.Label120.Location = New System.Drawing.Point(350, 22)
+        Me.Label120.Size = New System.Drawing.Size(130, 20)
         Me.Label120.Name = "Label120"
         Me.Label120.ForeColor = System.Drawing.Color.Blue
         Me.Label120.Text = "- - -"
         '
         'Label57
         '
-        Me.Label57.Location = New System.Drawing.Point(310, 57)
-        Me.Label57.Size = New System.Drawing.Size(130, 20)
+        Me.Label57.Location = New System.Drawing.Point(248, 55)
+        Me.Label57.Size = New System.Drawing.Size(100, 20)
         Me.Label57.Name = "Label57"
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(445, 57)
-        Me.Label15.Size = New System.Drawing.Size(150, 20)
+        Me.Label15.Location = New System.Drawing.Point(350, 55)
+        Me.Label15.Size = New System.Drawing.Size(130, 20)
         Me.Label15.Name = "Label15"
         Me.Label15.ForeColor = System.Drawing.Color.Blue
         Me.Label15.Text = "- - -"
         '
         'Label58
         '
-        Me.Label58.Location = New System.Drawing.Point(310, 92)
-        Me.Label58.Size = New System.Drawing.Size(130, 20)
+        Me.Label58.Location = New System.Drawing.Point(248, 88)
+        Me.Label58.Size = New System.Drawing.Size(100, 20)
         Me.Label58.Name = "Label58"
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(445, 92)
-        Me.Label20.Size = New System.Drawing.Size(150, 20)
+        Me.Label20.Location = New System.Drawing.Point(350, 88)
+        Me.Label20.Size = New System.Drawing.Size(130, 20)
         Me.Label20.Name = "Label20"
         Me.Label20.ForeColor = System.Drawing.Color.Blue
         Me.Label20.Text = "- - -"
         '
         'Label59
         '
-        Me.Label59.Location = New System.Drawing.Point(310, 127)
-        Me.Label59.Size = New System.Drawing.Size(130, 20)
+        Me.Label59.Location = New System.Drawing.Point(248, 121)
+        Me.Label59.Size = New System.Drawing.Size(100, 20)
         Me.Label59.Name = "Label59"
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(445, 127)
-        Me.Label24.Size = New System.Drawing.Size(150, 20)
+        Me.Label24.Location = New System.Drawing.Point(350, 121)
+        Me.Label24.Size = New System.Drawing.Size(130, 20)
         Me.Label24.Name = "Label24"
         Me.Label24.ForeColor = System.Drawing.Color.Blue
         Me.Label24.Text = "- - -"
@@ -818,48 +818,48 @@ Partial Class Frm_GenStatus_4020T
         Me.GroupBox5.Controls.Add(Me.ListBox2)
         Me.GroupBox5.Controls.Add(Me.Label46)
         Me.GroupBox5.Controls.Add(Me.ListBox4)
-        Me.GroupBox5.Location = New System.Drawing.Point(10, 500)
-        Me.GroupBox5.Size = New System.Drawing.Size(870, 190)
+        Me.GroupBox5.Location = New System.Drawing.Point(10, 490)
+        Me.GroupBox5.Size = New System.Drawing.Size(720, 190)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.TabStop = False
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(10, 20)
-        Me.Label43.Size = New System.Drawing.Size(270, 22)
+        Me.Label43.Location = New System.Drawing.Point(8, 20)
+        Me.Label43.Size = New System.Drawing.Size(228, 22)
         Me.Label43.Name = "Label43"
         Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ListBox1
         '
-        Me.ListBox1.Location = New System.Drawing.Point(10, 45)
-        Me.ListBox1.Size = New System.Drawing.Size(270, 136)
+        Me.ListBox1.Location = New System.Drawing.Point(8, 45)
+        Me.ListBox1.Size = New System.Drawing.Size(228, 136)
         Me.ListBox1.Name = "ListBox1"
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(297, 20)
-        Me.Label6.Size = New System.Drawing.Size(270, 22)
+        Me.Label6.Location = New System.Drawing.Point(245, 20)
+        Me.Label6.Size = New System.Drawing.Size(228, 22)
         Me.Label6.Name = "Label6"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ListBox2
         '
-        Me.ListBox2.Location = New System.Drawing.Point(297, 45)
-        Me.ListBox2.Size = New System.Drawing.Size(270, 136)
+        Me.ListBox2.Location = New System.Drawing.Point(245, 45)
+        Me.ListBox2.Size = New System.Drawing.Size(228, 136)
         Me.ListBox2.Name = "ListBox2"
         '
         'Label46
         '
-        Me.Label46.Location = New System.Drawing.Point(584, 20)
-        Me.Label46.Size = New System.Drawing.Size(270, 22)
+        Me.Label46.Location = New System.Drawing.Point(482, 20)
+        Me.Label46.Size = New System.Drawing.Size(228, 22)
         Me.Label46.Name = "Label46"
         Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ListBox4
         '
-        Me.ListBox4.Location = New System.Drawing.Point(584, 45)
-        Me.ListBox4.Size = New System.Drawing.Size(270, 136)
+        Me.ListBox4.Location = New System.Drawing.Point(482, 45)
+        Me.ListBox4.Size = New System.Drawing.Size(228, 136)
         Me.ListBox4.Name = "ListBox4"
         '
         'Timer1
@@ -869,7 +869,7 @@ Partial Class Frm_GenStatus_4020T
         'Frm_GenStatus_4020T
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(890, 700)
+        Me.ClientSize = New System.Drawing.Size(740, 690)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox6)
         Me.Controls.Add(Me.GroupBox1)
