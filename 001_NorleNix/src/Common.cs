@@ -46,5 +46,7 @@ namespace NorleNix
 		public virtual bool SaveFile(string FileName) { return false; }
 		public virtual bool LoadFile(string FileName) { return false; }
 		public virtual void Main_Cycle() { }
+		/// <summary>Restores the default values of every register block (BigConfig.InitValue).</summary>
+		public virtual void InitValue() { }
 	}
 }

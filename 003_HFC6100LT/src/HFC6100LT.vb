@@ -342,6 +342,14 @@ Public Class HFC6100LT
         Call WorkMain_4020T.Main_BigCycle()
     End Sub
 
+    ' 恢复默认值: the defaults become pending edits, so the next write sends them.
+    Public Overrides Sub InitValue()
+        BigConfig_1000.InitValue()
+        ReadValueFlag = True
+        fr.Enabled = False
+        fr.Enabled = True
+    End Sub
+
 #End Region
 
 End Class

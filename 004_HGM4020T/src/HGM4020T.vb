@@ -558,4 +558,14 @@ Public Class HGM4020T
 
     End Sub
 
+    ' 恢复默认值: every block's defaults become pending edits, so the next write sends them.
+    Public Overrides Sub InitValue()
+        For Each Block As BigConfig In {BigConfig_1000, BigConfig_1100, BigConfig_1200, BigConfig_1300, BigConfig_1400, BigConfig_1500, BigConfig_1600, BigConfig_1800, BigConfig_1900, BigConfig_2000, BigConfig_2100, BigConfig_2200, BigConfig_2300}
+            Block.InitValue()
+        Next
+        Define_4020T.ReadValueFlag = True
+        fr.Enabled = False
+        fr.Enabled = True
+    End Sub
+
 End Class
