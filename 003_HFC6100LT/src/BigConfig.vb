@@ -125,7 +125,8 @@ Public Class BigConfig
                 If Me Is BigConfig_1000 AndAlso ipos = 269 And IFWriteContrPassword = 0 Then
                     Continue For
                 End If
-                If CancelFlag = False Then
+                ' CancelFlag: 0 cancelled, 1 go on (Define.vb).
+                If CancelFlag <> 0 Then
                     wdata = ConfigList(ipos).IndataValue
                     If ReadWriteData(0, 6, ConfigList(ipos).Address, wdata, 0) = False Then
                         If MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Exclamation + MsgBoxStyle.RetryCancel) = MsgBoxResult.Retry Then
