@@ -61,6 +61,52 @@ Partial Public Class Frm_TimeAdjust_4020T
     DateTimePicker2.Value = Now
   End Sub
 
+  ''' <summary>
+  ''' The module's clock (monitor words 57 to 63: year, month, day, weekday, hour, minute, second)
+  ''' and the twelve run times (hours, minutes, seconds from word 12), as the Fan Status page reads them.
+  ''' </summary>
+  Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Dim D() As UShort = Define_4020T.RealTimeData
+    Date_Label.Text = "20" & Format(D(57) Mod 100, "00") & "-" & Format(D(58), "00") & "-" & Format(D(59), "00")
+    Time_Label.Text = Format(D(61), "00") & ":" & Format(D(62), "00") & ":" & Format(D(63), "00")
+    Dim Times() As Label = {Fun1_Time, Fun2_Time, Fun3_Time, Fun4_Time, Fun5_Time, Fun6_Time, Fun7_Time, Fun8_Time, Fun9_Time, Fun10_Time, Fun11_Time, Fun12_Time}
+    For n As Integer = 0 To 11
+      Times(n).Text = D(12 + 3 * n) & ":" & Format(D(13 + 3 * n), "00") & ":" & Format(D(14 + 3 * n), "00")
+    Next
+  End Sub
+
+  Private Sub TimeSet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeSet_Command.Click
+    SetClock(DateTimePicker1.Value.Date + DateTimePicker2.Value.TimeOfDay)
+  End Sub
+
+  Private Sub PCTime_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCTime_Command.Click
+    SetClock(Now)
+  End Sub
+
+  ''' <summary>Button n sets run time n from its hour and minute boxes, seconds 0.</summary>
+  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click
+    Dim n As Integer = Array.IndexOf(New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Button8, Button9, Button10, Button11, Button12}, sender)
+    Dim H() As NumericUpDown = {Fun1_h, Fun2_h, Fun3_h, Fun4_h, Fun5_h, Fun6_h, Fun7_h, Fun8_h, Fun9_h, Fun10_h, Fun11_h, Fun12_h}
+    Dim M() As NumericUpDown = {Fun1_m, Fun2_m, Fun3_m, Fun4_m, Fun5_m, Fun6_m, Fun7_m, Fun8_m, Fun9_m, Fun10_m, Fun11_m, Fun12_m}
+    WriteWords(12 + 3 * n, New UShort() {H(n).Value, M(n).Value, 0})
+  End Sub
+
+  ''' <summary>Clears all twelve run times.</summary>
+  Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    WriteWords(12, New UShort(35) {})
+  End Sub
+
+  Private Sub SetClock(ByVal T As Date)
+    WriteWords(57, New UShort() {T.Year - 2000, T.Month, T.Day, T.DayOfWeek, T.Hour, T.Minute, T.Second})
+  End Sub
+
+  ''' <summary>Queues Words for the cycle's case 9, which writes them from register Start on. A write still queued is not replaced.</summary>
+  Private Sub WriteWords(ByVal Start As Integer, ByVal Words() As UShort)
+    If ComCmd.WriteJZData > 0 Then Exit Sub
+    JZDataBuf = Words
+    ComCmd.WriteJZData = Start
+  End Sub
+
   Private Sub Linguister()
     SetLanText(Me, {"日期/时间", "设置模块日期/时间", "设置", "日期", "时间", "与电脑时间同步", "当前模块", "模块日期(yyyy-mm-dd)", "模块时间(hh:mm:ss)", "小时", "分钟", "累计运行时间", "清除全部风机运行时间"},
                {"日期/時間", "設置模塊日期/時間", "設置", "日期", "時間", "與電腦時間同步", "當前模塊", "模塊日期(yyyy-mm-dd)", "模塊時間(hh:mm:ss)", "小時", "分鐘", "累計運行時間", "清除全部風機運行時間"},
