@@ -310,6 +310,12 @@ Partial Public Class Frm_Gen6100LT
     ''' <summary>As on the date/time page: the cycle reads the monitor words while the page is open.</summary>
     Private Sub Frm_Gen6100LT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
+        ' The clickable boxes lie on the button pictures; the designer put several under them.
+        For Each Pic As PictureBox In New PictureBox() {PictureBox42, PictureBox43, PictureBox45, PictureBox47, PictureBox49, PictureBox51, PictureBox53, PictureBox55, PictureBox57, PictureBox59, PictureBox61, PictureBox63,
+                PictureBox65, PictureBox67, PictureBox69, PictureBox71, PictureBox73, PictureBox75, PictureBox77, PictureBox79,
+                PictureBox81, PictureBox83, PictureBox85, PictureBox87, PictureBox89, PictureBox91, PictureBox93, PictureBox95, PictureBox97, PictureBox99, PictureBox101, PictureBox103}
+            Pic.BringToFront()
+        Next
         NorleNix.Common.ComCmd.ReadMonitorData = True
         Timer1.Enabled = True
     End Sub
