@@ -286,6 +286,12 @@ using Microsoft.VisualBasic.CompilerServices;
 					byte funCode = this.write_data[7];
 					switch (funCode - 3)
 					{
+					case -2:
+						// Function 1: one bit per coil, ceil(n/8) data bytes.
+						this.ReadByteLen = checked((byte)((this.write_data[11] + 7) / 8 + 9));
+						this.StartByte = 9;
+						this.DataByteLen = checked((byte)((this.write_data[11] + 7) / 8));
+						break;
 					case 0:
 						this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
 						this.StartByte = 9;

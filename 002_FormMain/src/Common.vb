@@ -44,7 +44,7 @@ Public Module Common
                         TCPClient = Nothing
                     End If
                 End If
-                Dim strIPAddress As String = "8.8.8.8"
+                Dim strIPAddress As String = My.Settings.TCPIP
                 ' 502 is the standard Modbus TCP port.
                 TCPClient = New NorleNix.ModbusTCP(strIPAddress, 502)
                 ' Connect returns before the link is up. ReadWriteData checks Connected and fails
@@ -225,6 +225,10 @@ LPM0:
                 ByteNum = DataLen_Half * 2 + 5 '期望收到的字节数，	收ByteNum1个字节
                 MyUShort = ByteNum - 5
                 Datalen_offset = 3
+            ElseIf FunNum = 1 Then '读线圈, 每字节8个
+                ByteNum = (DataLen_Half + 7) \ 8 + 5
+                MyUShort = ByteNum - 5
+                Datalen_offset = 3
             ElseIf FunNum = 5 Then '写2个寄存器
                 ByteNum = 8
                 MyUShort = ByteNum - 6
@@ -366,6 +370,7 @@ LPM0:
         ReDim Preserve InData(CInt(MyUShort / 2 - 1 + Delta))
         If ComStyle = 3 Then
             ' TCP replies are taken without a CRC check here.
+            Datalen_offset = 0 ' TCPClient.ReadData holds only the data bytes
             For i = 0 To MyUShort - 1 Step 2 '使用TCP
                 ' Registers arrive high byte first.
                 InData(i / 2 + Delta) = sendbuf(i + Datalen_offset)
@@ -386,6 +391,7 @@ LPM0:
             If ReSendNum > 0 Then GoTo LPM0
             GoTo ERR1
         End If
+        If FunNum = 1 Then Array.Copy(sendbuf, Datalen_offset, RealTimeByteData, 0, MyUShort)
         ' Registers remain beyond this packet. ByteNum is reset so the next packet's reply length
         ' is recomputed.
         If (DataLeng > Max_Regs) And (FunNum <> 1) And (FunNum <> 5) And (FunNum <> 6) Then

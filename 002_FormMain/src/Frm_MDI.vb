@@ -100,14 +100,21 @@ Public Class Frm_MDI
     Private Sub ConnectMenu_Click(sender As Object, e As EventArgs) Handles ConnectMenu.Click
         Timer1.Enabled = False
         InitValue(2) = PortBox.Text
-        validController = OpenCom() AndAlso ReadMoudleInfo()
+        Dim Opened As Boolean = OpenCom()
+        ' The TCP connect runs in the background: wait for it (at most 3 s) before identifying.
+        Dim Deadline As Date = Now.AddSeconds(3)
+        Do While Opened AndAlso ComStyle = 3 AndAlso TCPClient.AsynConnecting AndAlso Now < Deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        validController = Opened AndAlso ReadMoudleInfo()
         If validController Then
             StatusLabel.Text = CurrentMonitorModuleName & "  " & CurrentMonitorModuleVer
             Timer1.Enabled = True
         Else
-            NorleNix.Common.Com_Err = True
             StatusLabel.Text = Info(info_Text.通讯失败)
-            MsgBox(Info(info_Text.通讯失败), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+            ' A port that fails to open has had OpenCom's own message box already.
+            If Opened Then MsgBox(Info(info_Text.通讯失败), MsgBoxStyle.Exclamation, Info(info_Text.提示))
         End If
     End Sub
 
