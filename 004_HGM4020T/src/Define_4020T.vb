@@ -83,8 +83,8 @@ Module Define_4020T
     Public ModPassword As UInt16 '模式选择密码
     Public Const EventAddr As UInt32 = 10000 '事件纪录起始地址	
     Public Const EventCount As UInt16 = 398 '事件纪录个数
-    ''' <summary>Words per event record (see ReadEventlog).</summary>
-    Public Const EventWords As UInt16 = 8
+    ''' <summary>Words per event record: type, item and the module's clock words (AdjustDateTime), see ReadEventlog.</summary>
+    Public Const EventWords As UInt16 = 2 + AdjustDateTime.总数
     ''' <summary>
     ''' 报警用
     ''' </summary>

@@ -4,6 +4,17 @@ Imports NorleNix.Common
 Partial Public Class Frm_Calibrate_VoltCurrent_4020T
    Inherits System.Windows.Forms.Form
 
+   ' While the page is open the cycle reads the readings (monitor words) and the factors (JZSJData).
+   Private Sub Frm_Calibrate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+      ComCmd.ReadMonitorData = True
+      ComCmd.ReadJZData = True
+   End Sub
+
+   Private Sub Frm_Calibrate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+      ComCmd.ReadJZData = False
+      ComCmd.ReadMonitorData = False
+   End Sub
+
    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
       ' While communication is down, the buffers below are not refreshed. Any calibration
       ' calculation then uses the last values received.

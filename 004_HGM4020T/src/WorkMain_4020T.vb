@@ -713,19 +713,20 @@ Module WorkMain_4020T
     End Function
 
     ''' <summary>
-    ''' Reads the EventCount records (EventWords words each: type, item, year, month, day, hour,
-    ''' minute, second) from EventAddr into EventRecord. Type 0 is an empty slot.
+    ''' Reads the EventCount records (EventWords words each: type, item, then the clock words in
+    ''' AdjustDateTime order) from EventAddr into EventRecord. Type 0 is an empty slot.
     ''' </summary>
     Public Function ReadEventlog() As Boolean
         If ReadWriteData(Common.ModAddr, 3, EventAddr, EventCount * EventWords, 0) = False Then Return False
         ReDim EventRecord(EventCount - 1)
         For i As Integer = 0 To EventCount - 1
             Dim W As Integer = i * EventWords
+            Dim T As Integer = W + 2
             If InData(W) <> 0 Then
                 EventRecord(i).EventType = SharedFun.GetLanString(InData(W), ParaSet_4020T.EventType_C, ParaSet_4020T.EventType_TW, ParaSet_4020T.EventType_E)
                 EventRecord(i).EventItem = CStr(InData(W + 1))
-                EventRecord(i).EventDate = "20" & Format(InData(W + 2), "00") & "-" & Format(InData(W + 3), "00") & "-" & Format(InData(W + 4), "00")
-                EventRecord(i).EventTime = Format(InData(W + 5), "00") & ":" & Format(InData(W + 6), "00") & ":" & Format(InData(W + 7), "00")
+                EventRecord(i).EventDate = "20" & Format(InData(T + AdjustDateTime.控制器时间年), "00") & "-" & Format(InData(T + AdjustDateTime.控制器时间月), "00") & "-" & Format(InData(T + AdjustDateTime.控制器时间日), "00")
+                EventRecord(i).EventTime = Format(InData(T + AdjustDateTime.控制器时间时), "00") & ":" & Format(InData(T + AdjustDateTime.控制器时间分), "00") & ":" & Format(InData(T + AdjustDateTime.控制器时间秒), "00")
             End If
         Next
         Return True

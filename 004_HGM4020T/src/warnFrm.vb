@@ -27,6 +27,30 @@ Public Class warnFrm
 
     Private Sub OKButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OKButton.Click
         isLoadPictrue = PictureBox1.Image IsNot Nothing
+        If isLoadPictrue Then Call MakePictureData(PictureBox1.Image)
         NorleNix.Common.ComCmd.WritePicture = isLoadPictrue
+    End Sub
+
+    ''' <summary>Start screen size in dots, and the register its words are written from.</summary>
+    Private Const PictureWidth As Integer = 128, PictureHeight As Integer = 64, PictureStart As UShort = 20000
+
+    ''' <summary>
+    ''' PictureData for WritePicture: the picture scaled to the start screen, one bit a dot (dark =
+    ''' 1), 16 dots a word with the leftmost in the high bit, row by row from the top.
+    ''' </summary>
+    Private Sub MakePictureData(ByVal Picture As Image)
+        Using Dots As New Bitmap(PictureWidth, PictureHeight), G As Graphics = Graphics.FromImage(Dots)
+            G.Clear(Color.White)
+            G.DrawImage(Picture, 0, 0, PictureWidth, PictureHeight)
+            PictureData = New UShort(PictureWidth * PictureHeight \ 16 - 1) {}
+            For y As Integer = 0 To PictureHeight - 1
+                For x As Integer = 0 To PictureWidth - 1
+                    If Dots.GetPixel(x, y).GetBrightness() < 0.5 Then
+                        PictureData((y * PictureWidth + x) \ 16) = PictureData((y * PictureWidth + x) \ 16) Or (&H8000US >> (x Mod 16))
+                    End If
+                Next
+            Next
+        End Using
+        PictureAddr = PictureStart
     End Sub
 End Class
