@@ -139,7 +139,7 @@ Public Class CommunicationTests
     Public Sub ConnectRefusedShowsProgramMessageAndLeavesLinkFailed()
         Dim SavedPort As String = FormMain.My.MySettings.Default.COM
         ' Nothing listens on this loopback address, so the TCP connect is refused.
-        FormMain.My.MySettings.Default.TCPIP = "127.0.0.2"
+        FormMain.My.MySettings.Default("TCPIP") = "127.0.0.2"
         Try
             Using Main As New Frm_MDI
                 Main.Show()
@@ -153,10 +153,33 @@ Public Class CommunicationTests
                 Main.Close()
             End Using
         Finally
-            FormMain.My.MySettings.Default.TCPIP = "127.0.0.1"
+            FormMain.My.MySettings.Default("TCPIP") = "127.0.0.1"
             InitValue(2) = SavedPort
             SaveConfig()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub MissingSerialPortFailsWithOneMessageAndConnectTriesAgain()
+        Dim SavedPort As String = FormMain.My.MySettings.Default.COM
+        Dim Link As String = "/tmp/ttyTEST2"
+        IO.File.Delete(Link)
+        Using Main As New Frm_MDI
+            Main.Show()
+            Main.PortBox.Text = Link
+            Assert.Equal(1, ClosingMessageBoxes(Sub() Main.ConnectMenu.PerformClick()).Count)
+            Assert.Equal(Info(info_Text.通讯失败), Main.StatusLabel.Text)
+            Assert.False(validController)
+            Assert.True(NorleNix.Common.Com_Err)
+            ' The port appears (the stand-in's pty under that name): Connect opens it this time.
+            Process.Start("ln", "-s " & StandInFixture.Pty & " " & Link).WaitForExit()
+            Assert.Empty(ClosingMessageBoxes(Sub() Main.ConnectMenu.PerformClick()))
+            Assert.True(validController)
+            Main.Close()
+        End Using
+        IO.File.Delete(Link)
+        InitValue(2) = SavedPort
+        SaveConfig()
     End Sub
 
     <Fact>

@@ -100,6 +100,8 @@ Public Class Frm_MDI
     Private Sub ConnectMenu_Click(sender As Object, e As EventArgs) Handles ConnectMenu.Click
         Timer1.Enabled = False
         InitValue(2) = PortBox.Text
+        ' Connect is the user's retry: a serial port that failed to open before is tried again.
+        NorleNix.Common.Com_Err = False
         Dim Opened As Boolean = OpenCom()
         ' The TCP connect runs in the background: wait for it (at most 3 s) before identifying.
         Dim Deadline As Date = Now.AddSeconds(3)

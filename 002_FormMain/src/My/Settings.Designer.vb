@@ -35,15 +35,12 @@ Namespace My
             End Set
         End Property
 
-        ''' <summary>Address of the Modbus TCP module OpenCom connects to (port 502).</summary>
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property TCPIP() As String
+        ''' <summary>Address of the Modbus TCP module OpenCom connects to (port 502); FormMain.exe.config may set another.</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property TCPIP() As String
             Get
                 Return CType(Me("TCPIP"), String)
             End Get
-            Set(value As String)
-                Me("TCPIP") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
