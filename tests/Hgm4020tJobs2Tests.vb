@@ -251,6 +251,8 @@ Public Class Hgm4020tJobs2Tests
                 Assert.Equal({Info(ParaSet_4020T.info_Text.模块配置写入完成)}, Texts)
                 ' 128 × 64 dots, 8 words a row: the first 4 of each row dark; nothing after.
                 Direct(Main, Sub() Assert.Equal(Enumerable.Repeat({&HFFFF, &HFFFF, &HFFFF, &HFFFF, 0, 0, 0, 0}, 64).SelectMany(Function(R) R).Concat({0}), Registers(PictureAddr, 513)))
+                ' The flag stays set after a write (only the cycle's reset clears it): later tests write no picture.
+                NorleNix.Common.ComCmd.WritePicture = False
             End Sub)
     End Sub
 End Class
