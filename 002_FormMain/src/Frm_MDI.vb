@@ -125,6 +125,10 @@ Public Class Frm_MDI
         NorleNix.Common.ComCmd.RConfig = True
     End Sub
 
+    Private Sub DefaultMenu_Click(sender As Object, e As EventArgs) Handles DefaultMenu.Click
+        CurrentContr.InitValue()
+    End Sub
+
     Private Sub WriteConfigMenu_Click(sender As Object, e As EventArgs) Handles WriteConfigMenu.Click
         ProgressBar.Visible = True
         NorleNix.Common.ComCmd.WConfig = True
