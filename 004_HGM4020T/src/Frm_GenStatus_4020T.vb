@@ -84,6 +84,11 @@ Partial Public Class Frm_GenStatus_4020T
 
     End Sub
 
+    ''' <summary>The trip list only shows the active trips: a click leaves no entry selected.</summary>
+    Private Sub ListBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox2.Click
+        ListBox2.ClearSelected()
+    End Sub
+
     ''' <summary>Active alarm texts of this tick: shutdowns, trips and warnings.</summary>
     Private ShutDownList As New List(Of String)
     Private TripList As New List(Of String)
