@@ -4,7 +4,7 @@ Imports HFC6100LT.Define_4020T
 ''' <summary>HFC6100LT as the main window loads it: its tree, its pages and its .hgm files.</summary>
 Public Class Hfc6100ltTests
     ''' <summary>The main window with model HFC6100LT chosen from its menu; Done puts the settings back.</summary>
-    Private Function OpenHfc(ByRef Old As String()) As Frm_MDI
+    Friend Shared Function OpenHfc(ByRef Old As String()) As Frm_MDI
         Dim Main As New Frm_MDI
         Main.Show()
         Old = InitValue.Clone()
@@ -13,7 +13,7 @@ Public Class Hfc6100ltTests
         Return Main
     End Function
 
-    Private Sub Done(ByVal Main As Frm_MDI, ByVal Old As String())
+    Friend Shared Sub Done(ByVal Main As Frm_MDI, ByVal Old As String())
         Main.Close()
         Main.Dispose()
         InitValue = Old
@@ -29,7 +29,7 @@ Public Class Hfc6100ltTests
         Return L
     End Function
 
-    Private Sub Open(ByVal Main As Frm_MDI, ByVal Key As String)
+    Friend Shared Sub Open(ByVal Main As Frm_MDI, ByVal Key As String)
         Main.TreeView1.SelectedNode = Main.TreeView1.Nodes.Find(Key, True)(0)
         Application.DoEvents()
     End Sub
