@@ -82,7 +82,7 @@ Public Class Hgm4020tJobsTests
 
     ''' <summary>
     ''' Runs Act while a timer answers the cycle's dialogs: each message box is closed and its text
-    ''' kept; the password dialog gets Password and OK, or is closed unanswered when it is Nothing.
+    ''' kept; the password dialog gets Password and OK, or Cancel when it is Nothing.
     ''' </summary>
     Private Shared Function Answering(ByVal Password As String, ByVal Act As Action) As List(Of String)
         Dim Texts As New List(Of String)
@@ -95,7 +95,7 @@ Public Class Hgm4020tJobsTests
                             F.Close()
                         ElseIf F.Text = Info(FormMain.info_Text.输入密码) And F.Visible Then
                             If Password Is Nothing Then
-                                F.Close()
+                                CType(F.CancelButton, Button).PerformClick()
                             Else
                                 F.Controls.OfType(Of TextBox)().First().Text = Password
                                 CType(F.AcceptButton, Button).PerformClick()

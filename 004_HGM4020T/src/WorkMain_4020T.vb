@@ -690,7 +690,7 @@ Module WorkMain_4020T
     Public Function ReadModulePassword() As Byte
         If ReadWriteData(Common.ModAddr, 3, Addr_Config_2000 + Config_2000.口令, 1, 0) = False Then Return 0
         ModPassword = InData(0)
-        Using Dlg As New Form, Box As New TextBox, OK As New Button
+        Using Dlg As New Form, Box As New TextBox, OK As New Button, Cancel As New Button
             Dlg.Text = Info(ParaSet_4020T.info_Text.输入密码)
             Dlg.FormBorderStyle = FormBorderStyle.FixedDialog
             Dlg.StartPosition = FormStartPosition.CenterScreen
@@ -700,8 +700,12 @@ Module WorkMain_4020T
             OK.Text = "OK"
             OK.DialogResult = DialogResult.OK
             OK.SetBounds(155, 38, 75, 25)
-            Dlg.Controls.AddRange({Box, OK})
+            Cancel.Text = "Cancel"
+            Cancel.DialogResult = DialogResult.Cancel
+            Cancel.SetBounds(75, 38, 75, 25)
+            Dlg.Controls.AddRange({Box, OK, Cancel})
             Dlg.AcceptButton = OK
+            Dlg.CancelButton = Cancel
             If Dlg.ShowDialog() <> DialogResult.OK Then Return 2
             If Val(Box.Text) <> ModPassword Then
                 MsgBox(Info(ParaSet_4020T.info_Text.密码错误或无权操作), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
