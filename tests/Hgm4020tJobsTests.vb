@@ -131,7 +131,7 @@ Public Class Hgm4020tJobsTests
     End Function
 
     <Fact>
-    Public Sub StatusPageShowsTheModuleAndBlanksWhenTheLinkFails()
+    Public Sub ElectricityAndStatusPagesShowTheModuleAndBlankWhenTheLinkFails()
         Dim Main As Frm_MDI = Connect()
         Direct(Main, Sub()
                          SetRegister(23, 1500)
@@ -140,7 +140,10 @@ Public Class Hgm4020tJobsTests
                          SetCoil(49, True)  ' byte 6 bit 1: input 1 closed
                          SetCoil(108, True) ' byte 13 bit 4: over power trip
                          SetCoil(25, True)  ' byte 3 bit 1: low oil pressure warning
+                         SetRegister(Mod_Enum_4020T.Monitor.市电UA, 230)
                      End Sub)
+        Dim Electric = OpenPage(Of Frm_Electric_4020T)(Main, "Electricity Display")
+        WaitFor(Function() Electric.ListView1.Items(0).SubItems(1).Text = "230 V")
         Dim Page = OpenPage(Of Frm_GenStatus_4020T)(Main, "GenStatus")
         WaitFor(Function() Page.Label9.Text = "1500 r/min")
         Assert.Equal("HGM4020T  V1.0  " & NorleNix.Common._AlarmType.正常.ToString(), Main.StatusLabel.Text)
