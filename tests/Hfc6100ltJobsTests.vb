@@ -194,6 +194,8 @@ Public Class Hfc6100ltJobsTests
     Public Sub WriteConfigurationSendsTheChangedWordsButNotThePasswordWord()
         SetReg(1269, 4321)
         SetReg(1212, 0)
+        ' The password box is not ticked (as a loaded file may have left it).
+        IFWriteContrPassword = False
         Dim Old As String() = Nothing
         Dim Main As Frm_MDI = Connect(Old)
         Try
@@ -205,7 +207,7 @@ Public Class Hfc6100ltJobsTests
             WaitFor(Function() Messages.Count > 0)
             Assert.Equal({Info(info_Text.模块配置写入完成)}, Messages)
             Assert.Equal(6, Reg(1212))
-            ' The password box is not ticked: word 269 keeps the module's value.
+            ' Word 269 keeps the module's value.
             Assert.NotEqual(4321, CInt(BigConfig_1000.ConfigList(269).IndataValue))
             Assert.Equal(4321, Reg(1269))
         Finally
@@ -271,11 +273,13 @@ Public Class Hfc6100ltJobsTests
             Main.DefaultMenu.PerformClick()
             Dim Defaults() As UShort = HFC6100LT.Initvalue_4020T.InitValue_Config_1000
             Assert.Equal(CInt(Defaults(212)), Page.ComboBox1.SelectedIndex)
+            ' An edit made after the defaults is sent with them.
+            Page.ComboBox1.SelectedIndex = 7
             Passwords.Enqueue("4321")
             Main.WriteConfigMenu.PerformClick()
             WaitFor(Function() Messages.Count > 0)
             Assert.Equal({Info(info_Text.模块配置写入完成)}, Messages)
-            Assert.Equal(CInt(Defaults(212)), Reg(1212))
+            Assert.Equal(7, Reg(1212))
             Assert.Equal(CInt(Defaults(0)), Reg(1000))
         Finally
             Hfc6100ltTests.Done(Main, Old)

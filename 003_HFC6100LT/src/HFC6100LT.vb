@@ -295,6 +295,7 @@ Public Class HFC6100LT
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
             Return True
         Catch ex As Exception
             Return False
@@ -348,6 +349,8 @@ Public Class HFC6100LT
         ReadValueFlag = True
         fr.Enabled = False
         fr.Enabled = True
+        ' Back to storing, as after a read: under Mono a dialog re-enables the page, which would reload it.
+        ReadValueFlag = False
     End Sub
 
 #End Region
