@@ -1,6 +1,5 @@
 Imports FormMain
 Imports HGM4020T
-Imports System.Reflection
 
 ''' <summary>The stand-in as HGM4020T on its own pty and ports, so these tests run beside other helpers' stand-ins.</summary>
 Public Class Hgm4020tJobs2StandIn
@@ -75,29 +74,9 @@ Public Class Hgm4020tJobs2Tests
         Return InData.Take(Count).Select(Function(W) CInt(W)).ToArray()
     End Function
 
-    ''' <summary>
-    ''' Runs Act while a timer answers the cycle's dialogs: each message box is closed and its text
-    ''' kept; the password dialog gets the password and OK.
-    ''' </summary>
+    ''' <summary>Runs Act while the cycle's message boxes are closed (their texts returned) and the password dialog is answered.</summary>
     Private Shared Function Answering(ByVal Act As Action) As List(Of String)
-        Dim Texts As New List(Of String)
-        Using Answer As New Timer With {.Interval = 100}
-            AddHandler Answer.Tick,
-                Sub()
-                    For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If TypeName(F) = "MessageBoxForm" Then
-                            Texts.Add(F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F))
-                            F.Close()
-                        ElseIf F.Text = Info(FormMain.info_Text.输入密码) And F.Visible Then
-                            F.Controls.OfType(Of TextBox)().First().Text = CStr(Password)
-                            CType(F.AcceptButton, Button).PerformClick()
-                        End If
-                    Next
-                End Sub
-            Answer.Start()
-            Act()
-        End Using
-        Return Texts
+        Return Hgm4020tJobsTests.Answering(CStr(Password), Act)
     End Function
 
     ''' <summary>Clicks Button and lets the cycle run until the write it queued (WriteJZData) is done.</summary>

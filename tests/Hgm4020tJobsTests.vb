@@ -84,7 +84,7 @@ Public Class Hgm4020tJobsTests
     ''' Runs Act while a timer answers the cycle's dialogs: each message box is closed and its text
     ''' kept; the password dialog gets Password and OK, or Cancel when it is Nothing.
     ''' </summary>
-    Private Shared Function Answering(ByVal Password As String, ByVal Act As Action) As List(Of String)
+    Friend Shared Function Answering(ByVal Password As String, ByVal Act As Action) As List(Of String)
         Dim Texts As New List(Of String)
         Using Answer As New Timer With {.Interval = 100}
             AddHandler Answer.Tick,
