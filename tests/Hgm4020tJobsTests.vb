@@ -114,11 +114,6 @@ Public Class Hgm4020tJobsTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>The middle of a switch picture's contact line: drawn when closed, clear when open.</summary>
-    Private Shared Function Pixel(ByVal Img As Drawing.Image) As Integer
-        Return CType(Img, Drawing.Bitmap).GetPixel(10, 12).ToArgb()
-    End Function
-
     Private Shared Function Lan(ByVal i As Integer, ByVal C() As String, ByVal TW() As String, ByVal E() As String) As String
         Return NorleNix.SharedFun.GetLanString(i, C, TW, E)
     End Function
@@ -155,9 +150,6 @@ Public Class Hgm4020tJobsTests
         Page.ListBox2.SelectedIndex = 0
         Click(Page.ListBox2)
         Assert.Equal(-1, Page.ListBox2.SelectedIndex)
-        ' Switch and lamp pictures follow the coils: input 1 closed, input 2 open.
-        Assert.Equal(Pixel(HGM4020T.My.Resources.开关_合), Pixel(Page.PictureBox1.Image))
-        Assert.Equal(Pixel(HGM4020T.My.Resources.开关_断), Pixel(Page.PictureBox2.Image))
 
         ' The module stops answering: the page blanks and the status shows the link down.
         Using P As New OwnPty

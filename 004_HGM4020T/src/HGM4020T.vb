@@ -499,6 +499,7 @@ Public Class HGM4020T
             ' the page ends up enabled.
             fr.Enabled = False
             fr.Enabled = True
+            Define_4020T.ReadValueFlag = False
 
             LoadFile = True
         Catch ex As Exception
@@ -566,6 +567,7 @@ Public Class HGM4020T
         Define_4020T.ReadValueFlag = True
         fr.Enabled = False
         fr.Enabled = True
+        Define_4020T.ReadValueFlag = False
     End Sub
 
 End Class
