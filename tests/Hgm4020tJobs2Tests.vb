@@ -163,7 +163,10 @@ Public Class Hgm4020tJobs2Tests
                                  SetRegister(Addr_Adjust_9000 + Adjust.UA1系数, 1000)
                              End Sub)
                 Dim Page = OpenPage(Of Frm_Calibrate_VoltCurrent_4020T)(Main, "DataAdjust")
-                WaitFor(Function() Page.Label2.Text = "220" And JZSJData(Adjust.UA1系数) = 1000)
+                WaitFor(Function() JZSJData(Adjust.UA1系数) = 1000)
+                ' A page tick after the cycle's read takes both the reading and the factor.
+                Page.Label2.Text = ""
+                WaitFor(Function() Page.Label2.Text = "220")
 
                 ' Factor = standard × factor ÷ reading: 230 × 1000 ÷ 220 = 1045.
                 Page.NumericUpDown1.Value = 230
