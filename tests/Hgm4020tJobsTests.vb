@@ -1,6 +1,5 @@
 Imports FormMain
 Imports HGM4020T
-Imports System.Reflection
 
 ''' <summary>The stand-in as HGM4020T on its own pty and ports, so these tests run beside other helpers' stand-ins.</summary>
 Public Class Hgm4020tStandIn
