@@ -64,6 +64,7 @@ Partial Class Frm_MDI
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusLabel, Me.ProgressBar})
         Me.StatusLabel.Spring = True
         Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.StatusLabel.Text = NorleNix.Common._AlarmType.断开.ToString()
         Me.ProgressBar.Size = New System.Drawing.Size(200, 16)
         Me.ProgressBar.Visible = False
         '
@@ -78,6 +79,7 @@ Partial Class Frm_MDI
         Me.Timer1.Interval = 100
         '
         Me.ClientSize = New System.Drawing.Size(1024, 720)
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Controls.Add(Me.TopLable)
         Me.Controls.Add(Me.Splitter1)
         Me.Controls.Add(Me.TreeView1)
