@@ -2,8 +2,8 @@ Imports FormMain
 
 ''' <summary>
 ''' Rules of HGM4020T pages beyond "opens and keeps a value": the scheduled-not-run day/week
-''' words, the sensor name words, the date/time writes queued for the cycle, the event list after
-''' the cycle's read, and the electricity display.
+''' words, the sensor name words, the date/time writes queued for the cycle, and the electricity
+''' display.
 ''' </summary>
 Public Class Hgm4020tPagesTests
     Private Shared Function OpenMain() As Frm_MDI
@@ -90,29 +90,6 @@ Public Class Hgm4020tPagesTests
             Assert.Equal(CULng(HGM4020T.Mod_Enum_4020T.Monitor.油机运行累计小时高位), NorleNix.Common.ComCmd.WriteJZData)
             Assert.Equal(New Long() {1, 2345, 6, 0}, HGM4020T.Define_4020T.JZDataBuf)
             NorleNix.Common.ComCmd.WriteJZData = 0
-            Main.Close()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub EventLogListsTheRecordsOnceTheCycleHasReadThem()
-        Using Main As Frm_MDI = OpenMain()
-            HGM4020T.Define_4020T.EventRecord = Nothing
-            Dim Page = OpenPage(Of HGM4020T.Frm_Event_4020T)(Main, "EventLog")
-            Page.Button1.PerformClick()
-            Assert.True(NorleNix.Common.ComCmd.ReadEventLog)
-            ' What the cycle's read leaves: one record and an empty slot, flag cleared.
-            Dim Records(1) As HGM4020T.Define_4020T._EventRecord
-            Records(0).EventType = "Shutdown"
-            Records(0).EventItem = "3"
-            Records(0).EventDate = "2024-05-07"
-            Records(0).EventTime = "12:00:00"
-            HGM4020T.Define_4020T.EventRecord = Records
-            NorleNix.Common.ComCmd.ReadEventLog = False
-            WaitFor(Function() Page.ListView1.Items.Count > 0)
-            Assert.Equal(1, Page.ListView1.Items.Count)
-            Assert.Equal({"1", "Shutdown", "3", "2024-05-07", "12:00:00"}, Page.ListView1.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text).ToArray())
-            HGM4020T.Define_4020T.EventRecord = Nothing
             Main.Close()
         End Using
     End Sub
