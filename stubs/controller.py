@@ -13,7 +13,7 @@ It keeps memory (holding registers, input registers, coils) and answers Modbus f
 Usage: python3 stubs/controller.py [HGM4020T|HFC6100LT] [--pty P] [--tcp-port N] [--usb-port N]
        [--set ADDR=VALUE ...]     (ADDR/VALUE decimal or 0x hex; sets holding registers)
 """
-import argparse, os, select, signal, socket, socketserver, sys, threading, tty
+import argparse, os, select, signal, socket, socketserver, sys, threading, time, tty
 
 MODELS = {"HGM4020T": 1, "HFC6100LT": 2}  # model code in input register 15
 
@@ -191,8 +191,9 @@ def main():
     print("slave pty %s" % slave_path)
     print("ready pty=%s tcp=%d usb=%d model=%s" % (a.pty, a.tcp_port, a.usb_port, a.model), flush=True)
 
-    while not stop.wait(0.5):
-        pass
+    # Sleep and test, not stop.wait(): a handler's stop.set() could block on the lock wait() holds.
+    while not stop.is_set():
+        time.sleep(0.5)
     for s in servers:
         s.shutdown()
         s.server_close()

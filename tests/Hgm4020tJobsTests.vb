@@ -81,7 +81,8 @@ Public Class Hgm4020tJobsTests
 
     ''' <summary>
     ''' Runs Act while a timer answers the cycle's dialogs: each message box is closed and its text
-    ''' kept; the password dialog gets Password and OK, or Cancel when it is Nothing.
+    ''' kept; the first password dialog (InPW) gets Password and OK, any later one, or all when it
+    ''' is Nothing, Cancel.
     ''' </summary>
     Friend Shared Function Answering(ByVal Password As String, ByVal Act As Action) As List(Of String)
         Dim Texts As New List(Of String)
@@ -92,12 +93,15 @@ Public Class Hgm4020tJobsTests
                         If TypeName(F) = "MessageBoxForm" Then
                             Texts.Add(F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F))
                             F.Close()
-                        ElseIf F.Text = Info(FormMain.info_Text.输入密码) And F.Visible Then
+                        ElseIf TypeOf F Is HFC6100LT.InPW AndAlso F.Visible Then
+                            Dim Dlg As HFC6100LT.InPW = F
+                            ' Clicked from the loop, not inside this tick, so a message box it opens is closed by a later tick.
                             If Password Is Nothing Then
-                                CType(F.CancelButton, Button).PerformClick()
+                                Dlg.BeginInvoke(New Action(AddressOf Dlg.Cancel.PerformClick))
                             Else
-                                F.Controls.OfType(Of TextBox)().First().Text = Password
-                                CType(F.AcceptButton, Button).PerformClick()
+                                Dlg.PasswordTextBox.Text = Password
+                                Password = Nothing
+                                Dlg.BeginInvoke(New Action(AddressOf Dlg.OK.PerformClick))
                             End If
                         End If
                     Next
@@ -254,13 +258,23 @@ Public Class Hgm4020tJobsTests
                          SetRegister(Mod_Enum_4020T.Addr_Config_2000 + Mod_Enum_4020T.Config_2000.口令, 1234)
                      End Sub)
         Dim Page = OpenPage(Of Frm_Module_4020T)(Main, "Module")
-        Page.EditConfig_3.CValue = 12
-        Dim Texts = Answering("1234", Sub()
-                                          Main.WriteConfigMenu.PerformClick()
-                                          WaitFor(Function() Not NorleNix.Common.ComCmd.WConfig)
-                                      End Sub)
-        Assert.Equal({Info(FormMain.info_Text.模块配置写入完成)}, Texts)
-        Direct(Main, Sub() Assert.Equal(12, Register(Mod_Enum_4020T.Addr_Config_2300 + Mod_Enum_4020T.Config_2300.遥控开门输出时间)))
+        Dim PasswordWord As Integer = Mod_Enum_4020T.Addr_Config_2000 + Mod_Enum_4020T.Config_2000.口令
+        ' Unticked 口令设置 keeps the module's password; ticked, the page's value is written.
+        For Each Ticked As Boolean In {False, True}
+            Page.CheckBox1.Checked = Ticked
+            Page.TextBox1.Text = "4321"
+            Page.EditConfig_3.CValue = If(Ticked, 13, 12)
+            Dim Texts = Answering("1234", Sub()
+                                              Main.WriteConfigMenu.PerformClick()
+                                              WaitFor(Function() Not NorleNix.Common.ComCmd.WConfig)
+                                          End Sub)
+            Assert.Equal({Info(FormMain.info_Text.模块配置写入完成)}, Texts)
+            Direct(Main, Sub()
+                             Assert.Equal(If(Ticked, 13, 12), Register(Mod_Enum_4020T.Addr_Config_2300 + Mod_Enum_4020T.Config_2300.遥控开门输出时间))
+                             Assert.Equal(If(Ticked, 4321, 1234), Register(PasswordWord))
+                         End Sub)
+        Next
+        Page.CheckBox1.Checked = False
         Finish(Main)
     End Sub
 

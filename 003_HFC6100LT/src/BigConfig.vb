@@ -111,7 +111,7 @@ Public Class BigConfig
 
     End Function
 
-    Public Function WriteConfig(ByVal BarValue As Byte, ByVal AvgBar As Byte) As Boolean
+    Public Function WriteConfig(ByVal BarValue As Byte, ByVal AvgBar As Byte, Optional ByVal SkipItem As Integer = -1) As Boolean
         Dim BarStep As Double
         Dim ipos As Int16
         Dim wdata As UInt16
@@ -121,8 +121,9 @@ Public Class BigConfig
         For ipos = 0 To ConfigList.Count - 1
             ' Only entries whose edited value differs from the module value are sent.
             If ConfigList(ipos).IndataValue <> ConfigList(ipos).ModValue Then
-                ' Register 269 of BigConfig_1000 is skipped while IFWriteContrPassword is False.
-                If Me Is BigConfig_1000 AndAlso ipos = 269 And IFWriteContrPassword = 0 Then
+                ' Register 269 of BigConfig_1000 is skipped while IFWriteContrPassword is False, and
+                ' so is SkipItem, the caller's password word while its own flag is False.
+                If (Me Is BigConfig_1000 AndAlso ipos = 269 And IFWriteContrPassword = 0) OrElse ipos = SkipItem Then
                     Continue For
                 End If
                 ' CancelFlag: 0 cancelled, 1 go on (Define.vb).

@@ -3,7 +3,7 @@
 ''' pages and the cycle share. The coil bytes (RealTimeByteData), InData and ModAddr are
 ''' FormMain's and NorleNix.Common's, the ones ReadWriteData fills.
 ''' </summary>
-Module Define_4020T
+Public Module Define_4020T
     ''' <summary>322 words at Addr_Config_1000, built by Initvalue_4020T.SetInitvalue.</summary>
     Public BigConfig_1000 As BigConfig
     ''' <summary>Monitor registers 0 to &amp;H43 (the cycle's case 2).</summary>

@@ -539,7 +539,7 @@ Module WorkMain_4020T
                     MsgBox(Info(ParaSet_4020T.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示)) '弹出信息框：写入数据失败
                     Exit Sub
                 End If
-                If BigConfig_2000.WriteConfig(80, 5) = False Then
+                If BigConfig_2000.WriteConfig(80, 5, IIf(IFWriteContrPassword, -1, Config_2000.口令)) = False Then
                     WorkNum = 0
                     Common.ComCmd.WConfig = False
                     Common.ProgressBar.Visible = False
@@ -684,35 +684,17 @@ Module WorkMain_4020T
     End Sub
 
     ''' <summary>
-    ''' Reads the module password (Config_2000 口令) into ModPassword and asks for it: 0 no answer,
-    ''' 1 match (ContrPassword set), 2 wrong or cancelled.
+    ''' Reads the module password (Config_2000 口令) into ModPassword and asks for it with InPW: 0 no
+    ''' answer, 1 match (ContrPassword set), 2 cancelled.
     ''' </summary>
     Public Function ReadModulePassword() As Byte
         If ReadWriteData(Common.ModAddr, 3, Addr_Config_2000 + Config_2000.口令, 1, 0) = False Then Return 0
         ModPassword = InData(0)
-        Using Dlg As New Form, Box As New TextBox, OK As New Button, Cancel As New Button
-            Dlg.Text = Info(ParaSet_4020T.info_Text.输入密码)
-            Dlg.FormBorderStyle = FormBorderStyle.FixedDialog
-            Dlg.StartPosition = FormStartPosition.CenterScreen
-            Dlg.ClientSize = New Size(240, 70)
-            Box.PasswordChar = "*"c
-            Box.SetBounds(10, 10, 220, 21)
-            OK.Text = "OK"
-            OK.DialogResult = DialogResult.OK
-            OK.SetBounds(155, 38, 75, 25)
-            Cancel.Text = "Cancel"
-            Cancel.DialogResult = DialogResult.Cancel
-            Cancel.SetBounds(75, 38, 75, 25)
-            Dlg.Controls.AddRange({Box, OK, Cancel})
-            Dlg.AcceptButton = OK
-            Dlg.CancelButton = Cancel
+        HFC6100LT.Define_4020T.ModPassword = ModPassword
+        Using Dlg As New HFC6100LT.InPW
             If Dlg.ShowDialog() <> DialogResult.OK Then Return 2
-            If Val(Box.Text) <> ModPassword Then
-                MsgBox(Info(ParaSet_4020T.info_Text.密码错误或无权操作), MsgBoxStyle.Information, Info(ParaSet_4020T.info_Text.提示))
-                Return 2
-            End If
         End Using
-        ContrPassword = ModPassword
+        ContrPassword = HFC6100LT.Define_4020T.ContrPassword
         Return 1
     End Function
 

@@ -21,7 +21,13 @@ Public Class warnFrm
 
     Private Sub OpenButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenButton.Click
         Using Dlg As New OpenFileDialog With {.Filter = "Image|*.bmp;*.png;*.jpg;*.gif"}
-            If Dlg.ShowDialog() = DialogResult.OK Then PictureBox1.Image = Image.FromFile(Dlg.FileName)
+            If Dlg.ShowDialog() <> DialogResult.OK Then Return
+            ' A file that is no readable image is refused; the picture chosen before stays.
+            Try
+                PictureBox1.Image = Image.FromFile(Dlg.FileName)
+            Catch ex As Exception
+                MsgBox(Info(info_Text.文件错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+            End Try
         End Using
     End Sub
 
