@@ -684,17 +684,15 @@ Module WorkMain_4020T
     End Sub
 
     ''' <summary>
-    ''' Reads the module password (Config_2000 口令) into ModPassword and asks for it with InPW: 0 no
-    ''' answer, 1 match (ContrPassword set), 2 cancelled.
+    ''' Reads the module password (Config_2000 口令) into the ModPassword InPW checks, and asks for
+    ''' it with InPW: 0 no answer, 1 match (InPW sets ContrPassword), 2 cancelled.
     ''' </summary>
     Public Function ReadModulePassword() As Byte
         If ReadWriteData(Common.ModAddr, 3, Addr_Config_2000 + Config_2000.口令, 1, 0) = False Then Return 0
-        ModPassword = InData(0)
-        HFC6100LT.Define_4020T.ModPassword = ModPassword
+        HFC6100LT.Define_4020T.ModPassword = InData(0)
         Using Dlg As New HFC6100LT.InPW
             If Dlg.ShowDialog() <> DialogResult.OK Then Return 2
         End Using
-        ContrPassword = HFC6100LT.Define_4020T.ContrPassword
         Return 1
     End Function
 
