@@ -12,6 +12,8 @@ trap 'kill $xvfb 2>/dev/null' EXIT
 for _ in $(seq 300); do [ -s "$ready" ] && break; sleep 0.1; done
 [ -s "$ready" ] || { echo "Xvfb did not start" >&2; exit 1; }
 export DISPLAY=":$(cat "$ready")"
+# Fresh settings each run: a run that failed must not leave its saved settings to the next one.
+export XDG_DATA_HOME="$(mktemp -d)"
 export MONO_IOMAP=all LD_PRELOAD="$PWD/stubs/ptyfix.so"
 set +e
 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe bin/Tests.dll -noshadow -parallel none | tee /tmp/xunit.out
