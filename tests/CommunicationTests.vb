@@ -188,6 +188,10 @@ Public Class CommunicationTests
             Open(P.Path)
             Assert.False(ReadMoudleInfo())
             Assert.False(NorleNix.Common.Com_Hold)
+            ' No reply is no exception reply: the read fails and the link counts as failed.
+            Assert.False(ReadWriteData(NorleNix.Common.ModAddr, 4, 0, 16))
+            Assert.False(ErrorFunNumFlag)
+            Assert.True(NorleNix.Common.ComData_Err)
         End Using
     End Sub
 
@@ -229,5 +233,72 @@ Public Class CommunicationTests
         Assert.Equal(CByte(0), RealTimeByteData(1))
         Assert.False(NorleNix.Common.Com_Hold)
         If COM.IsOpen Then COM.Close()
+    End Sub
+
+    ''' <summary>A ModbusTCP client connected to Port on this machine.</summary>
+    Private Shared Function TcpOn(Port As Integer) As NorleNix.ModbusTCP
+        Dim C As New NorleNix.ModbusTCP("127.0.0.1", Port)
+        C.Connect()
+        Dim Deadline As Date = Now.AddSeconds(3)
+        Do Until C.Connected Or Now > Deadline
+            Threading.Thread.Sleep(10)
+        Loop
+        Return C
+    End Function
+
+    ''' <summary>Sends a request the asynchronous way and waits (at most 3 s) for its reply.</summary>
+    Private Shared Sub AsyncRequest(C As NorleNix.ModbusTCP, Addr As UShort, Length As UShort, FunNum As Byte)
+        C.WriteAsyncData(Addr, Length, FunNum)
+        Dim Deadline As Date = Now.AddSeconds(3)
+        Do Until C.ReadSuccess Or Now > Deadline
+            Threading.Thread.Sleep(10)
+        Loop
+        Assert.True(C.ReadSuccess)
+    End Sub
+
+    <Fact>
+    Public Sub TcpWriteEchoIsValidAndReadsTakeUpTo125Registers()
+        Dim C As NorleNix.ModbusTCP = TcpOn(502)
+        AsyncRequest(C, 300, 77, 6)
+        Assert.True(C.DataSuccess)
+        Dim Data() As Byte = Nothing
+        Assert.True(C.WriteSyncData(250, 125, 3))
+        Assert.True(C.ReadSyncData(Data))
+        Assert.Equal(250, Data.Length)
+        Assert.Equal(CByte(77), Data(101))
+        AsyncRequest(C, 250, 125, 3)
+        Assert.True(C.DataSuccess)
+        Assert.Equal(CByte(77), C.ReadData(101))
+        C.DisConnect()
+    End Sub
+
+    <Fact>
+    Public Sub TcpReplyInTwoSegmentsIsWaitedFor()
+        ' A server that answers each read of 3 registers in two pieces, 300 ms apart.
+        Dim Server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Server.Start()
+        Dim Words() As Byte = {0, 1, 2, 3, 4, 5}
+        Dim T As New Threading.Thread(
+            Sub()
+                Using Peer As Net.Sockets.Socket = Server.AcceptSocket()
+                    Dim Request(11) As Byte
+                    Do While Peer.Receive(Request) = 12
+                        Peer.Send(New Byte() {Request(0), Request(1), 0, 0, 0, 9, 0})
+                        Threading.Thread.Sleep(300)
+                        Peer.Send(New Byte() {3, 6}.Concat(Words).ToArray())
+                    Loop
+                End Using
+            End Sub) With {.IsBackground = True}
+        T.Start()
+        Dim C As NorleNix.ModbusTCP = TcpOn(CType(Server.LocalEndpoint, Net.IPEndPoint).Port)
+        AsyncRequest(C, 0, 3, 3)
+        Assert.Equal(Words, C.ReadData)
+        Assert.True(C.DataSuccess)
+        Dim Data() As Byte = Nothing
+        Assert.True(C.WriteSyncData(0, 3, 3))
+        Assert.True(C.ReadSyncData(Data))
+        Assert.Equal(Words, Data)
+        C.DisConnect()
+        Server.Stop()
     End Sub
 End Class

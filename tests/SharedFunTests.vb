@@ -11,6 +11,7 @@ Public Class SharedFunTests
         Assert.Equal("-1", SharedFun.GetMonitorValue(65535))
         Assert.Equal("25°C , 77°F", SharedFun.GetTempValue(25))
         Assert.Equal("####°C , ####°F", SharedFun.GetTempValue(32766))
+        Assert.Equal("-100kPa , -1.00 Bar , -14.50 Psi", SharedFun.GetPressValue(65436))
     End Sub
 
     <Fact>

@@ -77,6 +77,10 @@ using Microsoft.VisualBasic.CompilerServices;
 					return false;
 				}
 
+				if (this.tcpAsyCl != null)
+				{
+					this.tcpAsyCl.Close();
+				}
 				this.tcpAsyCl = new System.Net.Sockets.Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp);
 
 				// Timeouts come from the static _timeout, so a change through Timeout affects
@@ -196,11 +200,10 @@ using Microsoft.VisualBasic.CompilerServices;
 			{
 				case 0:
 					// Read reply length is 9 header bytes plus 2 per register, e.g. 10 registers
-					// gives 29 bytes. Only the low count byte is used, and more than 123 registers
-					// overflows the checked byte cast.
-					this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+					// gives 29 bytes. Only the low count byte is used.
+					this.ReadByteLen = checked((ushort)(this.write_data[11] * 2 + 9));
 					this.StartByte = 9;
-					this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+					this.DataByteLen = checked((ushort)(this.write_data[11] * 2));
 					break;
 				case 3:
 					// Single-write echoes are 12 bytes, and the last two bytes at offset 10 hold
@@ -215,9 +218,9 @@ using Microsoft.VisualBasic.CompilerServices;
 					this.DataByteLen = 2;
 					break;
 				default:
-					this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+					this.ReadByteLen = checked((ushort)(this.write_data[11] * 2 + 9));
 					this.StartByte = 9;
-					this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+					this.DataByteLen = checked((ushort)(this.write_data[11] * 2));
 					break;
 			}
 			bool result;
@@ -226,9 +229,18 @@ using Microsoft.VisualBasic.CompilerServices;
 				try
 				{
 					this.tcpSyncClBuffer = new byte[(int)(this.ReadByteLen - 1 + 1)];
-					// A single Receive can return fewer bytes than requested; the Copy below reads
-					// from the buffer whatever arrived.
-					this.tcpAsyCl.Receive(this.tcpSyncClBuffer, this.tcpSyncClBuffer.Length, System.Net.Sockets.SocketFlags.None);
+					// A single Receive can return fewer bytes than requested, so it is repeated until
+					// the whole reply has arrived; a closed link ends in the catch below.
+					int received = 0;
+					while (received < this.tcpSyncClBuffer.Length)
+					{
+						int count = this.tcpAsyCl.Receive(this.tcpSyncClBuffer, received, this.tcpSyncClBuffer.Length - received, System.Net.Sockets.SocketFlags.None);
+						if (count == 0)
+						{
+							throw new System.IO.EndOfStreamException();
+						}
+						received += count;
+					}
 					inData = new byte[(int)(this.DataByteLen - 1 + 1)];
 					System.Array.Copy(this.tcpSyncClBuffer, (int)this.StartByte, inData, 0, inData.Length);
 					result = true;
@@ -293,9 +305,9 @@ using Microsoft.VisualBasic.CompilerServices;
 						this.DataByteLen = checked((byte)((this.write_data[11] + 7) / 8));
 						break;
 					case 0:
-						this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+						this.ReadByteLen = checked((ushort)(this.write_data[11] * 2 + 9));
 						this.StartByte = 9;
-						this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+						this.DataByteLen = checked((ushort)(this.write_data[11] * 2));
 						break;
 					case 3:
 						this.ReadByteLen = 12;
@@ -308,9 +320,9 @@ using Microsoft.VisualBasic.CompilerServices;
 						this.DataByteLen = 2;
 						break;
 					default:
-						this.ReadByteLen = checked((byte)(this.write_data[11] * 2 + 9));
+						this.ReadByteLen = checked((ushort)(this.write_data[11] * 2 + 9));
 						this.StartByte = 9;
-						this.DataByteLen = checked((byte)(this.write_data[11] * 2));
+						this.DataByteLen = checked((ushort)(this.write_data[11] * 2));
 						break;
 					}
 					
@@ -327,6 +339,7 @@ using Microsoft.VisualBasic.CompilerServices;
 					// reset before BeginReceive so the results of an older request are not reread.
 					this.DataSuccess = false;
 					this.RecTimes = 0;
+					this.RecBytes = 0;
 					this.tcpAsyCl.BeginReceive(this.tcpSyncClBuffer, 0, this.tcpSyncClBuffer.Length, System.Net.Sockets.SocketFlags.None, new System.AsyncCallback(this.OnReceive), this.tcpAsyCl);
 				}
 				catch (System.Exception)
@@ -338,13 +351,25 @@ using Microsoft.VisualBasic.CompilerServices;
 						// resent.
 						this.Connect();
 					}
+					else
+					{
+						this.CallReturnInfo((ushort)255, (byte)FunNum, (byte)4);
+					}
 				}
 			}
 		}
 
 		private void OnSend(IAsyncResult result)
 		{
-			if (!result.IsCompleted)
+			int sent = 0;
+			try
+			{
+				sent = this.tcpAsyCl.EndSend(result);
+			}
+			catch (System.Exception)
+			{
+			}
+			if (!result.IsCompleted | sent == 0)
 			{
 				this.CallReturnInfo((ushort)255, (byte)255, (byte)4);
 			}
@@ -352,7 +377,25 @@ using Microsoft.VisualBasic.CompilerServices;
 	
 		private void OnReceive(IAsyncResult result)
 		{
-			if (!result.IsCompleted)
+			System.Net.Sockets.Socket socket = (System.Net.Sockets.Socket)result.AsyncState;
+			int received = 0;
+			try
+			{
+				received = socket.EndReceive(result);
+				this.RecBytes += received;
+				// A reply that came in part is received on into the rest of the buffer, unless its
+				// header already shows an exception reply (function code with bit 7 set).
+				if (received > 0 && this.RecBytes < this.ReadByteLen && (this.RecBytes < 9 || this.tcpSyncClBuffer[7] < 128))
+				{
+					socket.BeginReceive(this.tcpSyncClBuffer, this.RecBytes, this.ReadByteLen - this.RecBytes, System.Net.Sockets.SocketFlags.None, new System.AsyncCallback(this.OnReceive), socket);
+					return;
+				}
+			}
+			catch (System.Exception)
+			{
+				received = 0;
+			}
+			if (!result.IsCompleted | received == 0)
 			{
 				this.ReadSuccess = false;
 				this.CallReturnInfo((ushort)255, (byte)255, (byte)5);
@@ -377,7 +420,7 @@ using Microsoft.VisualBasic.CompilerServices;
 					{
 						this.DataSuccess = true;
 					}
-					else if ((((((((((this.write_data[7] == 6) & (this.tcpSyncClBuffer[0] == 0)) & (this.tcpSyncClBuffer[1] == 6)) & (this.tcpSyncClBuffer[2] == 0)) & (this.tcpSyncClBuffer[3] == 0)) & (this.tcpSyncClBuffer[4] == 0)) & (this.tcpSyncClBuffer[5] == 3)) & (this.tcpSyncClBuffer[6] == 0)) & (this.tcpSyncClBuffer[7] == 134)) & (this.tcpSyncClBuffer[8] == 1))
+					else if (((((((((((((this.write_data[7] == 6) & (this.tcpSyncClBuffer[0] == this.write_data[0])) & (this.tcpSyncClBuffer[1] == this.write_data[1])) & (this.tcpSyncClBuffer[2] == this.write_data[2])) & (this.tcpSyncClBuffer[3] == this.write_data[3])) & (this.tcpSyncClBuffer[4] == this.write_data[4])) & (this.tcpSyncClBuffer[5] == this.write_data[5])) & (this.tcpSyncClBuffer[6] == this.write_data[6])) & (this.tcpSyncClBuffer[7] == this.write_data[7])) & (this.tcpSyncClBuffer[8] == this.write_data[8])) & (this.tcpSyncClBuffer[9] == this.write_data[9])) & (this.tcpSyncClBuffer[10] == this.write_data[10])) & (this.tcpSyncClBuffer[11] == this.write_data[11]))
 					{
 						this.DataSuccess = true;
 					}
@@ -437,15 +480,16 @@ using Microsoft.VisualBasic.CompilerServices;
 		private ushort _port;
 		private byte[] write_data;
 		private byte[] tcpSyncClBuffer;
-		private byte ReadByteLen;
+		private ushort ReadByteLen;
 		private byte StartByte;
-		private byte DataByteLen;
+		private ushort DataByteLen;
 		private RetrunInfo OnRetrunInfoEvent;
 		public bool AsynConnecting;
 		public byte[] ReadData;
 		public bool ReadSuccess;
 		public bool DataSuccess;
 		public byte RecTimes;
+		private int RecBytes;
 	
 		private static ushort _timeout;
 		private static ManualResetEvent connectDone;

@@ -94,9 +94,9 @@ using NorleNix;
 				{
 					SharedFun.GetMonitorValue(PressValue, -1),
 					"kPa , ",
-					Strings.Format((double)PressValue / 100.0, "0.00"),
+					Strings.Format((double)SharedFun.Cint16(PressValue) / 100.0, "0.00"),
 					" Bar , ",
-					Strings.Format((double)PressValue * 0.145, "0.00"),
+					Strings.Format((double)SharedFun.Cint16(PressValue) * 0.145, "0.00"),
 					" Psi"
 				};
 				result = string.Concat(parts);

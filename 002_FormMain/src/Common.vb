@@ -347,8 +347,9 @@ LPM0:
         If FunNum = 4 Then
             ErrorFunNumFlag = False
             ' &H84 is the Modbus exception reply to function 4. It counts as success with
-            ' ErrorFunNumFlag set and InData left unchanged, so callers must check the flag.
-            If sendbuf(1) = CByte(&H84) Or sendbuf(1) = 0 Then '回复错误功能码,长度为0
+            ' ErrorFunNumFlag set and InData left unchanged, so callers must check the flag. A 0
+            ' counts only for a reply that came before the timeout: an empty buffer is no reply.
+            If sendbuf(1) = CByte(&H84) Or (sendbuf(1) = 0 And Not Tmr_Rxd_Flag) Then '回复错误功能码,长度为0
                 ErrorFunNumFlag = True
                 Com_Hold = False
                 Return True '认为读取成功;由于功能码错误不宜认为无通讯了无应答
