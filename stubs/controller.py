@@ -93,6 +93,8 @@ def rtu_take(buf):
             continue
         del buf[:8]
         reply = bytes([frame[0]]) + pdu_reply(frame[1:6])  # echo the address byte
+        if frame[0] == 0:
+            continue  # address 0 is a broadcast: carried out, never answered
         c = crc16(reply)
         out += reply + bytes([c & 0xFF, c >> 8])
     return out

@@ -115,6 +115,7 @@ Public Class Hfc6100ltJobsTests
     Public Sub FanStatusShowsTheModuleBlanksWithoutItAndItsOutputButtonsSwitchCoils()
         SetReg(0, 253)
         SetReg(12, 5) : SetReg(13, 6) : SetReg(14, 7)
+        SetReg(7, 35) : SetReg(9, 90)
         SetCoil(8, True) ' shutdown alarm: coil byte 1, bit 0
         SetCoil(16, False)
         SetReg(1183, 1)
@@ -126,6 +127,7 @@ Public Class Hfc6100ltJobsTests
             Dim Page As HFC6100LT.Frm_Gen6100LT = fr
             WaitFor(Function() Page.Label2.Text = NorleNix.SharedFun.GetTempValue(253, 1))
             Assert.Equal("5:6:7", Page.Label40.Text)
+            Assert.Equal("3.5", Page.Label27.Text)
             Assert.Equal({NorleNix.SharedFun.GetLanString(0, HFC6100LT.ParaSet_4020T.ShutDown1_C, HFC6100LT.ParaSet_4020T.ShutDown1_TW, HFC6100LT.ParaSet_4020T.ShutDown1_E)}, Page.ListBox1.Items.Cast(Of String))
             ' Output 1 on (coil 16), then off, clicked where its buttons show: it drives a fan (word 183
             ' = 1) and remote control is on (coil 56).
@@ -365,11 +367,12 @@ Public Class Hfc6100ltJobsTests
             Dim Row As UserControl.EditConfig_ = Page.FlowLayoutPanel1.Controls(2)
             WaitFor(Function() Row.CValue = 100)
             Row.CValue = 105
+            CType(Page.FlowLayoutPanel1.Controls(0), UserControl.EditConfig_).CValue = 78
             Passwords.Enqueue("4321")
             Page.Button1.PerformClick()
             WaitFor(Function() ComCmd.WriteJZData = 0)
             Assert.Equal(105, Reg(9002))
-            Assert.Equal(77, Reg(9000))
+            Assert.Equal(78, Reg(9000))
         Finally
             Hfc6100ltTests.Done(Main, Old)
         End Try

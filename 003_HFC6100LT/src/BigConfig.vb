@@ -129,7 +129,7 @@ Public Class BigConfig
                 ' CancelFlag: 0 cancelled, 1 go on (Define.vb).
                 If CancelFlag <> 0 Then
                     wdata = ConfigList(ipos).IndataValue
-                    If ReadWriteData(0, 6, ConfigList(ipos).Address, wdata, 0) = False Then
+                    If ReadWriteData(ModAddr, 6, ConfigList(ipos).Address, wdata, 0) = False Then
                         If MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Exclamation + MsgBoxStyle.RetryCancel) = MsgBoxResult.Retry Then
                             ' Stepping back makes Next retry the same register.
                             ipos -= 1

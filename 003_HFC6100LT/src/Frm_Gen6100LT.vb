@@ -106,7 +106,7 @@ Partial Public Class Frm_Gen6100LT
             Label33.Text = NorleNix.SharedFun.GetMonitorValue(RealTimeData(1), 1)
             Label31.Text = NorleNix.SharedFun.GetMonitorValue(RealTimeData(3), 1)
             Label29.Text = NorleNix.SharedFun.GetMonitorValue(RealTimeData(5), 1)
-            Label27.Text = NorleNix.SharedFun.GetMonitorValue(RealTimeData(9), 1)
+            Label27.Text = NorleNix.SharedFun.GetMonitorValue(RealTimeData(7), 1)
 
             Label18.Text = NorleNix.SharedFun.GetMonitorValue(RealTimeData(9), 1)
             ' Each group is three consecutive values joined with colons and no zero padding, so 1,

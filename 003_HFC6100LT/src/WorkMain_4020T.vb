@@ -246,7 +246,7 @@ Module WorkMain_4020T
                                 ' entry goes to its own register at the low 16 bits of WriteJZData
                                 ' plus its index, e.g. low word &H9000 and index 3 give &H9003.
                                 If JZDataBuf(i) <> UInt16.MaxValue Then
-                                    If ReadWriteData(0, 6, (ComCmd.WriteJZData And &HFFFFUL) + i, JZDataBuf(i), 0) = False Then
+                                    If ReadWriteData(ModAddr, 6, (ComCmd.WriteJZData And &HFFFFUL) + i, JZDataBuf(i), 0) = False Then
                                         ' Registers written before a failure stay written, because
                                         ' each entry is a separate request.
                                         WorkNum = 0

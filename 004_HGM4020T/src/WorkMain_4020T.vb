@@ -654,7 +654,7 @@ Module WorkMain_4020T
                         ' Only the low 16 bits of WriteJZData give the start register, and entry i
                         ' goes to start + i. A value of &H19000 writes entry 0 to &H9000 and entry
                         ' 2 to &H9002.
-                        If ReadWriteData(0, 6, (Common.ComCmd.WriteJZData And &HFFFF) + i, JZDataBuf(i), 0) = False Then
+                        If ReadWriteData(Common.ModAddr, 6, (Common.ComCmd.WriteJZData And &HFFFF) + i, JZDataBuf(i), 0) = False Then
                             WorkNum = 0
                             Common.ComCmd.WriteJZData = 0
                             ' Entries after the failing one are not written, and those before it
