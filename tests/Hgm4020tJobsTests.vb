@@ -150,6 +150,7 @@ Public Class Hgm4020tJobsTests
         Assert.Equal({Lan(4, ParaSet_4020T.ShutDown4_C, ParaSet_4020T.ShutDown4_TW, ParaSet_4020T.ShutDown4_E)}, Page.ListBox2.Items.Cast(Of String))
         Assert.Equal({Lan(1, ParaSet_4020T.Alarm1_C, ParaSet_4020T.Alarm1_TW, ParaSet_4020T.Alarm1_E)}, Page.ListBox4.Items.Cast(Of String))
         Assert.False(Page.ListBox1.Visible)
+        Assert.True(Page.Label45.Visible)
         Page.ListBox2.SelectedIndex = 0
         Click(Page.ListBox2)
         Assert.Equal(-1, Page.ListBox2.SelectedIndex)
@@ -162,6 +163,7 @@ Public Class Hgm4020tJobsTests
                          End Sub)
             WaitFor(Function() Page.Label9.Text = "- - -")
             Assert.False(Page.ListBox2.Visible)
+            Assert.False(Page.Label45.Visible)
             WaitFor(Function() Main.StatusLabel.Text.EndsWith(NorleNix.Common._AlarmType.断开.ToString()))
             Finish(Main)
         End Using

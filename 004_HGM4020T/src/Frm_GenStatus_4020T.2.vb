@@ -43,6 +43,7 @@ Partial Public Class Frm_GenStatus_4020T
             Label36.Visible = False
             Label30.Visible = False
             Label48.Visible = False
+            Label45.Visible = False
 
             Label1.Visible = False
             PictureBox30.Image = My.Resources.Green_Ulight
@@ -283,13 +284,12 @@ Partial Public Class Frm_GenStatus_4020T
         SetOutputPic(Define_4020T.RealTimeByteData(8), 3, PictureBox31)
         SetOutputPic(Define_4020T.RealTimeByteData(8), 4, PictureBox32)
 
-        ' Label45 is shown only for states 0 and 1. In state 1 the timer from register 41 is
-        ' always appended, even when it is 0, because the test is on the state rather than the
-        ' timer.
+        ' Label45 is shown only for states 0 and 1. The timer from register 41 is appended only
+        ' when it is non-zero.
         Select Case Define_4020T.RealTimeData(40)    'MainStatus
             Case 0, 1
                 Label45.Visible = True
-                If (Define_4020T.RealTimeData(40) = 0) Then
+                If (Define_4020T.RealTimeData(41) = 0) Then
                     Label45.Text = GetLanString(Define_4020T.RealTimeData(40), ParaSet_4020T.MainStatus_C, ParaSet_4020T.MainStatus_TW, ParaSet_4020T.MainStatus_E)
                 Else
                     Label45.Text = GetLanString(Define_4020T.RealTimeData(40), ParaSet_4020T.MainStatus_C, ParaSet_4020T.MainStatus_TW, ParaSet_4020T.MainStatus_E) & "   " & Define_4020T.RealTimeData(41) & "s"
