@@ -84,6 +84,33 @@ Public Class Hgm4020tTests
     End Sub
 
     <Fact>
+    Public Sub StoredIndexOutsideAComboShowsBlankAndIsKept()
+        Using Main As Frm_MDI = OpenMain()
+            Dim Load As HFC6100LT.BigConfig = HGM4020T.Define_4020T.BigConfig_1400
+            Dim Start As HFC6100LT.BigConfig = HGM4020T.Define_4020T.BigConfig_2200
+            Load.ConfigList(3).IndataValue = 50 : Load.ConfigList(10).IndataValue = 33
+            Start.ConfigList(7).IndataValue = 50 : Start.ConfigList(20).IndataValue = 12
+            ' The controls after the combo are still filled, and no message is shown.
+            Assert.Empty(Hgm4020tJobsTests.Answering(Nothing,
+                Sub()
+                    SelectNode(Main, "Load")
+                    Dim Loads = CType(NorleNix.Common.fr, HGM4020T.Frm_Loads_4020T)
+                    Assert.Equal(-1, Loads.ComboBox1.SelectedIndex)
+                    Assert.Equal(33, CInt(Loads.EditConfig_9.CValue))
+                    SelectNode(Main, "Auto Start2")
+                    Dim Detail = CType(NorleNix.Common.fr, HGM4020T.Frm_StartDetail_4020T)
+                    Assert.Equal(-1, Detail.ComboBox1.SelectedIndex)
+                    Assert.Equal(12, CInt(Detail.EditConfig_4.CValue))
+                    SelectNode(Main, "Timer")
+                End Sub))
+            ' Closing the pages keeps the stored values.
+            Assert.Equal({50, 33, 50, 12}, {CInt(Load.ConfigList(3).IndataValue), CInt(Load.ConfigList(10).IndataValue), CInt(Start.ConfigList(7).IndataValue), CInt(Start.ConfigList(20).IndataValue)})
+            Load.InitValue() : Start.InitValue()
+            Main.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveThenLoadKeepsAllThirteenBlocksAndOldFilesScaleConfig1400Words8And9()
         Using Main As Frm_MDI = OpenMain()
             ' A page that keeps no block, so the save and load toggles move no values.

@@ -93,11 +93,11 @@ Friend Module PageRows
         Return cb
     End Function
 
-    ''' <summary>Puts each row's word into it. A word outside a selection's items throws.</summary>
+    ''' <summary>Puts each row's word into it. A word outside a selection's items shows as blank, and is kept.</summary>
     Sub ShowWords(ByVal rows As List(Of Control))
         For Each c As Control In rows
             If TypeOf c Is ComboBox Then
-                CType(c, ComboBox).SelectedIndex = BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue
+                CType(c, ComboBox).SelectedIndex = If(BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue < CType(c, ComboBox).Items.Count, BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue, -1)
             Else
                 CType(c, UserControl.EditConfig_).CValue = BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue
             End If
@@ -108,7 +108,7 @@ Friend Module PageRows
     Sub KeepWords(ByVal rows As List(Of Control))
         For Each c As Control In rows
             If TypeOf c Is ComboBox Then
-                BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue = CType(c, ComboBox).SelectedIndex
+                If CType(c, ComboBox).SelectedIndex >= 0 Then BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue = CType(c, ComboBox).SelectedIndex
             Else
                 BigConfig_1000.ConfigList(CInt(c.Tag)).IndataValue = CType(c, UserControl.EditConfig_).CValue
             End If

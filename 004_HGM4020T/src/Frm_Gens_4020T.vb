@@ -29,7 +29,7 @@ Public Class Frm_Gens_4020T
 
     Private Sub ReadValue()
         Try
-            ComboBox1.SelectedIndex = Define_4020T.BigConfig_1300.ConfigList(0).IndataValue
+            ComboBox1.SelectedIndex = If(Define_4020T.BigConfig_1300.ConfigList(0).IndataValue < ComboBox1.Items.Count, Define_4020T.BigConfig_1300.ConfigList(0).IndataValue, -1)
             For i As Integer = 0 To EditConfigs.Length - 1
                 EditConfigs(i).CValue = Define_4020T.BigConfig_1300.ConfigList(i + 1).IndataValue
             Next
@@ -40,7 +40,7 @@ Public Class Frm_Gens_4020T
 
     Private Sub WriteValue()
         Try
-            Define_4020T.BigConfig_1300.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then Define_4020T.BigConfig_1300.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
             For i As Integer = 0 To EditConfigs.Length - 1
                 Define_4020T.BigConfig_1300.ConfigList(i + 1).IndataValue = EditConfigs(i).CValue
             Next

@@ -37,8 +37,8 @@ Public Class Frm_Input_4020T
         Try
             With Define_4020T.BigConfig_1800.ConfigList
                 For i As Integer = 0 To EditConfigs.Length - 1
-                    ComboBoxes(2 * i).SelectedIndex = .Item(3 * i).IndataValue
-                    ComboBoxes(2 * i + 1).SelectedIndex = .Item(3 * i + 1).IndataValue
+                    ComboBoxes(2 * i).SelectedIndex = If(.Item(3 * i).IndataValue < ComboBoxes(2 * i).Items.Count, .Item(3 * i).IndataValue, -1)
+                    ComboBoxes(2 * i + 1).SelectedIndex = If(.Item(3 * i + 1).IndataValue < ComboBoxes(2 * i + 1).Items.Count, .Item(3 * i + 1).IndataValue, -1)
                     EditConfigs(i).CValue = .Item(3 * i + 2).IndataValue
                 Next
             End With
@@ -51,8 +51,8 @@ Public Class Frm_Input_4020T
         Try
             With Define_4020T.BigConfig_1800.ConfigList
                 For i As Integer = 0 To EditConfigs.Length - 1
-                    .Item(3 * i).IndataValue = ComboBoxes(2 * i).SelectedIndex
-                    .Item(3 * i + 1).IndataValue = ComboBoxes(2 * i + 1).SelectedIndex
+                    If ComboBoxes(2 * i).SelectedIndex >= 0 Then .Item(3 * i).IndataValue = ComboBoxes(2 * i).SelectedIndex
+                    If ComboBoxes(2 * i + 1).SelectedIndex >= 0 Then .Item(3 * i + 1).IndataValue = ComboBoxes(2 * i + 1).SelectedIndex
                     .Item(3 * i + 2).IndataValue = EditConfigs(i).CValue
                 Next
             End With

@@ -19,8 +19,8 @@ Public Class Frm_Loads_4020T
     End Sub
 
     Private Sub Frm_Mains_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The combos are filled before ReadValue, because an empty combo cannot accept the stored
-        ' SelectedIndex.
+        ' The combos are filled before ReadValue, because an empty combo shows every stored
+        ' SelectedIndex as blank.
         Common_4020T.AddComboItem(ComboBox1, ParaSet_4020T.Load_Action_C, ParaSet_4020T.Load_Action_TW, ParaSet_4020T.Load_Action_E)
         Common_4020T.AddComboItem(ComboBox3, ParaSet_4020T.DelayType_C, ParaSet_4020T.DelayType_TW, ParaSet_4020T.DelayType_E)
         Common_4020T.AddComboItem(ComboBox2, ParaSet_4020T.Load_Action_C, ParaSet_4020T.Load_Action_TW, ParaSet_4020T.Load_Action_E)
@@ -35,14 +35,14 @@ Public Class Frm_Loads_4020T
             With Define_4020T.BigConfig_1400.ConfigList
                 EditConfig_3.CValue = .Item(0).IndataValue
                 EditConfig_4.CValue = .Item(1).IndataValue
-                ' An index outside the combo's items throws, and the Catch then skips every
-                ' assignment below. Setting it also raises SelectedIndexChanged.
-                ComboBox1.SelectedIndex = .Item(3).IndataValue
+                ' An index outside the combo's items shows as blank (-1), and WriteValue keeps the
+                ' stored index. Setting it also raises SelectedIndexChanged.
+                ComboBox1.SelectedIndex = If(.Item(3).IndataValue < ComboBox1.Items.Count, .Item(3).IndataValue, -1)
                 EditConfig_5.CValue = .Item(2).IndataValue
-                ComboBox3.SelectedIndex = .Item(5).IndataValue
+                ComboBox3.SelectedIndex = If(.Item(5).IndataValue < ComboBox3.Items.Count, .Item(5).IndataValue, -1)
                 EditConfig_7.CValue = .Item(6).IndataValue
                 EditConfig_6.CValue = .Item(4).IndataValue
-                ComboBox2.SelectedIndex = .Item(7).IndataValue
+                ComboBox2.SelectedIndex = If(.Item(7).IndataValue < ComboBox2.Items.Count, .Item(7).IndataValue, -1)
                 EditConfig_2.CValue = .Item(8).IndataValue
                 EditConfig_1.CValue = .Item(9).IndataValue
                 EditConfig_9.CValue = .Item(10).IndataValue
@@ -58,12 +58,12 @@ Public Class Frm_Loads_4020T
             With Define_4020T.BigConfig_1400.ConfigList
                 .Item(0).IndataValue = EditConfig_3.CValue
                 .Item(1).IndataValue = EditConfig_4.CValue
-                .Item(3).IndataValue = ComboBox1.SelectedIndex
+                If ComboBox1.SelectedIndex >= 0 Then .Item(3).IndataValue = ComboBox1.SelectedIndex
                 .Item(2).IndataValue = EditConfig_5.CValue
-                .Item(5).IndataValue = ComboBox3.SelectedIndex
+                If ComboBox3.SelectedIndex >= 0 Then .Item(5).IndataValue = ComboBox3.SelectedIndex
                 .Item(6).IndataValue = EditConfig_7.CValue
                 .Item(4).IndataValue = EditConfig_6.CValue
-                .Item(7).IndataValue = ComboBox2.SelectedIndex
+                If ComboBox2.SelectedIndex >= 0 Then .Item(7).IndataValue = ComboBox2.SelectedIndex
                 .Item(8).IndataValue = EditConfig_2.CValue
                 .Item(9).IndataValue = EditConfig_1.CValue
                 .Item(10).IndataValue = EditConfig_9.CValue

@@ -21,7 +21,7 @@ Public Class Frm_Mains_4020T
     End Sub
 
     Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The items must exist before ReadValue sets SelectedIndex, or that assignment fails.
+        ' The items must exist before ReadValue sets SelectedIndex, or it shows as blank.
         Call Common_4020T.AddComboItem(ComboBox1, ParaSet_4020T.MainsType_C, ParaSet_4020T.MainsType_TW, ParaSet_4020T.MainsType_E)
         Call Linguister()
         Call ReadValue()
@@ -33,9 +33,9 @@ Public Class Frm_Mains_4020T
     ''' </summary>
     Private Sub ReadValue()
         Try
-            ' A stored value outside the combo's item range throws here, so the rest of the fields
-            ' are not loaded and only the message is shown.
-            ComboBox1.SelectedIndex = Define_4020T.BigConfig_1000.ConfigList(0).IndataValue
+            ' A stored value outside the combo's item range shows as blank (-1), and WriteValue
+            ' keeps the stored value.
+            ComboBox1.SelectedIndex = If(Define_4020T.BigConfig_1000.ConfigList(0).IndataValue < ComboBox1.Items.Count, Define_4020T.BigConfig_1000.ConfigList(0).IndataValue, -1)
             EditConfig_1.CValue = Define_4020T.BigConfig_1000.ConfigList(1).IndataValue
             EditConfig_2.CValue = Define_4020T.BigConfig_1000.ConfigList(2).IndataValue
             EditConfig_3.CValue = Define_4020T.BigConfig_1000.ConfigList(3).IndataValue
@@ -56,7 +56,7 @@ Public Class Frm_Mains_4020T
     Private Sub WriteValue()
         Try
             Dim Temp As UShort
-            Define_4020T.BigConfig_1000.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then Define_4020T.BigConfig_1000.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
             Define_4020T.BigConfig_1000.ConfigList(1).IndataValue = EditConfig_1.CValue
             Define_4020T.BigConfig_1000.ConfigList(2).IndataValue = EditConfig_2.CValue
             Define_4020T.BigConfig_1000.ConfigList(3).IndataValue = EditConfig_3.CValue

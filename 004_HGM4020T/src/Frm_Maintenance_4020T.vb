@@ -35,7 +35,7 @@ Public Class Frm_Maintenance_4020T
             With Define_4020T.BigConfig_2100.ConfigList
                 EditConfigs(0).CValue = .Item(7).IndataValue
                 EditConfigs(1).CValue = .Item(8).IndataValue
-                ComboBox1.SelectedIndex = .Item(9).IndataValue
+                ComboBox1.SelectedIndex = If(.Item(9).IndataValue < ComboBox1.Items.Count, .Item(9).IndataValue, -1)
                 DateTimePicker1.Value = DateSerial(2000 + .Item(10).IndataValue, .Item(11).IndataValue, .Item(12).IndataValue)
                 EditConfigs(2).CValue = .Item(13).IndataValue
             End With
@@ -49,7 +49,7 @@ Public Class Frm_Maintenance_4020T
             With Define_4020T.BigConfig_2100.ConfigList
                 .Item(7).IndataValue = EditConfigs(0).CValue
                 .Item(8).IndataValue = EditConfigs(1).CValue
-                .Item(9).IndataValue = ComboBox1.SelectedIndex
+                If ComboBox1.SelectedIndex >= 0 Then .Item(9).IndataValue = ComboBox1.SelectedIndex
                 .Item(10).IndataValue = DateTimePicker1.Value.Year - 2000
                 .Item(11).IndataValue = DateTimePicker1.Value.Month
                 .Item(12).IndataValue = DateTimePicker1.Value.Day

@@ -35,11 +35,11 @@ Public Class Frm_Module_4020T
     Private Sub ReadValue()
         Try
             CheckBox1.Checked = IFWriteContrPassword
-            ' SelectedIndex is the stored value itself. A value outside the item list throws, and
-            ' every field after it keeps its old content.
-            ComboBox1.SelectedIndex = BigConfig_2000.ConfigList(0).IndataValue
-            ComboBox2.SelectedIndex = BigConfig_2000.ConfigList(2).IndataValue
-            ComboBox3.SelectedIndex = BigConfig_2000.ConfigList(6).IndataValue
+            ' SelectedIndex is the stored value itself. A value outside the item list shows as
+            ' blank (-1), and WriteValue keeps the stored value.
+            ComboBox1.SelectedIndex = If(BigConfig_2000.ConfigList(0).IndataValue < ComboBox1.Items.Count, BigConfig_2000.ConfigList(0).IndataValue, -1)
+            ComboBox2.SelectedIndex = If(BigConfig_2000.ConfigList(2).IndataValue < ComboBox2.Items.Count, BigConfig_2000.ConfigList(2).IndataValue, -1)
+            ComboBox3.SelectedIndex = If(BigConfig_2000.ConfigList(6).IndataValue < ComboBox3.Items.Count, BigConfig_2000.ConfigList(6).IndataValue, -1)
 
             EditConfig_1.CValue = BigConfig_2000.ConfigList(1).IndataValue
             ' The value is zero-padded to four digits, so 42 shows as "0042". WriteValue reads it
@@ -58,9 +58,9 @@ Public Class Frm_Module_4020T
 
     Private Sub WriteValue()
         Try
-            BigConfig_2000.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
-            BigConfig_2000.ConfigList(6).IndataValue = ComboBox3.SelectedIndex
-            BigConfig_2000.ConfigList(2).IndataValue = ComboBox2.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then BigConfig_2000.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox3.SelectedIndex >= 0 Then BigConfig_2000.ConfigList(6).IndataValue = ComboBox3.SelectedIndex
+            If ComboBox2.SelectedIndex >= 0 Then BigConfig_2000.ConfigList(2).IndataValue = ComboBox2.SelectedIndex
             BigConfig_2000.ConfigList(1).IndataValue = EditConfig_1.CValue
 
             ' Val reads only the leading digits, so an empty box stores 0.

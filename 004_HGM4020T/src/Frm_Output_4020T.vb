@@ -29,7 +29,7 @@ Public Class Frm_Output_4020T
     Private Sub ReadValue()
         Try
             For i As Integer = 0 To ComboBoxes.Length - 1
-                ComboBoxes(i).SelectedIndex = Define_4020T.BigConfig_1900.ConfigList(i).IndataValue
+                ComboBoxes(i).SelectedIndex = If(Define_4020T.BigConfig_1900.ConfigList(i).IndataValue < ComboBoxes(i).Items.Count, Define_4020T.BigConfig_1900.ConfigList(i).IndataValue, -1)
             Next
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -39,7 +39,7 @@ Public Class Frm_Output_4020T
     Private Sub WriteValue()
         Try
             For i As Integer = 0 To ComboBoxes.Length - 1
-                Define_4020T.BigConfig_1900.ConfigList(i).IndataValue = ComboBoxes(i).SelectedIndex
+                If ComboBoxes(i).SelectedIndex >= 0 Then Define_4020T.BigConfig_1900.ConfigList(i).IndataValue = ComboBoxes(i).SelectedIndex
             Next
         Catch ex As Exception
             MsgBox(Me.Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")

@@ -41,7 +41,7 @@ Public Class Frm_Sensor2_4020T
         Try
             Dim s As String = ""
             With Define_4020T.BigConfig_1600.ConfigList
-                ComboBox1.SelectedIndex = .Item(83).IndataValue
+                ComboBox1.SelectedIndex = If(.Item(83).IndataValue < ComboBox1.Items.Count, .Item(83).IndataValue, -1)
                 For i As Integer = 0 To EditConfigs.Length - 1
                     EditConfigs(i).CValue = .Item(Words(i)).IndataValue
                 Next
@@ -59,7 +59,7 @@ Public Class Frm_Sensor2_4020T
         Try
             Dim s As String = TextBox1.Text.PadRight(20)
             With Define_4020T.BigConfig_1600.ConfigList
-                .Item(83).IndataValue = ComboBox1.SelectedIndex
+                If ComboBox1.SelectedIndex >= 0 Then .Item(83).IndataValue = ComboBox1.SelectedIndex
                 For i As Integer = 0 To EditConfigs.Length - 1
                     .Item(Words(i)).IndataValue = EditConfigs(i).CValue
                 Next

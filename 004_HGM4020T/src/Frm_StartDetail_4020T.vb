@@ -25,15 +25,14 @@ Public Class Frm_StartDetail_4020T
     End Sub
 
     Private Sub Frm_StartDetail_4020T_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The combos must be filled before ReadValue runs, because assigning SelectedIndex to an
-        ' empty combo throws.
+        ' The combos must be filled before ReadValue runs, because an empty combo shows every
+        ' stored SelectedIndex as blank.
         Common_4020T.AddComboItem(ComboBox1, ParaSet_4020T.DaiZai_C, ParaSet_4020T.DaiZai_TW, ParaSet_4020T.DaiZai_E)
         Common_4020T.AddComboItem(ComboBox2, ParaSet_4020T.Cycle_C, ParaSet_4020T.Cycle_TW, ParaSet_4020T.Cycle_E)
         Common_4020T.AddComboItem(ComboBox4, ParaSet_4020T.PileStartStopCondition_C, ParaSet_4020T.PileStartStopCondition_TW, ParaSet_4020T.PileStartStopCondition_E)
 
         ' The hour and minute items start at 0 and are added in order, so a SelectedIndex is the
-        ' hour or minute itself. With any other language these combos stay empty, and ReadValue
-        ' ends in its error message.
+        ' hour or minute itself. With any other language these combos stay empty and show blank.
         If Common.Language = Common._Language.简体中文 Then
             ComboBox5.BeginUpdate()
             For i As Integer = 0 To 23
@@ -155,25 +154,25 @@ Public Class Frm_StartDetail_4020T
             EditConfig_2.CValue = Define_4020T.BigConfig_2200.ConfigList(5).IndataValue
             ' Only a stored value of exactly 1 checks the box. Any other value clears it.
             CheckBox1.Checked = IIf(Define_4020T.BigConfig_2200.ConfigList(6).IndataValue = 1, True, False)
-            ComboBox1.SelectedIndex = Define_4020T.BigConfig_2200.ConfigList(7).IndataValue
-            ComboBox2.SelectedIndex = Define_4020T.BigConfig_2200.ConfigList(8).IndataValue
+            ComboBox1.SelectedIndex = If(Define_4020T.BigConfig_2200.ConfigList(7).IndataValue < ComboBox1.Items.Count, Define_4020T.BigConfig_2200.ConfigList(7).IndataValue, -1)
+            ComboBox2.SelectedIndex = If(Define_4020T.BigConfig_2200.ConfigList(8).IndataValue < ComboBox2.Items.Count, Define_4020T.BigConfig_2200.ConfigList(8).IndataValue, -1)
             ' ComboBox2 has to be set before ComboBox3. Setting it runs
             ' ComboBox2_SelectedIndexChanged, which refills ComboBox3 and resets it to index 0. In
             ' week mode (index 1), entry 10 holds a zero-based index. In the other modes, entry 9
             ' holds a one-based day, so a stored 1 selects index 0.
             If (ComboBox2.SelectedIndex = 1) Then
-                ComboBox3.SelectedIndex = Define_4020T.BigConfig_2200.ConfigList(10).IndataValue
+                ComboBox3.SelectedIndex = If(Define_4020T.BigConfig_2200.ConfigList(10).IndataValue < ComboBox3.Items.Count, Define_4020T.BigConfig_2200.ConfigList(10).IndataValue, -1)
             Else
-                ComboBox3.SelectedIndex = Define_4020T.BigConfig_2200.ConfigList(9).IndataValue - 1
+                ComboBox3.SelectedIndex = If(Define_4020T.BigConfig_2200.ConfigList(9).IndataValue - 1 < ComboBox3.Items.Count, Define_4020T.BigConfig_2200.ConfigList(9).IndataValue - 1, -1)
             End If
-            ComboBox5.SelectedIndex = Define_4020T.BigConfig_2200.ConfigList(11).IndataValue
-            ComboBox6.SelectedIndex = Define_4020T.BigConfig_2200.ConfigList(12).IndataValue
+            ComboBox5.SelectedIndex = If(Define_4020T.BigConfig_2200.ConfigList(11).IndataValue < ComboBox5.Items.Count, Define_4020T.BigConfig_2200.ConfigList(11).IndataValue, -1)
+            ComboBox6.SelectedIndex = If(Define_4020T.BigConfig_2200.ConfigList(12).IndataValue < ComboBox6.Items.Count, Define_4020T.BigConfig_2200.ConfigList(12).IndataValue, -1)
             EditConfig_3.CValue = Define_4020T.BigConfig_2200.ConfigList(13).IndataValue
 
             ' Entries 3 and 4 of BigConfig_2300 sit in a different table from the BigConfig_2200
             ' entries around them. The indexes in this method and in WriteValue have to stay
             ' paired.
-            ComboBox4.SelectedIndex = Define_4020T.BigConfig_2300.ConfigList(3).IndataValue
+            ComboBox4.SelectedIndex = If(Define_4020T.BigConfig_2300.ConfigList(3).IndataValue < ComboBox4.Items.Count, Define_4020T.BigConfig_2300.ConfigList(3).IndataValue, -1)
             ' The voltage editors use scale 10 with one decimal place, so these entries count
             ' tenths of a volt: 580 is shown as 58.0 V.
             EditConfig_8.CValue = Define_4020T.BigConfig_2200.ConfigList(14).IndataValue
@@ -186,33 +185,32 @@ Public Class Frm_StartDetail_4020T
             EditConfig_5.CValue = Define_4020T.BigConfig_2200.ConfigList(19).IndataValue
             EditConfig_4.CValue = Define_4020T.BigConfig_2200.ConfigList(20).IndataValue
         Catch ex As Exception
-            ' The first out-of-range index throws here. The controls after it keep their previous
-            ' values, and the user only sees this message.
+            ' An out-of-range combo index shows as blank (-1) and does not throw.
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
     ''' <summary>
-    ''' There is no Try here. A combo with nothing selected has SelectedIndex -1, and that value is
-    ''' written unchanged. Entry 9 gets -1 + 1 = 0.
+    ''' There is no Try here. A combo with nothing selected has SelectedIndex -1, and its entry keeps
+    ''' the stored value.
     ''' </summary>
     Private Sub WriteValue()
         Define_4020T.BigConfig_2200.ConfigList(4).IndataValue = EditConfig_1.CValue
         Define_4020T.BigConfig_2200.ConfigList(5).IndataValue = EditConfig_2.CValue
         Define_4020T.BigConfig_2200.ConfigList(6).IndataValue = IIf(CheckBox1.Checked = True, 1, 0)
-        Define_4020T.BigConfig_2200.ConfigList(7).IndataValue = ComboBox1.SelectedIndex
-        Define_4020T.BigConfig_2200.ConfigList(8).IndataValue = ComboBox2.SelectedIndex
+        If ComboBox1.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(7).IndataValue = ComboBox1.SelectedIndex
+        If ComboBox2.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(8).IndataValue = ComboBox2.SelectedIndex
         ' Only one of entries 9 and 10 is written on each save. The other one keeps its earlier
         ' value. Mode 2 hides the day row but still writes entry 9 from ComboBox3.
         If (ComboBox2.SelectedIndex = 1) Then
-            Define_4020T.BigConfig_2200.ConfigList(10).IndataValue = ComboBox3.SelectedIndex
+            If ComboBox3.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(10).IndataValue = ComboBox3.SelectedIndex
         Else
-            Define_4020T.BigConfig_2200.ConfigList(9).IndataValue = ComboBox3.SelectedIndex + 1
+            If ComboBox3.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(9).IndataValue = ComboBox3.SelectedIndex + 1
         End If
-        Define_4020T.BigConfig_2200.ConfigList(11).IndataValue = ComboBox5.SelectedIndex
-        Define_4020T.BigConfig_2200.ConfigList(12).IndataValue = ComboBox6.SelectedIndex
+        If ComboBox5.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(11).IndataValue = ComboBox5.SelectedIndex
+        If ComboBox6.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(12).IndataValue = ComboBox6.SelectedIndex
         Define_4020T.BigConfig_2200.ConfigList(13).IndataValue = EditConfig_3.CVALUE
 
-        Define_4020T.BigConfig_2300.ConfigList(3).IndataValue = ComboBox4.SelectedIndex
+        If ComboBox4.SelectedIndex >= 0 Then Define_4020T.BigConfig_2300.ConfigList(3).IndataValue = ComboBox4.SelectedIndex
         Define_4020T.BigConfig_2200.ConfigList(14).IndataValue = EditConfig_8.CValue
         Define_4020T.BigConfig_2200.ConfigList(15).IndataValue = EditConfig_6.CValue
         Define_4020T.BigConfig_2200.ConfigList(16).IndataValue = EditConfig_7.CValue

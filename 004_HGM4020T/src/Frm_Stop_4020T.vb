@@ -30,11 +30,11 @@ Public Class Frm_Stop_4020T
             With Define_4020T.BigConfig_2100.ConfigList
                 CheckBox1.Checked = (.Item(0).IndataValue = 1)
                 ' Setting ComboBox1 refills ComboBox2, so it comes first.
-                ComboBox1.SelectedIndex = .Item(1).IndataValue
+                ComboBox1.SelectedIndex = If(.Item(1).IndataValue < ComboBox1.Items.Count, .Item(1).IndataValue, -1)
                 If ComboBox1.SelectedIndex = 1 Then
-                    ComboBox2.SelectedIndex = .Item(3).IndataValue
+                    ComboBox2.SelectedIndex = If(.Item(3).IndataValue < ComboBox2.Items.Count, .Item(3).IndataValue, -1)
                 Else
-                    ComboBox2.SelectedIndex = .Item(2).IndataValue - 1
+                    ComboBox2.SelectedIndex = If(.Item(2).IndataValue - 1 < ComboBox2.Items.Count, .Item(2).IndataValue - 1, -1)
                 End If
                 For i As Integer = 0 To 2
                     EditConfigs(i).CValue = .Item(4 + i).IndataValue
@@ -49,11 +49,11 @@ Public Class Frm_Stop_4020T
         Try
             With Define_4020T.BigConfig_2100.ConfigList
                 .Item(0).IndataValue = IIf(CheckBox1.Checked, 1, 0)
-                .Item(1).IndataValue = ComboBox1.SelectedIndex
+                If ComboBox1.SelectedIndex >= 0 Then .Item(1).IndataValue = ComboBox1.SelectedIndex
                 If ComboBox1.SelectedIndex = 1 Then
-                    .Item(3).IndataValue = ComboBox2.SelectedIndex
+                    If ComboBox2.SelectedIndex >= 0 Then .Item(3).IndataValue = ComboBox2.SelectedIndex
                 Else
-                    .Item(2).IndataValue = ComboBox2.SelectedIndex + 1
+                    If ComboBox2.SelectedIndex >= 0 Then .Item(2).IndataValue = ComboBox2.SelectedIndex + 1
                 End If
                 For i As Integer = 0 To 2
                     .Item(4 + i).IndataValue = EditConfigs(i).CValue
