@@ -2,7 +2,7 @@
 """Stand-in for the controller device (an HGM4020T or HFC6100LT module), for running and
 testing the program on a machine without the real hardware. It is written from what the
 program's own code sends and expects (002_FormMain/src/Common.vb ReadWriteData/ReadMoudleInfo,
-001_NorleNix/src/ModbusTCP.cs), not from any vendor document.
+NorleNix/ModbusTCP.cs), not from any vendor document.
 
 It keeps memory (holding registers, input registers, coils) and answers Modbus functions
 1, 3, 4, 5, 6 from it; writes change it. Three transports serve the same memory:
