@@ -4,7 +4,6 @@ using System.Diagnostics;
 using System.IO;
 using System.Net;
 using System.Net.Sockets;
-using System.Threading;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
  namespace NorleNix
@@ -12,15 +11,13 @@ using Microsoft.VisualBasic.CompilerServices;
 
 	/// <summary>
 	/// Modbus TCP client over one socket. Connect is asynchronous and reports results through
-	/// OnRetrunInfo; the read and write paths share write_data and the reply layout fields, so only
+	/// OnReturnInfo; the read and write paths share write_data and the reply layout fields, so only
 	/// one request may be outstanding at a time.
 	/// </summary>
 	public class ModbusTCP
 	{
-		 // Nested Types
 		public enum InfoNum
 		{
-			// Fields
 			Ok_Connect,
 			Err_IP,
 			Err_ConTimeout,
@@ -33,25 +30,13 @@ using Microsoft.VisualBasic.CompilerServices;
 		/// Callback arguments are a request id, a function code (255 when none applies) and an
 		/// error number that matches the InfoNum ordinal, such as 3 for Err_ConErr.
 		/// </summary>
-		public delegate void RetrunInfo(ushort id, byte funNum, byte ErrorNum);
+		public delegate void ReturnInfo(ushort id, byte funNum, byte ErrorNum);
 
-		public event RetrunInfo OnRetrunInfo {
-			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			add { 
-				OnRetrunInfoEvent = (RetrunInfo) System.Delegate.Combine(OnRetrunInfoEvent, value);
-			}
-			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-			remove { 
-				OnRetrunInfoEvent = (RetrunInfo) System.Delegate.Remove(OnRetrunInfoEvent, value);
-			}
-		}
+		public event ReturnInfo OnReturnInfo;
 	
-		 // Methods
 		public ModbusTCP(string ip, ushort port)
 		{
 			this._connected = false;
-			// Overwritten by the port argument below, so 502 never reaches the socket.
-			this._port = 502;
 			this.tcpSyncClBuffer = new byte[257];
 			this.ReadByteLen = 2;
 			this.StartByte = 9;
@@ -68,12 +53,11 @@ using Microsoft.VisualBasic.CompilerServices;
 			bool result = false;
 			try
 			{
-				System.Net.IPAddress ipaddress = null;
+				System.Net.IPAddress ipaddress;
 				if (!System.Net.IPAddress.TryParse(this._ip, out ipaddress))
 				{
-					// Error 1 corresponds to Err_IP. Only dotted IP text is accepted and host
-					// names are rejected.
-					this.CallReturnInfo((ushort)255, (byte)255, (byte)1);
+					// Only dotted IP text is accepted and host names are rejected.
+					this.CallReturnInfo(255, 255, (byte)InfoNum.Err_IP);
 					return false;
 				}
 
@@ -85,11 +69,11 @@ using Microsoft.VisualBasic.CompilerServices;
 
 				// Timeouts come from the static _timeout, so a change through Timeout affects
 				// every later connect in the process.
-				this.tcpAsyCl.SetSocketOption(System.Net.Sockets.SocketOptionLevel.Socket, System.Net.Sockets.SocketOptionName.SendTimeout, ((int)ModbusTCP._timeout));
+				this.tcpAsyCl.SetSocketOption(System.Net.Sockets.SocketOptionLevel.Socket, System.Net.Sockets.SocketOptionName.SendTimeout, ModbusTCP._timeout);
 
-				this.tcpAsyCl.SetSocketOption(System.Net.Sockets.SocketOptionLevel.Socket, System.Net.Sockets.SocketOptionName.ReceiveTimeout, ((int)ModbusTCP._timeout));
+				this.tcpAsyCl.SetSocketOption(System.Net.Sockets.SocketOptionLevel.Socket, System.Net.Sockets.SocketOptionName.ReceiveTimeout, ModbusTCP._timeout);
 
-				System.Net.IPEndPoint ipendPoint = new System.Net.IPEndPoint(ipaddress, ((int)this._port));
+				System.Net.IPEndPoint ipendPoint = new System.Net.IPEndPoint(ipaddress, this._port);
 				this.AsynConnecting = true;
 				this.tcpAsyCl.BeginConnect(ipendPoint, new System.AsyncCallback(this.ConnectCallback), this.tcpAsyCl);
 
@@ -112,14 +96,14 @@ using Microsoft.VisualBasic.CompilerServices;
 			System.Net.Sockets.Socket socket = (System.Net.Sockets.Socket)ar.AsyncState;
 			if (socket.Connected)
 			{
-				this.CallReturnInfo((ushort)255, (byte)255, (byte)0);
+				this.CallReturnInfo(255, 255, (byte)InfoNum.Ok_Connect);
 				// EndConnect has to be called to finish the async operation; on failure it throws,
 				// which is why the else branch swallows the exception.
 				socket.EndConnect(ar);
 			}
 			else
 			{
-				this.CallReturnInfo((ushort)1, (byte)255, (byte)3);
+				this.CallReturnInfo(1, 255, (byte)InfoNum.Err_ConErr);
 				try
 				{
 					if (socket != null)
@@ -135,10 +119,10 @@ using Microsoft.VisualBasic.CompilerServices;
 	
 		protected virtual void CallReturnInfo(ushort id, byte funNum, byte InfoNum)
 		{
-			RetrunInfo onRetrunInfoEvent = OnRetrunInfoEvent;
-			if (onRetrunInfoEvent != null)
+			ReturnInfo onReturnInfo = OnReturnInfo;
+			if (onReturnInfo != null)
 			{
-				onRetrunInfoEvent((ushort)id, (byte)funNum, (byte)InfoNum);
+				onReturnInfo(id, funNum, InfoNum);
 			}
 		}
 	
@@ -154,7 +138,7 @@ using Microsoft.VisualBasic.CompilerServices;
 			header[4] = 0;
 			header[5] = 6;
 			header[6] = 0;
-			header[7] = (byte)(FunNum);
+			header[7] = FunNum;
 			header[8] = (byte)(startAddress >> 8);
 			header[9] = (byte)(startAddress & 255);
 			header[10] = (byte)(length >> 8);
@@ -178,14 +162,14 @@ using Microsoft.VisualBasic.CompilerServices;
 				catch (System.Exception)
 				{
 					result = false;
-					this.CallReturnInfo((ushort)FunNum, (byte)FunNum, (byte)4);
+					this.CallReturnInfo(FunNum, FunNum, (byte)InfoNum.Err_SendFail);
 				}
 			}
 			else
 			{
 				this._connected = false;
 				result = false;
-				this.CallReturnInfo((ushort)2, (byte)FunNum, (byte)3);
+				this.CallReturnInfo(2, FunNum, (byte)InfoNum.Err_ConErr);
 			}
 			return result;
 		}
@@ -228,7 +212,7 @@ using Microsoft.VisualBasic.CompilerServices;
 			{
 				try
 				{
-					this.tcpSyncClBuffer = new byte[(int)(this.ReadByteLen - 1 + 1)];
+					this.tcpSyncClBuffer = new byte[this.ReadByteLen];
 					// A single Receive can return fewer bytes than requested, so it is repeated until
 					// the whole reply has arrived; a closed link ends in the catch below.
 					int received = 0;
@@ -241,14 +225,14 @@ using Microsoft.VisualBasic.CompilerServices;
 						}
 						received += count;
 					}
-					inData = new byte[(int)(this.DataByteLen - 1 + 1)];
-					System.Array.Copy(this.tcpSyncClBuffer, (int)this.StartByte, inData, 0, inData.Length);
+					inData = new byte[this.DataByteLen];
+					System.Array.Copy(this.tcpSyncClBuffer, this.StartByte, inData, 0, inData.Length);
 					result = true;
 				}
 				catch (System.Exception)
 				{
 					result = false;
-					this.CallReturnInfo((ushort)this.write_data[7], (byte)this.write_data[7], (byte)5);
+					this.CallReturnInfo(this.write_data[7], this.write_data[7], (byte)InfoNum.Err_ReadFail);
 
 				}
 			}
@@ -256,7 +240,7 @@ using Microsoft.VisualBasic.CompilerServices;
 			{
 				this._connected = false;
 				result = false;
-				this.CallReturnInfo((ushort)33, (byte)this.write_data[7], (byte)3);
+				this.CallReturnInfo(33, this.write_data[7], (byte)InfoNum.Err_ConErr);
 			}
 			return result;
 		}
@@ -274,14 +258,12 @@ using Microsoft.VisualBasic.CompilerServices;
 				this.write_data = this.CreateReadHeader(FunNum, startAddress, length, FunNum);
 				try
 				{
-					startAddr = 0;
 					// startAddr and regCount are rebuilt from the header only so the debug line
 					// can print them.
-					startAddr = (uint)((ulong)this.write_data[8]);
+					startAddr = this.write_data[8];
 					startAddr <<= 8;
 					startAddr = checked(startAddr + this.write_data[9]);
-					regCount = 0;
-					regCount = (uint)((ulong)this.write_data[10]);
+					regCount = this.write_data[10];
 					regCount <<= 8;
 					regCount = checked(regCount + this.write_data[11]);
 					// Drains stale bytes left from an earlier late or partial reply, so the reply
@@ -289,7 +271,7 @@ using Microsoft.VisualBasic.CompilerServices;
 					while (this.tcpAsyCl.Available > 0)
 					{
 						available = this.tcpAsyCl.Available;
-						discarded = new byte[(int)(available - 1 + 1)];
+						discarded = new byte[available];
 						this.tcpAsyCl.Receive(discarded);
 						Debug.Print(Strings.Format(DateAndTime.Now, "yyyy-MM-dd HH:mm:ss.fff") + "TCP清缓存 Availableint " + Conversions.ToString(available) + " 被清除数据为" + SharedFun.ByteArray2HexString(discarded));
 					}
@@ -300,9 +282,9 @@ using Microsoft.VisualBasic.CompilerServices;
 					{
 					case -2:
 						// Function 1: one bit per coil, ceil(n/8) data bytes.
-						this.ReadByteLen = checked((byte)((this.write_data[11] + 7) / 8 + 9));
+						this.ReadByteLen = checked((ushort)((this.write_data[11] + 7) / 8 + 9));
 						this.StartByte = 9;
-						this.DataByteLen = checked((byte)((this.write_data[11] + 7) / 8));
+						this.DataByteLen = checked((ushort)((this.write_data[11] + 7) / 8));
 						break;
 					case 0:
 						this.ReadByteLen = checked((ushort)(this.write_data[11] * 2 + 9));
@@ -328,9 +310,9 @@ using Microsoft.VisualBasic.CompilerServices;
 					
 					// The buffer is zeroed so OnReceive can detect a reply that never filled the
 					// header, where bytes 0 to 5 are all zero.
-					this.tcpSyncClBuffer = new byte[(int)(this.ReadByteLen - 1 + 1)];
+					this.tcpSyncClBuffer = new byte[this.ReadByteLen];
 					i = 0;
-					while (i <= (int)(this.ReadByteLen - 1))
+					while (i <= this.ReadByteLen - 1)
 					{
 						this.tcpSyncClBuffer[i] = 0;
 						i = checked(i + 1);
@@ -353,7 +335,7 @@ using Microsoft.VisualBasic.CompilerServices;
 					}
 					else
 					{
-						this.CallReturnInfo((ushort)255, (byte)FunNum, (byte)4);
+						this.CallReturnInfo(255, FunNum, (byte)InfoNum.Err_SendFail);
 					}
 				}
 			}
@@ -371,7 +353,7 @@ using Microsoft.VisualBasic.CompilerServices;
 			}
 			if (!result.IsCompleted | sent == 0)
 			{
-				this.CallReturnInfo((ushort)255, (byte)255, (byte)4);
+				this.CallReturnInfo(255, 255, (byte)InfoNum.Err_SendFail);
 			}
 		}
 	
@@ -398,14 +380,14 @@ using Microsoft.VisualBasic.CompilerServices;
 			if (!result.IsCompleted | received == 0)
 			{
 				this.ReadSuccess = false;
-				this.CallReturnInfo((ushort)255, (byte)255, (byte)5);
+				this.CallReturnInfo(255, 255, (byte)InfoNum.Err_ReadFail);
 			}
 			else
 			{
 				// ReadData is copied before validation, so it is filled even when DataSuccess ends
 				// up false.
-				this.ReadData = new byte[(int)(this.DataByteLen - 1 + 1)];
-				System.Array.Copy(this.tcpSyncClBuffer, (int)this.StartByte, this.ReadData, 0, this.ReadData.Length);
+				this.ReadData = new byte[this.DataByteLen];
+				System.Array.Copy(this.tcpSyncClBuffer, this.StartByte, this.ReadData, 0, this.ReadData.Length);
 				try
 				{
 					if ((this.tcpSyncClBuffer[0] == 0) & (this.tcpSyncClBuffer[1] == 0) & (this.tcpSyncClBuffer[2] == 0) & (this.tcpSyncClBuffer[3] == 0) & (this.tcpSyncClBuffer[4] == 0) & (this.tcpSyncClBuffer[5] == 0))
@@ -472,9 +454,7 @@ using Microsoft.VisualBasic.CompilerServices;
 			}
 		}
 	
-		// Fields
 		private Socket tcpAsyCl;
-		private byte[] tcpSyncBuffer;
 		private bool _connected;
 		private string _ip;
 		private ushort _port;
@@ -483,7 +463,6 @@ using Microsoft.VisualBasic.CompilerServices;
 		private ushort ReadByteLen;
 		private byte StartByte;
 		private ushort DataByteLen;
-		private RetrunInfo OnRetrunInfoEvent;
 		public bool AsynConnecting;
 		public byte[] ReadData;
 		public bool ReadSuccess;
@@ -492,7 +471,6 @@ using Microsoft.VisualBasic.CompilerServices;
 		private int RecBytes;
 	
 		private static ushort _timeout;
-		private static ManualResetEvent connectDone;
 		/// <summary>
 		/// Reflects the socket state; _connected is written but never read here.
 		/// </summary>
@@ -516,8 +494,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 		static ModbusTCP()
 		{
-			NorleNix.ModbusTCP._timeout = (ushort)1000;
-			connectDone = new ManualResetEvent(false);
+			NorleNix.ModbusTCP._timeout = 1000;
 	
 		}
 	}

@@ -1,21 +1,11 @@
 using System;
-using System.Drawing;
-using System.IO.Ports;
-using System.Net.Sockets;
-using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using NorleNix;
  namespace NorleNix
 {
 
 	public class SharedFun
 	{
-		 // Methods
-		public SharedFun()
-		{
-		}
-	
 		/// <summary>
 		/// 32767 and 32766 are sentinel values shown as "++++" and "####". Point sets the decimal
 		/// places, e.g. raw 65436 with Point 1 gives "-10.0".
@@ -41,7 +31,7 @@ using NorleNix;
 			}
 			else
 			{
-				result = Conversions.ToString((int)SharedFun.Cint16(monitorValue));
+				result = Conversions.ToString(SharedFun.Cint16(monitorValue));
 			}
 			return result;
 		}
@@ -54,7 +44,7 @@ using NorleNix;
 			{
 				result = SharedFun.GetMonitorValue(TempValue, -1) + " °C";
 			}
-			else if ((Operators.CompareString(SharedFun.GetMonitorValue(TempValue, -1), "++++", false) == 0) | (Operators.CompareString(SharedFun.GetMonitorValue(TempValue, -1), "####", false) == 0))
+			else if ((SharedFun.GetMonitorValue(TempValue, -1) == "++++") | (SharedFun.GetMonitorValue(TempValue, -1) == "####"))
 			{
 				result = SharedFun.GetMonitorValue(TempValue, -1) + "°C" + " , " + SharedFun.GetMonitorValue(TempValue, -1) + "°F";
 			}
@@ -62,7 +52,7 @@ using NorleNix;
 			{
 				// °F = 32 + 1.8·°C from the signed value, e.g. 25 gives "77°F". A result of 0
 				// prints as an empty string with "###".
-				result = SharedFun.GetMonitorValue(TempValue, -1) + "°C" + " , " + Strings.Format(32.0 + (double)SharedFun.Cint16(TempValue) * 1.8, "###") + "°F";
+				result = SharedFun.GetMonitorValue(TempValue, -1) + "°C" + " , " + Strings.Format(32.0 + SharedFun.Cint16(TempValue) * 1.8, "###") + "°F";
 			}
 			return result;
 		}
@@ -75,7 +65,7 @@ using NorleNix;
 			{
 				result = SharedFun.GetMonitorValue(PressValue, -1) + " kPa";
 			}
-			else if ((Operators.CompareString(SharedFun.GetMonitorValue(PressValue, -1), "++++", false) == 0) | (Operators.CompareString(SharedFun.GetMonitorValue(PressValue, -1), "####", false) == 0))
+			else if ((SharedFun.GetMonitorValue(PressValue, -1) == "++++") | (SharedFun.GetMonitorValue(PressValue, -1) == "####"))
 			{
 				parts = new string[]
 				{
@@ -94,9 +84,9 @@ using NorleNix;
 				{
 					SharedFun.GetMonitorValue(PressValue, -1),
 					"kPa , ",
-					Strings.Format((double)SharedFun.Cint16(PressValue) / 100.0, "0.00"),
+					Strings.Format(SharedFun.Cint16(PressValue) / 100.0, "0.00"),
 					" Bar , ",
-					Strings.Format((double)SharedFun.Cint16(PressValue) * 0.145, "0.00"),
+					Strings.Format(SharedFun.Cint16(PressValue) * 0.145, "0.00"),
 					" Psi"
 				};
 				result = string.Concat(parts);
@@ -119,7 +109,7 @@ using NorleNix;
 			else
 			{
 				// Two's-complement reinterpretation, e.g. 65535 gives -1.
-				result = checked((short)((ushort)Data - 65536));
+				result = checked((short)(Data - 65536));
 			}
 			return result;
 		}
@@ -130,7 +120,7 @@ using NorleNix;
 			ushort result;
 			if (Data < 0)
 			{
-				result = checked((ushort)(65536 + (int)Data));
+				result = checked((ushort)(65536 + Data));
 			}
 			else
 			{
@@ -143,13 +133,13 @@ using NorleNix;
 		public static int Cint32(uint Data)
 		{
 			int result;
-			if ((ulong)Data < 2147483648UL)
+			if (Data < 2147483648U)
 			{
 				result = checked((int)Data);
 			}
 			else
 			{
-				result = checked((int)((uint)Data - 4294967296L));
+				result = checked((int)(Data - 4294967296L));
 			}
 			return result;
 		}
@@ -160,7 +150,7 @@ using NorleNix;
 			uint result;
 			if (Data < 0)
 			{
-				result = checked((uint)Math.Round(4294967296.0 + (double)Data));
+				result = checked((uint)Math.Round(4294967296.0 + Data));
 			}
 			else
 			{
@@ -191,7 +181,7 @@ using NorleNix;
 	
 		public static uint CU16toU32(ushort H16, ushort L16)
 		{
-			return checked((uint)((uint)H16 << 16) + L16);
+			return checked(((uint)H16 << 16) + L16);
 		}
 	
 		public static string GetLanString(ushort Index, string[] Str_C, string[] Str_TW, string[] Str_E)
@@ -201,15 +191,15 @@ using NorleNix;
 			{
 				if (Common.Language == Common._Language.简体中文)
 				{
-					result = Str_C[(int)Index];
+					result = Str_C[Index];
 				}
 				else if (Common.Language == Common._Language.繁体中文)
 				{
-					result = Str_TW[(int)Index];
+					result = Str_TW[Index];
 				}
 				else
 				{
-					result = Str_E[(int)Index];
+					result = Str_E[Index];
 				}
 			}
 			catch (Exception)
@@ -224,13 +214,13 @@ using NorleNix;
 		public static bool BitByteN(byte D, ushort d1)
 		{
 			// Only bits 0 to 7 can be tested; d1 is masked with 7, so d1 = 9 tests bit 1.
-			return Conversions.ToBoolean(Interaction.IIf(unchecked((int)(D >> (int)(unchecked((ushort)(d1 & 7))) & 1) == 1), true, false));
+			return (D >> (d1 & 7) & 1) == 1;
 		}
 	
 	
 		public static bool BitUshortN(ushort D, ushort d1)
 		{
-			return Conversions.ToBoolean(Interaction.IIf(unchecked((int)(D >> (int)(unchecked((ushort)(d1 & 15))) & 1) == 1), true, false));
+			return (D >> (d1 & 15) & 1) == 1;
 		}
 	
 		
@@ -240,21 +230,16 @@ using NorleNix;
 			string byteHex = "";
 			if (data != null && data.Length > 0)
 			{
-				byte[] bytes = data;
-				for (int i = 0; i < bytes.Length; i++)
+				for (int i = 0; i < data.Length; i++)
 				{
-					unchecked
+					byteHex = Conversion.Hex(data[i]);
+					if (byteHex.Length == 1)
 					{
-						byte value = bytes[i];
-						byteHex = Conversion.Hex((int)value);
-						if (byteHex.Length == 1)
-						{
-							byteHex = "0" + byteHex;
-						}
-						// Every byte is preceded by a space, so the output starts with a leading
-						// space, e.g. {1,255} gives " 01 FF".
-						hex = hex + " " + byteHex;
+						byteHex = "0" + byteHex;
 					}
+					// Every byte is preceded by a space, so the output starts with a leading
+					// space, e.g. {1,255} gives " 01 FF".
+					hex = hex + " " + byteHex;
 				}
 			}
 			return hex;
