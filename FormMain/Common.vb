@@ -92,9 +92,9 @@ Public Module Common
     Function Info(ByVal inftxt As info_Text) As String
         ' Index follows the Language enum: 0 simplified Chinese, 2 traditional Chinese, any other
         ' number English. A non-numeric value makes CInt throw.
-        If CInt(InitValue(1)) = 0 Then
+        If CInt(InitValue(1)) = Language.简体中文 Then
             Return info_Text_C(inftxt)
-        ElseIf CInt(InitValue(1)) = 2 Then
+        ElseIf CInt(InitValue(1)) = Language.繁体中文 Then
             Return info_Text_TW(inftxt)
         Else
             Return info_Text_E(inftxt)
@@ -174,13 +174,11 @@ Public Module Common
         ' same array is later resized as the receive buffer.
         Dim sendbuf(7) As Byte
         Dim RSuccess As Boolean
-        Dim MyUShort As UShort
+        Dim DataBytes As UShort
         Dim i As UInteger
-        Dim JCFUNL As UShort
-        Dim JCFUNH As UShort
         Dim Delta As UShort = 0
         Dim Max_Regs As UShort
-        Dim DataLen_Half As UShort
+        Dim PacketLeng As UShort
         Dim Datalen_offset As UShort
         ' Up to 3 tries for bad CRC or short replies, counted across all packets. TCP timeouts
         ' have their own count of 3.
@@ -202,9 +200,9 @@ LP1:
             Max_Regs = 100
         End If
         If (DataLeng > Max_Regs) And (FunNum = 3) Then '超出一包范围的情况，操作长度等于Max_Regs
-            DataLen_Half = Max_Regs
+            PacketLeng = Max_Regs
         Else
-            DataLen_Half = DataLeng
+            PacketLeng = DataLeng
         End If
 LPM0:
         RSuccess = False '读写标志
@@ -222,30 +220,30 @@ LPM0:
             If FunNum = 3 Or FunNum = 4 Then
                 ' For example, 16 registers give a 37-byte reply: 3 header bytes, 32 data bytes, 2
                 ' CRC bytes.
-                ByteNum = DataLen_Half * 2 + 5 '期望收到的字节数，	收ByteNum1个字节
-                MyUShort = ByteNum - 5
+                ByteNum = PacketLeng * 2 + 5 '期望收到的字节数，	收ByteNum1个字节
+                DataBytes = ByteNum - 5
                 Datalen_offset = 3
             ElseIf FunNum = 1 Then '读线圈, 每字节8个
-                ByteNum = (DataLen_Half + 7) \ 8 + 5
-                MyUShort = ByteNum - 5
+                ByteNum = (PacketLeng + 7) \ 8 + 5
+                DataBytes = ByteNum - 5
                 Datalen_offset = 3
             ElseIf FunNum = 5 Then '写2个寄存器
                 ByteNum = 8
-                MyUShort = ByteNum - 6
+                DataBytes = ByteNum - 6
                 Datalen_offset = 4
             ElseIf FunNum = 6 Then '写2个寄存器
                 ByteNum = 8
-                MyUShort = ByteNum - 6
+                DataBytes = ByteNum - 6
                 Datalen_offset = 3
             End If
         Else
             ' With a caller-given length, function 12 data starts at byte 2 with 4 bytes of
             ' overhead. Others start at byte 3 with 5.
             If FunNum = 12 Then '分时读取
-                MyUShort = ByteNum - 4
+                DataBytes = ByteNum - 4
                 Datalen_offset = 2
             Else
-                MyUShort = ByteNum - 5 '用于不规则的更长长度接收区域中取起始地址的偏移量提取有效数据
+                DataBytes = ByteNum - 5 '用于不规则的更长长度接收区域中取起始地址的偏移量提取有效数据
                 Datalen_offset = 3
             End If
         End If
@@ -258,22 +256,20 @@ LPM0:
             ' Delta moves the start address forward for each later packet.
             sendbuf(2) = ((StartAddr + Delta) >> 8) 'High HSB address（clear register 0000）
             sendbuf(3) = ((StartAddr + Delta) And &HFF) 'Low LSB address
-            sendbuf(4) = DataLen_Half >> 8
-            sendbuf(5) = DataLen_Half And &HFF
+            sendbuf(4) = PacketLeng >> 8
+            sendbuf(5) = PacketLeng And &HFF
 
             ' CRC registers start at &HFF/&HFF. Calc_CRC folds each byte into CRCH/CRCL.
             CRCH = &HFF
             CRCL = &HFF
-            Calc_CRC((sendbuf(0)))
-            Calc_CRC((sendbuf(1)))
-            Calc_CRC((sendbuf(2)))
-            Calc_CRC((sendbuf(3)))
-            Calc_CRC((sendbuf(4)))
-            Calc_CRC((sendbuf(5)))
-            JCFUNL = CRCL
-            JCFUNH = CRCH
-            sendbuf(6) = JCFUNL
-            sendbuf(7) = JCFUNH
+            Calc_CRC(sendbuf(0))
+            Calc_CRC(sendbuf(1))
+            Calc_CRC(sendbuf(2))
+            Calc_CRC(sendbuf(3))
+            Calc_CRC(sendbuf(4))
+            Calc_CRC(sendbuf(5))
+            sendbuf(6) = CRCL
+            sendbuf(7) = CRCH
         End If
         Select Case ComStyle
             Case 2 '使用USB
@@ -309,7 +305,7 @@ LPM0:
                 If Not TCPClient Is Nothing Then
                     Tmr_Rxd.Interval = 5000
                     ' The TCP request is sent here, together with its receive wait.
-                    TCPClient.WriteAsyncData(StartAddr + Delta, DataLen_Half, FunNum)
+                    TCPClient.WriteAsyncData(StartAddr + Delta, PacketLeng, FunNum)
                     Do While Not Tmr_Rxd_Flag  'Global variable
                         If Not TCPClient Is Nothing Then
                             If TCPClient.ReadSuccess Then
@@ -361,28 +357,28 @@ LPM0:
             CRCL = &HFF
             ' CRC covers all but the last two bytes, which must hold it low byte first.
             For i = 0 To ByteNum - 3
-                Calc_CRC((sendbuf(i)))
+                Calc_CRC(sendbuf(i))
                 System.Threading.Thread.Sleep(1)
                 Application.DoEvents()
             Next i
         End If
         ' Preserve keeps earlier packets. For example, two 100-register packets fill
         ' InData(0..99), then InData(0..199).
-        ReDim Preserve InData(CInt(MyUShort / 2 - 1 + Delta))
+        ReDim Preserve InData(CInt(DataBytes / 2 - 1 + Delta))
         If ComStyle = 3 Then
             ' TCP replies are taken without a CRC check here.
             Datalen_offset = 0 ' TCPClient.ReadData holds only the data bytes
-            For i = 0 To MyUShort - 1 Step 2 '使用TCP
+            For i = 0 To DataBytes - 1 Step 2 '使用TCP
                 ' Registers arrive high byte first.
                 InData(i / 2 + Delta) = sendbuf(i + Datalen_offset)
-                InData(i / 2 + Delta) = CType(InData(i / 2 + Delta) << 8, UShort) + sendbuf(i + Datalen_offset + 1)
+                InData(i / 2 + Delta) = (InData(i / 2 + Delta) << 8) + sendbuf(i + Datalen_offset + 1)
             Next i
             RSuccess = True
         Else
             If sendbuf(ByteNum - 2) = CRCL And sendbuf(ByteNum - 1) = CRCH Then
-                For i = 0 To MyUShort - 1 Step 2
+                For i = 0 To DataBytes - 1 Step 2
                     InData(i / 2 + Delta) = sendbuf(i + Datalen_offset)
-                    InData(i / 2 + Delta) = CType(InData(i / 2 + Delta) << 8, UShort) + sendbuf(i + Datalen_offset + 1)
+                    InData(i / 2 + Delta) = (InData(i / 2 + Delta) << 8) + sendbuf(i + Datalen_offset + 1)
                 Next i
                 RSuccess = True
             End If
@@ -392,7 +388,7 @@ LPM0:
             If ReSendNum > 0 Then GoTo LPM0
             GoTo ERR1
         End If
-        If FunNum = 1 Then Array.Copy(sendbuf, Datalen_offset, RealTimeByteData, 0, MyUShort)
+        If FunNum = 1 Then Array.Copy(sendbuf, Datalen_offset, RealTimeByteData, 0, DataBytes)
         ' Registers remain beyond this packet. ByteNum is reset so the next packet's reply length
         ' is recomputed.
         If (DataLeng > Max_Regs) And (FunNum <> 1) And (FunNum <> 5) And (FunNum <> 6) Then
@@ -431,14 +427,14 @@ ERR1:
         CRCL = crc And &HFF
     End Sub
 
-    Function ReadMoudleInfo() As Boolean
-        Dim MoudleCode As UShort
+    Function ReadModuleInfo() As Boolean
+        Dim ModuleCode As UShort
 
         Dim Readresult As Boolean
-        Dim MoudleName As String
+        Dim ModuleName As String
         Dim i As Integer
         ' Reads 16 input registers from 0, laid out as in ModuleInfo_Fun04.
-        Readresult = ReadWriteData(ModAddr, 4, 0, 16)
+        Readresult = ReadWriteData(ModAddr, 4, Addr_ModuleInfo_Fun04, ModuleInfo_Fun04.总数)
         If (Not Readresult) Then
             Return False
         End If
@@ -446,30 +442,30 @@ ERR1:
             Return False
         End If
 
-        MoudleName = ""
-        For i = 0 To 9
+        ModuleName = ""
+        For i = ModuleInfo_Fun04.模块名称1 To ModuleInfo_Fun04.模块名称10
             ' Name characters are stored low byte first in each register, unlike numeric values.
-            MoudleName &= Chr(InData(i) And &HFF)
-            MoudleName &= Chr(CType(InData(i), UShort) >> 8)
+            ModuleName &= Chr(InData(i) And &HFF)
+            ModuleName &= Chr(InData(i) >> 8)
         Next
 
-        MoudleCode = InData(Mod_ComProtocol.ModuleInfo_Fun04.模块型号)
-        MoudleName = Trim(MoudleName)
-        CurrentDiffName = MoudleName
-        Select Case Trim(MoudleName)
+        ModuleCode = InData(ModuleInfo_Fun04.模块型号)
+        ModuleName = Trim(ModuleName)
+        CurrentDiffName = ModuleName
+        Select Case Trim(ModuleName)
             Case "HGM4020T"
                 CurrentMonitorModuleName = "HGM4020T"
             Case Else
-                CurrentMonitorModuleName = MoudleName
+                CurrentMonitorModuleName = ModuleName
 
         End Select
-        MoudleName = ""
+        ModuleName = ""
         ' Registers 10..14 hold the version text, 10 characters.
-        For i = 10 To 14
-            MoudleName &= Chr(InData(i) And &HFF)
-            MoudleName &= Chr(CType(InData(i), UShort) >> 8)
+        For i = ModuleInfo_Fun04.版本号1 To ModuleInfo_Fun04.版本号5
+            ModuleName &= Chr(InData(i) And &HFF)
+            ModuleName &= Chr(InData(i) >> 8)
         Next
-        CurrentMonitorModuleVer = Trim(MoudleName)
+        CurrentMonitorModuleVer = Trim(ModuleName)
         Return True
     End Function
 

@@ -109,7 +109,7 @@ Public Class Frm_MDI
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
-        validController = Opened AndAlso ReadMoudleInfo()
+        validController = Opened AndAlso ReadModuleInfo()
         If validController Then
             StatusLabel.Text = CurrentMonitorModuleName & "  " & CurrentMonitorModuleVer
             Timer1.Enabled = True

@@ -4,7 +4,7 @@ Public Module Mod_ComProtocol
 
     ''' <summary>
     ''' Ordinals are register offsets from Addr_ModuleInfo_Fun04: 0..9 name, 10..14 version, 15
-    ''' model. 总数 gives the 16 registers ReadMoudleInfo reads.
+    ''' model. 总数 gives the 16 registers ReadModuleInfo reads.
     ''' </summary>
     Public Enum ModuleInfo_Fun04
         模块名称1

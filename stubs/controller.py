@@ -1,7 +1,7 @@
 #!/usr/bin/env python3
 """Stand-in for the controller device (an HGM4020T or HFC6100LT module), for running and
 testing the program on a machine without the real hardware. It is written from what the
-program's own code sends and expects (FormMain/Common.vb ReadWriteData/ReadMoudleInfo,
+program's own code sends and expects (FormMain/Common.vb ReadWriteData/ReadModuleInfo,
 NorleNix/ModbusTCP.cs), not from any vendor document.
 
 It keeps memory (holding registers, input registers, coils) and answers Modbus functions

@@ -186,7 +186,7 @@ Public Class CommunicationTests
     Public Sub NoAnswerFailsAndReleasesTheLink()
         Using P As New OwnPty
             Open(P.Path)
-            Assert.False(ReadMoudleInfo())
+            Assert.False(ReadModuleInfo())
             Assert.False(NorleNix.Common.Com_Hold)
             ' No reply is no exception reply: the read fails and the link counts as failed.
             Assert.False(ReadWriteData(NorleNix.Common.ModAddr, 4, 0, 16))
@@ -203,7 +203,7 @@ Public Class CommunicationTests
             Garbage(0) = 1 : Garbage(1) = 4 : Garbage(2) = 32
             P.AnswerWith(Garbage)
             Open(P.Path)
-            Assert.False(ReadMoudleInfo())
+            Assert.False(ReadModuleInfo())
             Assert.Equal(3, P.Requests)
             Assert.True(NorleNix.Common.ComData_Err)
         End Using
