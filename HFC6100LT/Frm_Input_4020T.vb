@@ -47,7 +47,7 @@ Partial Public Class Frm_Input_4020T
     ''' <summary>
     ''' Closing always writes the controls back, whatever ReadValueFlag holds.
     ''' </summary>
-    Private Sub Frm_Moudle_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
@@ -56,7 +56,7 @@ Partial Public Class Frm_Input_4020T
     ''' The combo boxes must have their items before ReadValue runs. On an empty ComboBox every
     ''' stored index falls outside its items and shows as blank.
     ''' </summary>
-    Private Sub Frm_Moudle_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Input_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The odd-numbered boxes, ComboBox(2n-1), are the type choice for input n. All eighteen
         ' get the same item set, so a stored index means the same entry on every input.
@@ -108,7 +108,7 @@ Partial Public Class Frm_Input_4020T
 
     End Sub
 
-    Private Sub Frm_Moudle_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub Frm_Input_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
     End Sub
 
