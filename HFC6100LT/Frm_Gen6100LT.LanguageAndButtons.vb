@@ -364,7 +364,7 @@ Partial Public Class Frm_Gen6100LT
         End If
     End Sub
 #End Region
-#Region "Fun_2 Lable按钮"
+#Region "Fun_2 Label按钮"
 
     '自动
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
