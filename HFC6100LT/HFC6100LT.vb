@@ -262,7 +262,7 @@ Public Class HFC6100LT
                         ' Names run N0001, N0002… in list order. LoadBigConfig ignores the names
                         ' and maps children by position.
                         MyWrite.WriteStartElement("N" & Format(nodni, "0000"))
-                        MyWrite.WriteAttributeString("Value", CType(con.IndataValue, UInteger))
+                        MyWrite.WriteAttributeString("Value", con.IndataValue)
                         MyWrite.WriteEndElement()
                     Next
                     MyWrite.WriteEndElement()
