@@ -1,7 +1,7 @@
 Imports NorleNix
 Public Class Frm_Loads_4020T
 
-    Private Sub Frm_Mains_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_Loads_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' On re-enable, ReadValueFlag decides the direction. True pulls values from the shared
         ' list, and false pushes the form's values into it.
         If Me.Enabled = True Then
@@ -13,12 +13,12 @@ Public Class Frm_Loads_4020T
         End If
     End Sub
 
-    Private Sub Frm_Mains_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Loads_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The values are written back on close so edits stay in the shared list.
         Call WriteValue()
     End Sub
 
-    Private Sub Frm_Mains_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Loads_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The combos are filled before ReadValue, because an empty combo shows every stored
         ' SelectedIndex as blank.
         Common_4020T.AddComboItem(ComboBox1, ParaSet_4020T.Load_Action_C, ParaSet_4020T.Load_Action_TW, ParaSet_4020T.Load_Action_E)

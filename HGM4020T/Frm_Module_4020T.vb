@@ -16,11 +16,11 @@ Public Class Frm_Module_4020T
         End If
     End Sub
 
-    Private Sub Frm_Moudle_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Module_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
-    Private Sub Frm_Moudle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Frm_Module_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The items must exist before ReadValue sets SelectedIndex.
         AddComboItem(ComboBox1, SDModule_C, SDModule_TW, SDModule_E)
         AddComboItem(ComboBox2, Language_C, Language_TW, Language_E)
@@ -29,7 +29,7 @@ Public Class Frm_Module_4020T
         ReadValue()
     End Sub
 
-    Private Sub Frm_Moudle_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
+    Private Sub Frm_Module_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
     End Sub
 
     Private Sub ReadValue()

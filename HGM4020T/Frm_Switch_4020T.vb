@@ -10,7 +10,7 @@ Public Class Frm_Switch_4020T
     ''' Acts only when the form becomes enabled. A set ReadValueFlag reloads the controls from the
     ''' tables, and a cleared one pushes the controls into them. Disabling does nothing.
     ''' </summary>
-    Private Sub Frm_Mains_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_Switch_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             If ReadValueFlag Then
                 ReadValue()
@@ -23,11 +23,11 @@ Public Class Frm_Switch_4020T
     ''' <summary>
     ''' Saves the edits on close so they reach the tables without another enable cycle.
     ''' </summary>
-    Private Sub Frm_Mains_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Switch_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
-    Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Frm_Switch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Linguister()
         ReadValue()
     End Sub
