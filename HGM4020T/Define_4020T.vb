@@ -18,7 +18,7 @@ Module Define_4020T
     Public JZSJData(35) As UInt16
     Public JZDataBuf() As Long
     Public ReadValueFlag As Boolean = False
-    Public isLoadPictrue As Boolean
+    Public isLoadPicture As Boolean
     ''' <summary>True while the start-screen picture dialog (warnFrm) is open.</summary>
     Public warnFrmShow As Boolean
     Public BigConfig_1000 As BigConfig

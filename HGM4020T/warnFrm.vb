@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Start-screen picture dialog of the Module page: Open picks an image file and shows it; OK
-''' marks it loaded (isLoadPictrue) and asks the next configuration write to send it
+''' marks it loaded (isLoadPicture) and asks the next configuration write to send it
 ''' (ComCmd.WritePicture).
 ''' </summary>
 Public Class warnFrm
@@ -32,9 +32,9 @@ Public Class warnFrm
     End Sub
 
     Private Sub OKButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OKButton.Click
-        isLoadPictrue = PictureBox1.Image IsNot Nothing
-        If isLoadPictrue Then Call MakePictureData(PictureBox1.Image)
-        NorleNix.Common.ComCmd.WritePicture = isLoadPictrue
+        isLoadPicture = PictureBox1.Image IsNot Nothing
+        If isLoadPicture Then Call MakePictureData(PictureBox1.Image)
+        NorleNix.Common.ComCmd.WritePicture = isLoadPicture
     End Sub
 
     ''' <summary>Start screen size in dots, and the register its words are written from.</summary>
