@@ -208,7 +208,7 @@ Public Class Frm_StartDetail_4020T
         End If
         If ComboBox5.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(11).IndataValue = ComboBox5.SelectedIndex
         If ComboBox6.SelectedIndex >= 0 Then Define_4020T.BigConfig_2200.ConfigList(12).IndataValue = ComboBox6.SelectedIndex
-        Define_4020T.BigConfig_2200.ConfigList(13).IndataValue = EditConfig_3.CVALUE
+        Define_4020T.BigConfig_2200.ConfigList(13).IndataValue = EditConfig_3.CValue
 
         If ComboBox4.SelectedIndex >= 0 Then Define_4020T.BigConfig_2300.ConfigList(3).IndataValue = ComboBox4.SelectedIndex
         Define_4020T.BigConfig_2200.ConfigList(14).IndataValue = EditConfig_8.CValue
