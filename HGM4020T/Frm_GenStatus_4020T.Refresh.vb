@@ -10,21 +10,8 @@ Partial Public Class Frm_GenStatus_4020T
     ''' flashing from one tick to the next.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim ii As Integer
         Dim jj As Integer
         Dim iTemp As Integer
-        Dim iTemp1 As Integer
-        Dim iTemp2 As UInt16
-        Dim iTemp3 As UInt16
-        Dim iTemp4 As UInt16
-        Dim iTemp5 As UInt16
-        Dim iTemp6 As UInt16
-        Dim iTemp7 As UInt16
-        Dim sTempString() As String
-        Dim iInAlarm As Integer
-        Dim color_Renamed As Color
-        Dim Temp1 As Integer
-        Dim Temp2 As Integer
 
         ' With communication failed, no reading is trusted. Values become placeholders, lamps go
         ' unlit, switches show open, and the input and output captions fall back to the fixed
