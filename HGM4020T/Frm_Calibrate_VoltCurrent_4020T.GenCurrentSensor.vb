@@ -35,7 +35,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             ' nearest integer with ties to even. For example, 230 × 1000 ÷ 229 = 1004.37, which
             ' gives 1004. The divisor is never below 1, so a zero reading divides by 2 and cannot
             ' divide by zero.
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown5.Value, Decimal) * CType(RXishu.GenVolt(1), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(1) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown5.Value * RXishu.GenVolt(1)) / CDec(Math.Abs(RValue.GenVolt(1) - 1) + 1))
             ' Factors outside 700..1300 are refused. The rejected value stays in the buffer, but
             ' WriteJZData is left at zero, so nothing is queued.
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
@@ -62,7 +62,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown4.Value, Decimal) * CType(RXishu.GenVolt(2), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(2) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown4.Value * RXishu.GenVolt(2)) / CDec(Math.Abs(RValue.GenVolt(2) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -81,7 +81,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown27.Value, Decimal) * CType(RXishu.GenVolt(3), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(3) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown27.Value * RXishu.GenVolt(3)) / CDec(Math.Abs(RValue.GenVolt(3) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -101,7 +101,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown26.Value, Decimal) * CType(RXishu.GenVolt(4), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(4) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown26.Value * RXishu.GenVolt(4)) / CDec(Math.Abs(RValue.GenVolt(4) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -120,7 +120,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown25.Value, Decimal) * CType(RXishu.GenVolt(5), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(5) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown25.Value * RXishu.GenVolt(5)) / CDec(Math.Abs(RValue.GenVolt(5) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -164,9 +164,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Try
             ReDim JZDataBuf(11)
             ' Slot 0 comes from NumericUpDown6, which has no single-write handler in this form.
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown6.Value, Decimal) * CType(RXishu.GenVolt(0), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(0) - 1) + 1, Decimal), Int64)
-            JZDataBuf(1) = CType(CType(CType(NumericUpDown5.Value, Decimal) * CType(RXishu.GenVolt(1), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(1) - 1) + 1, Decimal), Int64)
-            JZDataBuf(2) = CType(CType(CType(NumericUpDown4.Value, Decimal) * CType(RXishu.GenVolt(2), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(2) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown6.Value * RXishu.GenVolt(0)) / CDec(Math.Abs(RValue.GenVolt(0) - 1) + 1))
+            JZDataBuf(1) = CLng(CDec(NumericUpDown5.Value * RXishu.GenVolt(1)) / CDec(Math.Abs(RValue.GenVolt(1) - 1) + 1))
+            JZDataBuf(2) = CLng(CDec(NumericUpDown4.Value * RXishu.GenVolt(2)) / CDec(Math.Abs(RValue.GenVolt(2) - 1) + 1))
             ' Slots 3-8 are never calculated here. They always carry 65535.
             JZDataBuf(3) = 65535
             JZDataBuf(4) = 65535
@@ -174,9 +174,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             JZDataBuf(6) = 65535
             JZDataBuf(7) = 65535
             JZDataBuf(8) = 65535
-            JZDataBuf(9) = CType(CType(CType(NumericUpDown27.Value, Decimal) * CType(RXishu.GenVolt(3), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(3) - 1) + 1, Decimal), Int64)
-            JZDataBuf(10) = CType(CType(CType(NumericUpDown26.Value, Decimal) * CType(RXishu.GenVolt(4), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(4) - 1) + 1, Decimal), Int64)
-            JZDataBuf(11) = CType(CType(CType(NumericUpDown25.Value, Decimal) * CType(RXishu.GenVolt(5), Decimal), Decimal) / CType(Math.Abs(RValue.GenVolt(5) - 1) + 1, Decimal), Int64)
+            JZDataBuf(9) = CLng(CDec(NumericUpDown27.Value * RXishu.GenVolt(3)) / CDec(Math.Abs(RValue.GenVolt(3) - 1) + 1))
+            JZDataBuf(10) = CLng(CDec(NumericUpDown26.Value * RXishu.GenVolt(4)) / CDec(Math.Abs(RValue.GenVolt(4) - 1) + 1))
+            JZDataBuf(11) = CLng(CDec(NumericUpDown25.Value * RXishu.GenVolt(5)) / CDec(Math.Abs(RValue.GenVolt(5) - 1) + 1))
 
             ' This maps fields to slots. Slots 0-2 use c(0..2), and slots 9-11 use c(Index − 6),
             ' which is c(3..5).
@@ -193,7 +193,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             ' throws, the old flags stay and nothing is queued.
             Me.ErrorProvider1.Clear()
 
-            For Index As Byte = 0 To CByte(JZDataBuf.Length - 1)
+            For Index As Byte = 0 To JZDataBuf.Length - 1
                 ' This branch is deliberately empty, so the fixed slots 3-8 are skipped.
                 If Index > 2 And Index < 9 Then
                 ElseIf Index <= 2 Then
@@ -229,7 +229,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         Try
             ' The entered current is multiplied by 10 before the same ratio is applied. For
             ' example, 5.0 gives 50, and 50 × 1000 ÷ 49 = 1020.4, which gives 1020.
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown9.Value * 10, Decimal) * CType(RXishu.Current(0), Decimal), Decimal) / CType(Math.Abs(RValue.Current(0) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown9.Value * 10 * RXishu.Current(0)) / CDec(Math.Abs(RValue.Current(0) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -249,7 +249,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown8.Value * 10, Decimal) * CType(RXishu.Current(1), Decimal), Decimal) / CType(Math.Abs(RValue.Current(1) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown8.Value * 10 * RXishu.Current(1)) / CDec(Math.Abs(RValue.Current(1) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -268,7 +268,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown7.Value * 10, Decimal) * CType(RXishu.Current(2), Decimal), Decimal) / CType(Math.Abs(RValue.Current(2) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown7.Value * 10 * RXishu.Current(2)) / CDec(Math.Abs(RValue.Current(2) - 1) + 1))
             If JZDataBuf(0) < 700 Or JZDataBuf(0) > 1300 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -301,9 +301,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         Try
             ReDim JZDataBuf(2)
-            JZDataBuf(0) = CType(CType(CType(NumericUpDown9.Value * 10, Decimal) * CType(RXishu.Current(0), Decimal), Decimal) / CType(Math.Abs(RValue.Current(0) - 1) + 1, Decimal), Int64)
-            JZDataBuf(1) = CType(CType(CType(NumericUpDown8.Value * 10, Decimal) * CType(RXishu.Current(1), Decimal), Decimal) / CType(Math.Abs(RValue.Current(1) - 1) + 1, Decimal), Int64)
-            JZDataBuf(2) = CType(CType(CType(NumericUpDown7.Value * 10, Decimal) * CType(RXishu.Current(2), Decimal), Decimal) / CType(Math.Abs(RValue.Current(2) - 1) + 1, Decimal), Int64)
+            JZDataBuf(0) = CLng(CDec(NumericUpDown9.Value * 10 * RXishu.Current(0)) / CDec(Math.Abs(RValue.Current(0) - 1) + 1))
+            JZDataBuf(1) = CLng(CDec(NumericUpDown8.Value * 10 * RXishu.Current(1)) / CDec(Math.Abs(RValue.Current(1) - 1) + 1))
+            JZDataBuf(2) = CLng(CDec(NumericUpDown7.Value * 10 * RXishu.Current(2)) / CDec(Math.Abs(RValue.Current(2) - 1) + 1))
             Dim t(2) As NumericUpDown
             t(0) = NumericUpDown9
             t(1) = NumericUpDown8
@@ -313,7 +313,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             Me.ErrorProvider1.Clear()
 
             ' Unlike the voltage batch, every slot here is checked, and c(Index) maps one to one.
-            For Index As Byte = 0 To CByte(JZDataBuf.Length - 1)
+            For Index As Byte = 0 To JZDataBuf.Length - 1
 
                 If JZDataBuf(Index) < 700 Or JZDataBuf(Index) > 1300 Then
                     JZDataBuf(Index) = 65535
@@ -335,7 +335,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             ' New offset = entered × 10 − reading + current offset, calculated in signed 16-bit.
             ' For example, 25.0 gives 250, and 250 − 240 + 5 = 15. A negative entry, or one above
             ' 6553.5, overflows the UInt16 conversion and ends in the Catch, so nothing is queued.
-            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(CType(CType(NumericUpDown20.Value, Decimal) * 10, Decimal), UInt16)) - SharedFun.Cint16(RValue.SensorD(0)) + SharedFun.Cint16(RXishu.SensorD(0)))
+            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(NumericUpDown20.Value * 10, UInt16)) - SharedFun.Cint16(RValue.SensorD(0)) + SharedFun.Cint16(RXishu.SensorD(0)))
             ' The stored value is read back through Cint16 and must lie within −200..200.
             If SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) > 200 Or SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) < -200 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
@@ -356,7 +356,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(CType(CType(NumericUpDown11.Value, Decimal) * 10, Decimal), UInt16)) - SharedFun.Cint16(RValue.SensorD(1)) + SharedFun.Cint16(RXishu.SensorD(1)))
+            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(NumericUpDown11.Value * 10, UInt16)) - SharedFun.Cint16(RValue.SensorD(1)) + SharedFun.Cint16(RXishu.SensorD(1)))
             If SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) > 200 Or SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) < -200 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -375,7 +375,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(CType(CType(NumericUpDown10.Value, Decimal) * 10, Decimal), UInt16)) - SharedFun.Cint16(RValue.SensorD(2)) + SharedFun.Cint16(RXishu.SensorD(2)))
+            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(NumericUpDown10.Value * 10, UInt16)) - SharedFun.Cint16(RValue.SensorD(2)) + SharedFun.Cint16(RXishu.SensorD(2)))
             If SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) > 200 Or SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) < -200 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
@@ -394,7 +394,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
         End If
         ReDim JZDataBuf(0)
         Try
-            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(CType(CType(NumericUpDown18.Value, Decimal) * 10, Decimal), UInt16)) - SharedFun.Cint16(RValue.SensorD(3)) + SharedFun.Cint16(RXishu.SensorD(3)))
+            JZDataBuf(0) = SharedFun.Cuint16(SharedFun.Cint16(CType(NumericUpDown18.Value * 10, UInt16)) - SharedFun.Cint16(RValue.SensorD(3)) + SharedFun.Cint16(RXishu.SensorD(3)))
             If SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) > 200 Or SharedFun.Cint16(CType(JZDataBuf(0), UInt16)) < -200 Then
                 MsgBox(Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入), MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, Common_4020T.Info(ParaSet_4020T.info_Text.提示))
                 Exit Sub
