@@ -178,16 +178,15 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             JZDataBuf(10) = CLng(CDec(NumericUpDown26.Value * RXishu.GenVolt(4)) / CDec(Math.Abs(RValue.GenVolt(4) - 1) + 1))
             JZDataBuf(11) = CLng(CDec(NumericUpDown25.Value * RXishu.GenVolt(5)) / CDec(Math.Abs(RValue.GenVolt(5) - 1) + 1))
 
-            ' This maps fields to slots. Slots 0-2 use c(0..2), and slots 9-11 use c(Index − 6),
-            ' which is c(3..5).
-            Dim t(5) As NumericUpDown
-            t(0) = NumericUpDown6
-            t(1) = NumericUpDown5
-            t(2) = NumericUpDown4
-            t(3) = NumericUpDown27
-            t(4) = NumericUpDown26
-            t(5) = NumericUpDown25
-            Dim c As NumericUpDown() = t
+            ' This maps fields to slots. Slots 0-2 use GenVoltValueNum(0..2), and slots 9-11 use
+            ' GenVoltValueNum(Index − 6), which is GenVoltValueNum(3..5).
+            Dim GenVoltValueNum(5) As NumericUpDown
+            GenVoltValueNum(0) = NumericUpDown6
+            GenVoltValueNum(1) = NumericUpDown5
+            GenVoltValueNum(2) = NumericUpDown4
+            GenVoltValueNum(3) = NumericUpDown27
+            GenVoltValueNum(4) = NumericUpDown26
+            GenVoltValueNum(5) = NumericUpDown25
 
             ' Flags are cleared only after every factor has been calculated. If a calculation
             ' throws, the old flags stay and nothing is queued.
@@ -202,14 +201,14 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
                         ' slots carry, and its field is flagged. The other factors are still
                         ' queued in the same write.
                         JZDataBuf(Index) = 65535
-                        Me.ErrorProvider1.SetIconAlignment(c(Index), ErrorIconAlignment.MiddleLeft)
-                        Me.ErrorProvider1.SetError(c(Index), Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入))
+                        Me.ErrorProvider1.SetIconAlignment(GenVoltValueNum(Index), ErrorIconAlignment.MiddleLeft)
+                        Me.ErrorProvider1.SetError(GenVoltValueNum(Index), Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入))
                     End If
                 Else
                     If JZDataBuf(Index) < 700 Or JZDataBuf(Index) > 1300 Then
                         JZDataBuf(Index) = 65535
-                        Me.ErrorProvider1.SetIconAlignment(c(Index - 6), ErrorIconAlignment.MiddleLeft)
-                        Me.ErrorProvider1.SetError(c(Index - 6), Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入))
+                        Me.ErrorProvider1.SetIconAlignment(GenVoltValueNum(Index - 6), ErrorIconAlignment.MiddleLeft)
+                        Me.ErrorProvider1.SetError(GenVoltValueNum(Index - 6), Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入))
                     End If
                 End If
             Next
@@ -304,21 +303,20 @@ Partial Public Class Frm_Calibrate_VoltCurrent_4020T
             JZDataBuf(0) = CLng(CDec(NumericUpDown9.Value * 10 * RXishu.Current(0)) / CDec(Math.Abs(RValue.Current(0) - 1) + 1))
             JZDataBuf(1) = CLng(CDec(NumericUpDown8.Value * 10 * RXishu.Current(1)) / CDec(Math.Abs(RValue.Current(1) - 1) + 1))
             JZDataBuf(2) = CLng(CDec(NumericUpDown7.Value * 10 * RXishu.Current(2)) / CDec(Math.Abs(RValue.Current(2) - 1) + 1))
-            Dim t(2) As NumericUpDown
-            t(0) = NumericUpDown9
-            t(1) = NumericUpDown8
-            t(2) = NumericUpDown7
-            Dim c As NumericUpDown() = t
+            Dim CurrentValueNum(2) As NumericUpDown
+            CurrentValueNum(0) = NumericUpDown9
+            CurrentValueNum(1) = NumericUpDown8
+            CurrentValueNum(2) = NumericUpDown7
 
             Me.ErrorProvider1.Clear()
 
-            ' Unlike the voltage batch, every slot here is checked, and c(Index) maps one to one.
+            ' Unlike the voltage batch, every slot here is checked, and CurrentValueNum(Index) maps one to one.
             For Index As Byte = 0 To JZDataBuf.Length - 1
 
                 If JZDataBuf(Index) < 700 Or JZDataBuf(Index) > 1300 Then
                     JZDataBuf(Index) = 65535
-                    Me.ErrorProvider1.SetIconAlignment(c(Index), ErrorIconAlignment.MiddleLeft)
-                    Me.ErrorProvider1.SetError(c(Index), Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入))
+                    Me.ErrorProvider1.SetIconAlignment(CurrentValueNum(Index), ErrorIconAlignment.MiddleLeft)
+                    Me.ErrorProvider1.SetError(CurrentValueNum(Index), Common_4020T.Info(ParaSet_4020T.info_Text.误差太大_不能写入))
                 End If
             Next
             Common.ComCmd.WriteJZData = 6 + Addr_Adjust_9000
