@@ -257,8 +257,7 @@ Public Class Frm_RemoteContrl_4020T
             .Cursor = Cursors.Hand
             ' The match is by control name, so renaming an overlay drops its tooltip without an
             ' error.
-            Dim str As String = .Name
-            Select Case str
+            Select Case .Name
                 Case PictureBox27.Name
                     SetTip(CType(sender, PictureBox), "开机", "開機", "Start")
                 Case PictureBox28.Name
