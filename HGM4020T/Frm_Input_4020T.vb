@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Digital inputs: BigConfig_1800 holds three words per input n (0-6) at 3n (function, from the
-''' Input_20 list), 3n+1 (active type) and 3n+2 (delay). This part's own page; HFC6100LT's
+''' Input_20 list), 3n+1 (active type) and 3n+2 (delay). The HGM4020T page; HFC6100LT's
 ''' Frm_Input_4020T serves its own block.
 ''' </summary>
 Public Class Frm_Input_4020T

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Relay outputs: words 0-4 of BigConfig_1900 (开关量输出口1设置 to 5), each a function from the
-''' Output_20 list. This part's own page; HFC6100LT's Frm_Output_4020T serves its own block.
+''' Output_20 list. The HGM4020T page; HFC6100LT's Frm_Output_4020T serves its own block.
 ''' </summary>
 Public Class Frm_Output_4020T
 

@@ -2,8 +2,8 @@
 ''' Date/time and accumulation: shows the module's clock (Monitor 控制器时间年-秒, AdjustDateTime
 ''' order from AddrAdjustDateTime) and accumulated values, and sets them through JZDataBuf and
 ''' ComCmd.WriteJZData, which the cycle's case 9 writes word by word from that start register.
-''' Years count from 2000; split totals are 高位 × 10000 + 低位, as the status page shows them. This
-''' part's own page; HFC6100LT's Frm_TimeAdjust_4020T serves its own registers.
+''' Years count from 2000; split totals are 高位 × 10000 + 低位, as the status page shows them. The
+''' HGM4020T page; HFC6100LT's Frm_TimeAdjust_4020T serves its own registers.
 ''' </summary>
 Public Class Frm_TimeAdjust_4020T
 
