@@ -10,21 +10,8 @@ Partial Public Class Frm_GenStatus_4020T
     ''' flashing from one tick to the next.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim ii As Integer
         Dim jj As Integer
         Dim iTemp As Integer
-        Dim iTemp1 As Integer
-        Dim iTemp2 As UInt16
-        Dim iTemp3 As UInt16
-        Dim iTemp4 As UInt16
-        Dim iTemp5 As UInt16
-        Dim iTemp6 As UInt16
-        Dim iTemp7 As UInt16
-        Dim sTempString() As String
-        Dim iInAlarm As Integer
-        Dim color_Renamed As Color
-        Dim Temp1 As Integer
-        Dim Temp2 As Integer
 
         ' With communication failed, no reading is trusted. Values become placeholders, lamps go
         ' unlit, switches show open, and the input and output captions fall back to the fixed
@@ -113,9 +100,9 @@ Partial Public Class Frm_GenStatus_4020T
         Select Case Define_4020T.BigConfig_1600.ConfigList(50).ModValue
             Case 1 'Temp1
                 Label29.Enabled = True
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label29.Text = "温度1"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label29.Text = "溫度1"
                 Else
                     Label29.Text = "Temp 1"
@@ -125,9 +112,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label34.Text = GetTempValue(Define_4020T.RealTimeData(64), 0)
             Case 2 'Press1
                 Label29.Enabled = True
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label29.Text = "机油压力2"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label29.Text = "機油壓力2"
                 Else
                     Label29.Text = "Oil Press 2"
@@ -137,9 +124,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label34.Text = GetPressValue(Define_4020T.RealTimeData(64), 0)
             Case 3 'Level1
                 Label29.Enabled = True
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label29.Text = "燃油位2"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label29.Text = "燃油位2"
                 Else
                     Label29.Text = "Fuel Level 2"
@@ -149,9 +136,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label34.Text = GetLevelValue(Define_4020T.RealTimeData(64))
             Case Else
                 Label29.Enabled = False
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label29.Text = "可编程1"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label29.Text = "可編程1"
                 Else
                     Label29.Text = "Aux. Sensor1"
@@ -166,9 +153,9 @@ Partial Public Class Frm_GenStatus_4020T
         Select Case Define_4020T.BigConfig_1600.ConfigList(83).ModValue
             Case 1 'Temp2
                 Label31.Enabled = True
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label31.Text = "温度2"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label31.Text = "溫度2"
                 Else
                     Label31.Text = "Temp 2"
@@ -178,9 +165,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label35.Text = GetTempValue(Define_4020T.RealTimeData(66), 0)
             Case 2 'Press2
                 Label31.Enabled = True
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label31.Text = "机油压力3"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label31.Text = "機油壓力3"
                 Else
                     Label31.Text = "Oil Press 3"
@@ -190,9 +177,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label35.Text = GetPressValue(Define_4020T.RealTimeData(66), 0)
             Case 3 'Level2
                 Label31.Enabled = True
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label31.Text = "燃油位3"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label31.Text = "燃油位3"
                 Else
                     Label31.Text = "Fuel Level 3"
@@ -202,9 +189,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label35.Text = GetLevelValue(Define_4020T.RealTimeData(66))
             Case Else
                 Label31.Enabled = False
-                If Language = 0 Then
+                If Language = _Language.eChinese Then
                     Label31.Text = "可编程2"
-                ElseIf Language = 2 Then
+                ElseIf Language = _Language.eTaiWan Then
                     Label31.Text = "可編程2"
                 Else
                     Label31.Text = "Aux. Sensor2"
