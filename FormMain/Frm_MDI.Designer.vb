@@ -31,7 +31,7 @@ Partial Class Frm_MDI
         Me.ProgressBar = New System.Windows.Forms.ToolStripProgressBar()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.Splitter1 = New System.Windows.Forms.Splitter()
-        Me.TopLable = New System.Windows.Forms.Label()
+        Me.TopLabel = New System.Windows.Forms.Label()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -72,15 +72,15 @@ Partial Class Frm_MDI
         Me.TreeView1.HideSelection = False
         Me.TreeView1.Width = 220
         Me.Splitter1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.TopLable.Dock = System.Windows.Forms.DockStyle.Top
-        Me.TopLable.Font = New System.Drawing.Font(Me.Font.FontFamily, 12.0!, System.Drawing.FontStyle.Bold)
-        Me.TopLable.Height = 28
-        Me.TopLable.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.TopLabel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.TopLabel.Font = New System.Drawing.Font(Me.Font.FontFamily, 12.0!, System.Drawing.FontStyle.Bold)
+        Me.TopLabel.Height = 28
+        Me.TopLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Timer1.Interval = 100
         '
         Me.ClientSize = New System.Drawing.Size(1024, 720)
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-        Me.Controls.Add(Me.TopLable)
+        Me.Controls.Add(Me.TopLabel)
         Me.Controls.Add(Me.Splitter1)
         Me.Controls.Add(Me.TreeView1)
         Me.Controls.Add(Me.StatusStrip1)
@@ -108,6 +108,6 @@ Partial Class Frm_MDI
     Friend WithEvents ProgressBar As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
-    Friend WithEvents TopLable As System.Windows.Forms.Label
+    Friend WithEvents TopLabel As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

@@ -15,7 +15,7 @@ Public Class Frm_MDI
     Private Sub Frm_MDI_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ReadInitValue()
         NorleNix.Common.Frm_MDI = Me
-        NorleNix.Common.TopLable = TopLable
+        NorleNix.Common.TopLabel = TopLabel
         NorleNix.Common.ProgressBar = ProgressBar
         PortBox.Items.AddRange(System.IO.Ports.SerialPort.GetPortNames())
         PortBox.Items.AddRange({"USB", "TCP/IP"})

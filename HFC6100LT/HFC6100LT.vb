@@ -151,7 +151,7 @@ Public Class HFC6100LT
         ' the next one is made.
         If IsNothing(fr) = False Then fr.Close()
 
-        TopLable.Text = e.Node.Text
+        TopLabel.Text = e.Node.Text
 
         Select Case e.Node.Name
             Case "Config", "Module"

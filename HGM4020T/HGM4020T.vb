@@ -153,7 +153,7 @@ Public Class HGM4020T
     Public Overrides Sub TreeViewEvents(ByVal e As System.Windows.Forms.TreeViewEventArgs)
         ' Only one page is open at a time; the previous one is closed before the next is created.
         If fr IsNot Nothing Then fr.Close()
-        TopLable.Text = e.Node.Text
+        TopLabel.Text = e.Node.Text
         Select Case e.Node.Name
             ' A parent node opens the same page as its first child.
             Case "Config", "Module"

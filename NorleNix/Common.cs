@@ -38,7 +38,7 @@ namespace NorleNix
 		public static Form Frm_MDI;
 		/// <summary>The page open in the main window.</summary>
 		public static Form fr;
-		public static Label TopLable;
+		public static Label TopLabel;
 		public static ToolStripProgressBar ProgressBar;
 
 		public virtual void LoadTree(ref TreeView TV) { TV.Nodes.Clear(); }
