@@ -61,11 +61,11 @@ Public Class Frm_Calibrate_VoltCurrent_4020T
 
     Sub Linguister()
         Dim Caption As String
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "数据校准"
             Button1.Text = "写入"
             Caption = "校准值 "
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "數據校準"
             Button1.Text = "寫入"
             Caption = "校準值 "

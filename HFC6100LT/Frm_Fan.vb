@@ -49,9 +49,9 @@ Public Class Frm_Fan
 
     Sub Linguister()
         NameWords(Rows)
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "风机设置"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "風機設置"
         Else
             GroupBox1.Text = "Fan"

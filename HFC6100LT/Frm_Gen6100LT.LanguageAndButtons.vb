@@ -116,9 +116,9 @@ Partial Public Class Frm_Gen6100LT
             If SharedFun.BitByteN(DataB, i) Then
                 ' The language is checked for every hit. Any setting other than the two Chinese
                 ' ones takes the English array.
-                If Common.Language = Common._Language.language_SimpleChinese Then
+                If Common.Language = Common._Language.简体中文 Then
                     StrList.Add(Str_C(i))
-                ElseIf Common.Language = Common._Language.language_Taiwan Then
+                ElseIf Common.Language = Common._Language.繁体中文 Then
                     StrList.Add(Str_TW(i))
                 Else
                     StrList.Add(Str_E(i))
@@ -134,7 +134,7 @@ Partial Public Class Frm_Gen6100LT
     ''' left out of one branch keeps the text from the designer or from the language shown before.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = Common._Language.language_SimpleChinese Then
+        If Common.Language = Common._Language.简体中文 Then
             Me.GroupBox1.Text = "传感器"
             Me.Label1.Text = "传感器1温度"
             Me.Label7.Text = "传感器2温度"
@@ -198,7 +198,7 @@ Partial Public Class Frm_Gen6100LT
             Me.GroupBox13.Text = "报警"
             Me.Label43.Text = "报警"
 
-        ElseIf Common.Language = Common._Language.language_Taiwan Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Me.GroupBox1.Text = "傳感器"
             Me.Label1.Text = "傳感器1溫度"
             Me.Label7.Text = "傳感器2溫度"
@@ -401,9 +401,9 @@ Partial Public Class Frm_Gen6100LT
     ''' language change shows on the next hover without reloading the form.
     ''' </summary>
     Private Sub SetTip(ByRef pic As PictureBox, ByVal str_C As String, ByVal str_TW As String, ByVal str_E As String)
-        If Common.Language = Common._Language.language_SimpleChinese Then
+        If Common.Language = Common._Language.简体中文 Then
             ToolTip1.SetToolTip(pic, str_C)
-        ElseIf Common.Language = Common._Language.language_Taiwan Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             ToolTip1.SetToolTip(pic, str_TW)
         Else
             ToolTip1.SetToolTip(pic, str_E)

@@ -63,12 +63,12 @@ Public Class Frm_Module_4020T
 
     Sub Linguister()
         NameWords(Rows)
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "模块设置"
             GroupBox2.Text = "口令"
             CheckBox1.Text = "口令设置"
             EditConfig_1.CName = "模块口令"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "模塊設置"
             GroupBox2.Text = "口令"
             CheckBox1.Text = "口令設置"

@@ -59,10 +59,10 @@ Public Class Frm_Output_4020T
     Sub Linguister()
         NameWords(Rows)
         Dim Caption As String
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "可编程输出口设置"
             Caption = "输出口"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "可編程輸出口設置"
             Caption = "輸出口"
         Else

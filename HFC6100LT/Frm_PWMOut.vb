@@ -51,9 +51,9 @@ Public Class Frm_PWMOut
 
     Sub Linguister()
         NameWords(Rows)
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "PWM输出" & PWM
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "PWM輸出" & PWM
         Else
             GroupBox1.Text = "PWM Output " & PWM

@@ -54,10 +54,10 @@ Public Class Frm_Sensor
     Sub Linguister()
         NameWords(Rows)
         Dim NumberRow As UserControl.EditConfig_ = Rows(3)
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "传感器" & Sensor
             NumberRow.CName = "传感器编号"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "傳感器" & Sensor
             NumberRow.CName = "傳感器編號"
         Else
@@ -119,9 +119,9 @@ Friend Module PageRows
     Sub NameWords(ByVal rows As List(Of Control))
         For Each c As Control In rows
             If TypeOf c Is UserControl.EditConfig_ Then
-                If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+                If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                     CType(c, UserControl.EditConfig_).CName = "参数 " & c.Tag
-                ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+                ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                     CType(c, UserControl.EditConfig_).CName = "參數 " & c.Tag
                 Else
                     CType(c, UserControl.EditConfig_).CName = "Parameter " & c.Tag

@@ -29,7 +29,7 @@ Public Class HFC6100LT
         ' by the shown text.
         TV.BeginUpdate()
         Select Case Language
-            Case _Language.CHINESE
+            Case _Language.简体中文
                 TV.Nodes.Add("Config", "模块配置")  '参数配置
                 With TV.Nodes.Item("Config").Nodes
                     .Add("Module", "模块设置")  '模块参数
@@ -64,7 +64,7 @@ Public Class HFC6100LT
                     .Add("TimeAdjust", "日期/时间及累计数据") '判断时间及累计数据
                     .Add("DataAdjust", "校准数据")
                 End With
-            Case _Language.TRADITIONAL_CHINESE
+            Case _Language.繁体中文
                 TV.Nodes.Add("Config", "模塊配置")  '参数配置
                 With TV.Nodes.Item("Config").Nodes
                     .Add("Module", "模塊配置")  '模块参数

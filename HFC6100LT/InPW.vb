@@ -35,13 +35,13 @@ Public Class InPW
 
     Private Sub Linguister()
         Select Case Language
-            Case _Language.CHINESE
+            Case _Language.简体中文
                 PasswordLabel.Text = "输入密码"
                 OK.Text = "确定(&O)"
                 Cancel.Text = "取消(&C)"
                 Me.Text = "输入密码"
 
-            Case _Language.TRADITIONAL_CHINESE
+            Case _Language.繁体中文
                 PasswordLabel.Text = "輸入密碼"
                 OK.Text = "確定(&O)"
                 Cancel.Text = "取消(&C)"

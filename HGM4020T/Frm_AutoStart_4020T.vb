@@ -53,12 +53,12 @@ Public Class Frm_AutoStart_4020T
     ''' </summary>
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_2200))
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             EditConfigs(0).CName = Name_C(0)
             CheckBox1.Text = Name_C(1)
             EditConfigs(1).CName = Name_C(2)
             EditConfigs(2).CName = Name_C(3)
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             EditConfigs(0).CName = "開機條件選擇"
             CheckBox1.Text = "允許同時帶載"
             EditConfigs(1).CName = "ATS1發電合閘選擇"

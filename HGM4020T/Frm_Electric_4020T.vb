@@ -61,10 +61,10 @@ Public Class Frm_Electric_4020T
             Name_C(i) = Replace([Enum].GetName(GetType(Mod_Enum_4020T.Monitor), Rows(i, 0)), "高位", "")
             ListView1.Items(i).Text = NorleNix.SharedFun.GetLanString(i, Name_C, Name_TW, Name_E)
         Next
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             ColumnHeader1.Text = "名称"
             ColumnHeader2.Text = "数值"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             ColumnHeader1.Text = "名稱"
             ColumnHeader2.Text = "數值"
         Else

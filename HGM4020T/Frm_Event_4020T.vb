@@ -49,7 +49,7 @@ Public Class Frm_Event_4020T
     End Sub
 
     Public Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Button1.Text = "读取历史记录"
             Button2.Text = "清除历史记录"
             ColumnHeader1.Text = "序号"
@@ -57,7 +57,7 @@ Public Class Frm_Event_4020T
             ColumnHeader3.Text = "项目"
             ColumnHeader4.Text = "日期"
             ColumnHeader5.Text = "时间"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Button1.Text = "讀取歷史記錄"
             Button2.Text = "清除歷史記錄"
             ColumnHeader1.Text = "序號"

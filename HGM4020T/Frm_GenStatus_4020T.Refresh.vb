@@ -100,9 +100,9 @@ Partial Public Class Frm_GenStatus_4020T
         Select Case Define_4020T.BigConfig_1600.ConfigList(50).ModValue
             Case 1 'Temp1
                 Label29.Enabled = True
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label29.Text = "温度1"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label29.Text = "溫度1"
                 Else
                     Label29.Text = "Temp 1"
@@ -112,9 +112,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label34.Text = GetTempValue(Define_4020T.RealTimeData(64), 0)
             Case 2 'Press1
                 Label29.Enabled = True
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label29.Text = "机油压力2"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label29.Text = "機油壓力2"
                 Else
                     Label29.Text = "Oil Press 2"
@@ -124,9 +124,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label34.Text = GetPressValue(Define_4020T.RealTimeData(64), 0)
             Case 3 'Level1
                 Label29.Enabled = True
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label29.Text = "燃油位2"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label29.Text = "燃油位2"
                 Else
                     Label29.Text = "Fuel Level 2"
@@ -136,9 +136,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label34.Text = GetLevelValue(Define_4020T.RealTimeData(64))
             Case Else
                 Label29.Enabled = False
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label29.Text = "可编程1"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label29.Text = "可編程1"
                 Else
                     Label29.Text = "Aux. Sensor1"
@@ -153,9 +153,9 @@ Partial Public Class Frm_GenStatus_4020T
         Select Case Define_4020T.BigConfig_1600.ConfigList(83).ModValue
             Case 1 'Temp2
                 Label31.Enabled = True
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label31.Text = "温度2"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label31.Text = "溫度2"
                 Else
                     Label31.Text = "Temp 2"
@@ -165,9 +165,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label35.Text = GetTempValue(Define_4020T.RealTimeData(66), 0)
             Case 2 'Press2
                 Label31.Enabled = True
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label31.Text = "机油压力3"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label31.Text = "機油壓力3"
                 Else
                     Label31.Text = "Oil Press 3"
@@ -177,9 +177,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label35.Text = GetPressValue(Define_4020T.RealTimeData(66), 0)
             Case 3 'Level2
                 Label31.Enabled = True
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label31.Text = "燃油位3"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label31.Text = "燃油位3"
                 Else
                     Label31.Text = "Fuel Level 3"
@@ -189,9 +189,9 @@ Partial Public Class Frm_GenStatus_4020T
                 Label35.Text = GetLevelValue(Define_4020T.RealTimeData(66))
             Case Else
                 Label31.Enabled = False
-                If Language = _Language.eChinese Then
+                If Language = _Language.简体中文 Then
                     Label31.Text = "可编程2"
-                ElseIf Language = _Language.eTaiWan Then
+                ElseIf Language = _Language.繁体中文 Then
                     Label31.Text = "可編程2"
                 Else
                     Label31.Text = "Aux. Sensor2"

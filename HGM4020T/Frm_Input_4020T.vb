@@ -67,11 +67,11 @@ Public Class Frm_Input_4020T
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_1800))
         For i As Integer = 0 To EditConfigs.Length - 1
-            If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 Labels(2 * i).Text = Name_C(3 * i)
                 Labels(2 * i + 1).Text = Name_C(3 * i + 1)
                 EditConfigs(i).CName = Name_C(3 * i + 2)
-            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 Labels(2 * i).Text = "輸入口" & (i + 1) & "設置"
                 Labels(2 * i + 1).Text = "輸入口" & (i + 1) & "有效類型"
                 EditConfigs(i).CName = "輸入口" & (i + 1) & "輸入延時"

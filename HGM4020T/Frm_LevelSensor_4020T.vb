@@ -57,23 +57,23 @@ Public Class Frm_LevelSensor_4020T
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_1600))
         For i As Integer = 0 To EditConfigs.Length - 1
-            If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 EditConfigs(i).CName = Name_C(Words(i))
             ElseIf i >= 7 And i < 23 Then
-                If NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+                If NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                     EditConfigs(i).CName = "液位第" & ((i - 7) Mod 8 + 1) & "個點" & IIf(i < 15, "X電阻", "Y值")
                 Else
                     EditConfigs(i).CName = "Point " & ((i - 7) Mod 8 + 1) & IIf(i < 15, " X (Resistance)", " Y (Level)")
                 End If
-            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 EditConfigs(i).CName = Name_TW(IIf(i < 7, i, i - 16))
             Else
                 EditConfigs(i).CName = Name_E(IIf(i < 7, i, i - 16))
             End If
         Next
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             CheckBox1.Text = Name_C(48)
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             CheckBox1.Text = "油箱容積使能"
         Else
             CheckBox1.Text = "Tank Volume Enable"

@@ -83,7 +83,7 @@ Public Class Frm_Mains_4020T
     ''' Any language other than the two Chinese ones falls back to English.
     ''' </summary>
     Public Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Me.GroupBox6.Text = "市电"
             Me.Label1.Text = "市电供电系统"
             Me.EditConfig_1.CName = "市电正常延时"
@@ -98,7 +98,7 @@ Public Class Frm_Mains_4020T
             Me.RadioButton3.Text = "B/C相可以缺两相"
             Me.RadioButton4.Text = "A/B/C相可以缺一相"
             Me.RadioButton5.Text = "A/B/C相可以缺两相"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Me.GroupBox6.Text = "市電"
             Me.Label1.Text = "市電供電系統"
             Me.EditConfig_1.CName = "市電正常延時"

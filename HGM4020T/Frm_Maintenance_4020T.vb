@@ -65,13 +65,13 @@ Public Class Frm_Maintenance_4020T
     ''' </summary>
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_2100))
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             EditConfigs(0).CName = Name_C(7)
             EditConfigs(1).CName = Name_C(8)
             Label1.Text = Name_C(9)
             Label2.Text = "维护到期日期"
             EditConfigs(2).CName = Name_C(13)
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             EditConfigs(0).CName = "維護時間設置"
             EditConfigs(1).CName = "維護時間到動作"
             Label1.Text = "維護類型"

@@ -74,7 +74,7 @@ Public Class Frm_Module_4020T
     End Sub
 
     Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.CN Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Me.GroupBox6.Text = "模块设置"
             Label1.Text = "模块上电模式"
             EditConfig_1.CName = "模块地址"
@@ -86,7 +86,7 @@ Public Class Frm_Module_4020T
             CheckBox2.Text = "开机界面使能"
             Button1.Text = "设置开机界面图片"
             Button1.Width = 142
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TW Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Me.GroupBox6.Text = "模塊設置"
             Label1.Text = "模塊上電模式"
             EditConfig_1.CName = "模塊地址"

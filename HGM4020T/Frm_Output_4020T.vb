@@ -52,9 +52,9 @@ Public Class Frm_Output_4020T
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_1900))
         For i As Integer = 0 To Labels.Length - 1
-            If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 Labels(i).Text = Name_C(i)
-            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 Labels(i).Text = "開關量輸出口" & (i + 1) & "設置"
             Else
                 Labels(i).Text = "Output " & (i + 1)

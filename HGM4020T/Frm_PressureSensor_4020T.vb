@@ -53,11 +53,11 @@ Public Class Frm_PressureSensor_4020T
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_1600))
         For i As Integer = 0 To EditConfigs.Length - 1
-            If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 EditConfigs(i).CName = Name_C(i)
             ElseIf i < 7 Then
                 EditConfigs(i).CName = NorleNix.SharedFun.GetLanString(i, Name_C, Name_TW, Name_E)
-            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 EditConfigs(i).CName = "油壓第" & ((i - 7) Mod 8 + 1) & "個點" & IIf(i < 15, "X電阻", "Y值")
             Else
                 EditConfigs(i).CName = "Point " & ((i - 7) Mod 8 + 1) & IIf(i < 15, " X (Resistance)", " Y (Pressure)")

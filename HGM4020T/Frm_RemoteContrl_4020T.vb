@@ -197,7 +197,7 @@ Public Class Frm_RemoteContrl_4020T
     ''' Designer texts are overwritten here, and any language other than _C or _T gets English.
     ''' </summary>
     Private Sub Linguister()
-        If Language = _Language._C Then
+        If Language = _Language.简体中文 Then
             GroupBox5.Text = "状态及延时"
             Label41.Text = "1#ATS状态"
             Label44.Text = "2#ATS状态"
@@ -211,7 +211,7 @@ Public Class Frm_RemoteContrl_4020T
             Button2.Text = "发电合/分"
             Button4.Text = "市电合/分"
             Button3.Text = "发电合/分"
-        ElseIf Language = _Language._T Then
+        ElseIf Language = _Language.繁体中文 Then
             GroupBox5.Text = "狀態及延時"
             Label41.Text = "1#ATS狀態"
             Label44.Text = "2#ATS狀態"
@@ -289,9 +289,9 @@ Public Class Frm_RemoteContrl_4020T
     ''' Same language rule as Linguister: any language other than _C or _T uses the English text.
     ''' </summary>
     Private Overloads Sub SetTip(ByRef pic As PictureBox, ByVal str_C As String, ByVal str_TW As String, ByVal str_E As String)
-        If Language = _Language._C Then
+        If Language = _Language.简体中文 Then
             ToolTip1.SetToolTip(pic, str_C)
-        ElseIf Language = _Language._T Then
+        ElseIf Language = _Language.繁体中文 Then
             ToolTip1.SetToolTip(pic, str_TW)
         Else
             ToolTip1.SetToolTip(pic, str_E)

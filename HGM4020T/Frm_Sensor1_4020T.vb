@@ -78,24 +78,24 @@ Public Class Frm_Sensor1_4020T
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_1600))
         For i As Integer = 0 To EditConfigs.Length - 1
-            If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 EditConfigs(i).CName = Name_C(Words(i))
             ElseIf i >= 4 And i < 20 Then
-                If NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+                If NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                     EditConfigs(i).CName = "可編程傳感器1" & IIf(i < 12, "電阻X", "值Y") & ((i - 4) Mod 8 + 1)
                 Else
                     EditConfigs(i).CName = "Point " & ((i - 4) Mod 8 + 1) & IIf(i < 12, " X (Resistance)", " Y (Value)")
                 End If
-            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 EditConfigs(i).CName = Name_TW(IIf(i < 4, i, 4))
             Else
                 EditConfigs(i).CName = Name_E(IIf(i < 4, i, 4))
             End If
         Next
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Label1.Text = Name_C(50)
             Label2.Text = "编程传感器1字符串"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             Label1.Text = "可編程傳感器1復用選擇"
             Label2.Text = "編程傳感器1字符串"
         Else

@@ -55,7 +55,7 @@ Public Class Frm_StartDetail_4020T
                 ComboBox6.Items.Add(i & "分")
             Next
             ComboBox6.EndUpdate()
-        ElseIf Common.Language = Common._Language.英语 Then
+        ElseIf Common.Language = Common._Language.English Then
             ComboBox5.BeginUpdate()
             For i As Integer = 0 To 23
                 ComboBox5.Items.Add(i)

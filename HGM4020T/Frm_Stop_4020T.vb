@@ -82,14 +82,14 @@ Public Class Frm_Stop_4020T
     ''' </summary>
     Public Sub Linguister()
         Dim Name_C() As String = [Enum].GetNames(GetType(Mod_Enum_4020T.Config_2100))
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             CheckBox1.Text = Name_C(0)
             Label1.Text = Name_C(1)
             Label2.Text = Name_C(2) & "/" & Mid(Name_C(3), 4)
             For i As Integer = 0 To 2
                 EditConfigs(i).CName = Name_C(4 + i)
             Next
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             CheckBox1.Text = "不開機使能設置"
             Label1.Text = "不開機循環選擇"
             Label2.Text = "不開機日/周"

@@ -95,7 +95,7 @@ Public Class Frm_Switch_4020T
     Public Sub Linguister()
 
         ' Any language other than the two Chinese variants gets the English labels.
-        If Common.Language = Common._Language.中文 Then
+        If Common.Language = Common._Language.简体中文 Then
             GroupBox6.Text = "开关"
 
             EditConfig_1.CName = "开关转换间隔"
@@ -109,7 +109,7 @@ Public Class Frm_Switch_4020T
             CheckBox2.Text = "分闸检测使能"
 
             CheckBox3.Text = "市电异常跳闸"
-        ElseIf Common.Language = Common._Language.中文繁體 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             GroupBox6.Text = "開關"
 
             EditConfig_1.CName = "開關轉換間隔"

@@ -77,7 +77,7 @@ Public Class Frm_TimeAdjust_4020T
     End Sub
 
     Public Sub Linguister()
-        If NorleNix.Common.Language = NorleNix.Common._Language.eChinese Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             GroupBox1.Text = "日期/时间"
             Label1.Text = "控制器时间"
             Button1.Text = "设置时间"
@@ -89,7 +89,7 @@ Public Class Frm_TimeAdjust_4020T
             Button3.Text = "设置运行时间(时/分)"
             Button4.Text = "设置开机次数"
             Button5.Text = "设置电能(kWh)"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.eTaiWan Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             GroupBox1.Text = "日期/時間"
             Label1.Text = "控制器時間"
             Button1.Text = "設置時間"

@@ -19,7 +19,7 @@ Public Class HGM4020T
         ' language; only the displayed text differs.
         TV.Nodes.Clear()
         Select Case NorleNix.Common.Language
-            Case NorleNix.Common._Language.Chinese_JianTi
+            Case NorleNix.Common._Language.简体中文
                 TV.Nodes.Add("Config", "模块配置")
                 With TV.Nodes("Config").Nodes
                     .Add("Module", "模块设置")
@@ -58,7 +58,7 @@ Public Class HGM4020T
                     .Add("TimeAdjust", "日期/时间及累计数据")
                     .Add("DataAdjust", "电压电流校准")
                 End With
-            Case NorleNix.Common._Language.Chinese_FanTi
+            Case NorleNix.Common._Language.繁体中文
                 TV.Nodes.Add("Config", "模塊配置")
                 With TV.Nodes("Config").Nodes
                     .Add("Module", "模塊配置")

@@ -8,13 +8,8 @@ namespace NorleNix
 	/// </summary>
 	public class Common
 	{
-		/// <summary>0 simplified Chinese, 1 English, 2 traditional Chinese; each part names them its own way.</summary>
-		public enum _Language
-		{
-			简体中文 = 0, CHINESE = 0, CN = 0, Chinese_JianTi = 0, eChinese = 0, language_SimpleChinese = 0, _C = 0, 中文 = 0,
-			English = 1, 英语 = 1,
-			繁体中文 = 2, TRADITIONAL_CHINESE = 2, TW = 2, Chinese_FanTi = 2, eTaiWan = 2, language_Taiwan = 2, _T = 2, 中文繁體 = 2
-		}
+		/// <summary>0 simplified Chinese, 1 English, 2 traditional Chinese.</summary>
+		public enum _Language { 简体中文, English, 繁体中文 }
 
 		public enum _AlarmType { 正常, 警告, 报警, 紧急停机, 市电异常, 断开 }
 

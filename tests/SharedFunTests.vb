@@ -32,7 +32,7 @@ Public Class SharedFunTests
         Dim C() As String = {"开"}, TW() As String = {"開"}, E() As String = {"On"}
         Dim Saved = Common.Language
         Try
-            Common.Language = Common._Language.TW
+            Common.Language = Common._Language.繁体中文
             Assert.Equal("開", SharedFun.GetLanString(0, C, TW, E))
             Common.Language = Common._Language.English
             Assert.Equal("On", SharedFun.GetLanString(0, C, TW, E))
