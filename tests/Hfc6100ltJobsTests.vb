@@ -22,7 +22,7 @@ Public Class Hfc6100ltJobsTests
     ''' <summary>Answers for the next password dialogs: a password, or Nothing for Cancel.</summary>
     Private ReadOnly Passwords As New Queue(Of String)
 
-    ''' <summary>Runs Act while message boxes are closed (their texts kept) and InPW dialogs answered from Passwords.</summary>
+    ''' <summary>Runs Act while message boxes are closed (their texts kept) and InPW dialogs answered from Passwords, typed where their focus is.</summary>
     Private Sub Answering(ByVal Act As Action)
         Using Answer As New Timer With {.Interval = 100}
             AddHandler Answer.Tick, AddressOf Answer_Tick
@@ -55,7 +55,7 @@ Public Class Hfc6100ltJobsTests
                 If Pw Is Nothing Then
                     Dlg.BeginInvoke(New Action(AddressOf Dlg.Cancel.PerformClick))
                 Else
-                    Dlg.PasswordTextBox.Text = Pw
+                    Dlg.ActiveControl.Text = Pw
                     Dlg.BeginInvoke(New Action(AddressOf Dlg.OK.PerformClick))
                 End If
             End If

@@ -81,8 +81,8 @@ Public Class Hgm4020tJobsTests
 
     ''' <summary>
     ''' Runs Act while a timer answers the cycle's dialogs: each message box is closed and its text
-    ''' kept; the first password dialog (InPW) gets Password and OK, any later one, or all when it
-    ''' is Nothing, Cancel.
+    ''' kept; the first password dialog (InPW) gets Password typed where its focus is, and OK, any
+    ''' later one, or all when it is Nothing, Cancel.
     ''' </summary>
     Friend Shared Function Answering(ByVal Password As String, ByVal Act As Action) As List(Of String)
         Dim Texts As New List(Of String)
@@ -99,7 +99,7 @@ Public Class Hgm4020tJobsTests
                             If Password Is Nothing Then
                                 Dlg.BeginInvoke(New Action(AddressOf Dlg.Cancel.PerformClick))
                             Else
-                                Dlg.PasswordTextBox.Text = Password
+                                Dlg.ActiveControl.Text = Password
                                 Password = Nothing
                                 Dlg.BeginInvoke(New Action(AddressOf Dlg.OK.PerformClick))
                             End If
